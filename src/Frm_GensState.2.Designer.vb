@@ -1,0 +1,52 @@
+Partial Class Frm_GensState
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_92 As System.Windows.Forms.Button
+    Friend WithEvents Btn_101 As System.Windows.Forms.Button
+    Friend WithEvents Btn_91 As System.Windows.Forms.Button
+    Friend WithEvents Pic_Output8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Output9 As System.Windows.Forms.PictureBox
+    Friend WithEvents LblC_810 As System.Windows.Forms.Label
+    Friend WithEvents LblC_89 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblC_1203 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1205 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1204 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1201 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1202 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1205 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1204 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1201 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1202 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1203 As System.Windows.Forms.Label
+    Friend WithEvents LblC_419 As System.Windows.Forms.Label
+    Friend WithEvents LblC_418 As System.Windows.Forms.Label
+    Friend WithEvents LblC_417 As System.Windows.Forms.Label
+    Friend WithEvents LblC_416 As System.Windows.Forms.Label
+    Friend WithEvents LblC_415 As System.Windows.Forms.Label
+    Friend WithEvents LblC_414 As System.Windows.Forms.Label
+    Friend WithEvents LblC_413 As System.Windows.Forms.Label
+    Friend WithEvents LblC_412 As System.Windows.Forms.Label
+    Friend WithEvents Pic_Input18 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input17 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input16 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input15 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input14 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input13 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input12 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input19 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Output11 As System.Windows.Forms.PictureBox
+    Friend WithEvents LblC_812 As System.Windows.Forms.Label
+    Friend WithEvents LblC_811 As System.Windows.Forms.Label
+    Friend WithEvents Pic_Output12 As System.Windows.Forms.PictureBox
+    Friend WithEvents LblV_25 As System.Windows.Forms.Label
+    Friend WithEvents LblC_25 As System.Windows.Forms.Label
+    Friend WithEvents LblV_26 As System.Windows.Forms.Label
+    Friend WithEvents LblC_26 As System.Windows.Forms.Label
+    Friend WithEvents LblV_27 As System.Windows.Forms.Label
+    Friend WithEvents LblC_27 As System.Windows.Forms.Label
+    Friend WithEvents LblC_23 As System.Windows.Forms.Label
+    Friend WithEvents LblV_23 As System.Windows.Forms.Label
+    Friend WithEvents LblC_28 As System.Windows.Forms.Label
+    Friend WithEvents LblV_28 As System.Windows.Forms.Label
+End Class
