@@ -82,7 +82,7 @@ Public Class FPC615_Frm_Sensor_OilTemp
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The curve form reads its inputs from these shared fields, so set them before ShowDialog.
         Define.Curve_Caption = Me.Text
-        Define.Curve_Type = CurveType.Temp
+        Define.Curve_Type = CurveType.温度曲线
         Define.Curve_CommBox = ComboBox1
         FPC615_Frm_curve.ShowDialog()
         FPC615_Frm_curve.Close()

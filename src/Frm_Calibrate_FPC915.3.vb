@@ -9,6 +9,11 @@ Partial Public Class Frm_Calibrate_FPC915
         Public Sensor() As UShort
         Public Battery() As UShort
     End Structure
+    ' JZSJData(n) = register n + CompanyJZAddr: 1-10 sensor factors, 17/18/34 level channel factors
+    ' (Battery 0/2/1), 19-28 sensor readings, 29-31 level channel readings (Battery 0-2), 35-44 sensor
+    ' offsets, 57 deadline action, 58-60 date (year, month, day); 0, 11-16, 32, 33 and 45-56 are unused.
+    Dim RValue As ReadValue
+    Dim RXishu As ReadXishu
     '获取液位传感器单位的更新节点个数
     Private Sub 液位传感器InitValue()
         Dim StartPos As UShort = Define.ContrConfig.RWConfigList(9).ConfigList(95).ModValue
@@ -21,10 +26,12 @@ Partial Public Class Frm_Calibrate_FPC915
             ' lie within the control's Minimum and Maximum, or the assignment throws.
             If StartPos = 2 Then
                 NumericUpDown13.Value = 12
+                RadioButton32.Checked = True
                 NumericUpDown13.DecimalPlaces = 1
                 NumericUpDown13.Increment = 0.1
             Else
                 NumericUpDown13.Value = 300
+                RadioButton31.Checked = True
                 NumericUpDown13.DecimalPlaces = 1
                 NumericUpDown13.Increment = 0.1
             End If
@@ -41,10 +48,12 @@ Partial Public Class Frm_Calibrate_FPC915
         If OldPos <> StartPos Then
             If StartPos = 2 Then
                 NumericUpDown14.Value = 12
+                RadioButton42.Checked = True
                 NumericUpDown14.DecimalPlaces = 1
                 NumericUpDown14.Increment = 0.1
             Else
                 NumericUpDown14.Value = 300
+                RadioButton41.Checked = True
                 NumericUpDown14.DecimalPlaces = 1
                 NumericUpDown14.Increment = 0.1
             End If
@@ -58,10 +67,12 @@ Partial Public Class Frm_Calibrate_FPC915
         If OldPos <> StartPos Then
             If StartPos = 2 Then
                 NumericUpDown15.Value = 12
+                RadioButton52.Checked = True
                 NumericUpDown15.DecimalPlaces = 1
                 NumericUpDown15.Increment = 0.1
             Else
                 NumericUpDown15.Value = 300
+                RadioButton51.Checked = True
                 NumericUpDown15.DecimalPlaces = 1
                 NumericUpDown15.Increment = 0.1
             End If
@@ -75,10 +86,12 @@ Partial Public Class Frm_Calibrate_FPC915
         If OldPos <> StartPos Then
             If StartPos = 2 Then
                 NumericUpDown19.Value = 12
+                RadioButton62.Checked = True
                 NumericUpDown19.DecimalPlaces = 1
                 NumericUpDown19.Increment = 0.1
             Else
                 NumericUpDown19.Value = 300
+                RadioButton61.Checked = True
                 NumericUpDown19.DecimalPlaces = 1
                 NumericUpDown19.Increment = 0.1
             End If
@@ -93,10 +106,12 @@ Partial Public Class Frm_Calibrate_FPC915
         If OldPos <> StartPos Then
             If StartPos = 2 Then
                 NumericUpDown110.Value = 12
+                RadioButton72.Checked = True
                 NumericUpDown110.DecimalPlaces = 1
                 NumericUpDown110.Increment = 0.1
             Else
                 NumericUpDown110.Value = 300
+                RadioButton71.Checked = True
                 NumericUpDown110.DecimalPlaces = 1
                 NumericUpDown110.Increment = 0.1
             End If

@@ -53,7 +53,7 @@ Partial Public Class Frm_Calibrate_FPC915
     Friend WithEvents Btn_50 As System.Windows.Forms.Button
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
 
-    Private Sub Frm_Calibrate_FPC915_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Calibrate_FPC915_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' These flags ask the device for its sensor types and calibration data. The form itself
         ' only sets them.
         Define.ComCmd.ReadSensorType = True
@@ -136,6 +136,45 @@ Partial Public Class Frm_Calibrate_FPC915
         可编程传感器2InitValue()
         管网压力InitValue()
         出水压力传感器InitValue()
+    End Sub
+
+    ''' <summary>
+    ''' Shows what MainWork step 10 read into JZSJData (layout at RValue in Frm_Calibrate_FPC915.3.vb)
+    ''' and enables the calibrate buttons once there is data to calibrate against.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Dim Num() As NumericUpDown = {NumericUpDown11, NumericUpDown12, NumericUpDown13, NumericUpDown14, NumericUpDown15, _
+                                      NumericUpDown16, NumericUpDown17, NumericUpDown18, NumericUpDown19, NumericUpDown110}
+        Dim Lbl() As Label = {LblV_11, LblV_12, LblV_13, LblV_14, LblV_15, LblV_16, LblV_17, LblV_18, LblV_19, LblV_110}
+        Dim Btn() As Button = {Btn_11, Btn_12, Btn_13, Btn_14, Btn_15, Btn_16, Btn_17, Btn_18, Btn_19, Btn_110}
+        ' 传感器类型 (ModValue) 决定比例或偏移校准和单选按钮
+        温度传感器InitValue()
+        压力传感器InitValue()
+        液位传感器InitValue()
+        可编程传感器1InitValue()
+        可编程传感器2InitValue()
+        管网压力InitValue()
+        出水压力传感器InitValue()
+        If JZSJData Is Nothing Then Return
+
+        ReDim RValue.Sensor(9), RXishu.Sensor(9)
+        For i As Byte = 0 To 9
+            RValue.Sensor(i) = JZSJData(19 + i)
+            ' 比例校准用系数 (1-10)，偏移校准用偏移量 (35-44)
+            RXishu.Sensor(i) = IIf(CUShort(Num(i).Tag) = 2, JZSJData(1 + i), JZSJData(35 + i))
+            ReadSensorValue(RValue.Sensor(i), Lbl(i), Num(i).Tag)
+            Btn(i).Enabled = True
+        Next
+        RValue.Battery = New UShort() {JZSJData(29), JZSJData(30), JZSJData(31)}
+        RXishu.Battery = New UShort() {JZSJData(17), JZSJData(34), JZSJData(18)}
+        ReadSensorValue(RValue.Battery(0), LblV_21)
+        ReadSensorValue(RValue.Battery(1), LblV_22)
+        ReadSensorValue(RValue.Battery(2), LblV_23)
+        If JZSJData(57) < Cbo_31.Items.Count Then LblV_31.Text = Cbo_31.Items(JZSJData(57))
+        LblV_32.Text = "20" & Format(JZSJData(58), "00") & "-" & Format(JZSJData(59), "00") & "-" & Format(JZSJData(60), "00")
+        For Each b As Button In New Button() {Btn_Init_1, Btn_All_1, Btn_21, Btn_22, Btn_23, Btn_Init_2, Btn_All_2, Btn_31, Btn_32}
+            b.Enabled = True
+        Next
     End Sub
 
     ''' <summary>

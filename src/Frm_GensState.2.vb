@@ -1,11 +1,11 @@
 Partial Public Class Frm_GensState
     Inherits System.Windows.Forms.Form
 
-    Dim ConfigSensorStr() As String
-    Dim InputStr() As String
-    Dim OutputStr() As String
-    Dim WHStr() As String
-    Dim AlarmLbl() As String
+    Dim ConfigSensorStr(5) As String
+    Dim InputStr(9) As String
+    Dim OutputStr(9) As String
+    Dim WHStr(5) As String
+    Dim AlarmLbl(4) As String
 
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents LblC_24 As System.Windows.Forms.Label
@@ -416,7 +416,7 @@ Partial Public Class Frm_GensState
         Lbl_Alarm4.Visible = False
         Lbl_Alarm5.Visible = False
     End Sub
-    Private Sub Frm_GensState_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_GensState_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A Windows Forms timer raises Tick on the UI thread, so no tick can run until this
         ' handler returns and the default texts below have been captured.
         Timer1.Enabled = True
@@ -455,7 +455,7 @@ Partial Public Class Frm_GensState
         WHStr(3) = LblC_1204.Text
         WHStr(4) = LblC_1205.Text
     End Sub
-    Private Sub Btn_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_92.Click, Btn_101.Click, Btn_91.Click
+    Private Sub Btn_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_11.Click, Btn_12.Click, Btn_21.Click, Btn_22.Click, Btn_31.Click, Btn_32.Click, Btn_41.Click, Btn_42.Click, Btn_51.Click, Btn_52.Click, Btn_61.Click, Btn_62.Click, Btn_71.Click, Btn_72.Click, Btn_81.Click, Btn_82.Click, Btn_91.Click, Btn_92.Click, Btn_101.Click, Btn_102.Click
         Try
 
             Dim btn As Button = sender

@@ -10,7 +10,7 @@ Partial Public Class Frm_GensState
     ''' back on in Finally, so one failing refresh never stops later ticks. Any exception ends the
     ''' refresh at that point, and the labels not yet reached keep their previous values.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
 
         Dim i As Integer
         Dim m As Byte

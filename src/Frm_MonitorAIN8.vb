@@ -37,60 +37,62 @@ Public Class Frm_MonitorAIN8
             Else
                 LblC_1.Text = Monitor_string.AIN8传感器1字符串
             End If
-            ReadConfigSensor(Config_Sensor.传感器1开路动作, Config_Sensor.传感器1上限停机值使能, JianKong.市电UBC, LblC_1, LblV_1)
+            ReadConfigSensor(Config_SensorAIN8.传感器1类型, Config_SensorAIN8.传感器1曲线类型, JianKong.市电UBC, LblC_1, LblV_1)
 
             If Trim(Monitor_string.AIN8传感器2字符串) = "" Then
                 LblC_2.Text = ConfigSensorStr(1)
             Else
                 LblC_2.Text = Monitor_string.AIN8传感器2字符串
             End If
-            ReadConfigSensor(Config_Sensor.温度加热控制内容警告返回值或百分比, Config_Sensor.温度加热控制内容警告延时值, JianKong.市电UCA, LblC_2, LblV_2)
+            ReadConfigSensor(Config_SensorAIN8.传感器2类型, Config_SensorAIN8.传感器2曲线类型, JianKong.市电UCA, LblC_2, LblV_2)
 
             If Trim(Monitor_string.AIN8传感器3字符串) = "" Then
                 LblC_3.Text = ConfigSensorStr(2)
             Else
                 LblC_3.Text = Monitor_string.AIN8传感器3字符串
             End If
-            ReadConfigSensor(Config_Sensor.传感器2字符串5, Config_Sensor.传感器2字符串6, JianKong.市电UA, LblC_3, LblV_3)
+            ReadConfigSensor(Config_SensorAIN8.传感器3类型, Config_SensorAIN8.传感器3曲线类型, JianKong.市电UA, LblC_3, LblV_3)
 
             If Trim(Monitor_string.AIN8传感器4字符串) = "" Then
                 LblC_4.Text = ConfigSensorStr(3)
             Else
                 LblC_4.Text = Monitor_string.AIN8传感器4字符串
             End If
-            ReadConfigSensor(Config_Sensor.传感器3字符串5, Config_Sensor.传感器3字符串6, JianKong.市电UB, LblC_4, LblV_4)
+            ReadConfigSensor(Config_SensorAIN8.传感器4类型, Config_SensorAIN8.传感器4曲线类型, JianKong.市电UB, LblC_4, LblV_4)
 
             If Trim(Monitor_string.AIN8传感器5字符串) = "" Then
                 LblC_5.Text = ConfigSensorStr(4)
             Else
                 LblC_5.Text = Monitor_string.AIN8传感器5字符串
             End If
-            ReadConfigSensor(Config_Sensor.传感器4字符串1, Config_Sensor.传感器4字符串2, JianKong.市电UC, LblC_5, LblV_5)
+            ReadConfigSensor(Config_SensorAIN8.传感器5类型, Config_SensorAIN8.传感器5曲线类型, JianKong.市电UC, LblC_5, LblV_5)
 
             If Trim(Monitor_string.AIN8传感器6字符串) = "" Then
                 LblC_6.Text = ConfigSensorStr(5)
             Else
                 LblC_6.Text = Monitor_string.AIN8传感器6字符串
             End If
-            ReadConfigSensor(Config_Sensor.传感器5字符串1, Config_Sensor.传感器5字符串2, JianKong.市电UA相位, LblC_6, LblV_6)
+            ReadConfigSensor(Config_SensorAIN8.传感器6类型, Config_SensorAIN8.传感器6曲线类型, JianKong.市电UA相位, LblC_6, LblV_6)
 
             If Trim(Monitor_string.AIN8传感器7字符串) = "" Then
                 LblC_7.Text = ConfigSensorStr(6)
             Else
                 LblC_7.Text = Monitor_string.AIN8传感器7字符串
             End If
-            ReadConfigSensor(Config_Sensor.传感器6字符串1, Config_Sensor.传感器6字符串2, JianKong.市电UB相位, LblC_7, LblV_7)
+            ReadConfigSensor(Config_SensorAIN8.传感器7类型, Config_SensorAIN8.传感器7曲线类型, JianKong.市电UB相位, LblC_7, LblV_7)
 
             If Trim(Monitor_string.AIN8传感器8字符串) = "" Then
                 LblC_8.Text = ConfigSensorStr(7)
             Else
                 LblC_8.Text = Monitor_string.AIN8传感器8字符串
             End If
-            ReadConfigSensor(Config_Sensor.传感器7字符串1, Config_Sensor.传感器7字符串2, JianKong.市电UC相位, LblC_8, LblV_8)
+            ReadConfigSensor(Config_SensorAIN8.传感器8类型, Config_SensorAIN8.传感器8曲线类型, JianKong.市电UC相位, LblC_8, LblV_8)
         End If
+        ' The error branch above calls no ReadConfigSensor, so the timer is re-armed here too.
+        Timer1.Enabled = True
     End Sub
 
-    Private Sub ReadConfigSensor(ByVal SensorType As Config_Sensor, ByVal CurveType As Config_Sensor, ByVal SensorValue As JianKong, ByVal LblC As Label, ByVal LblV As Label)
+    Private Sub ReadConfigSensor(ByVal SensorType As Config_SensorAIN8, ByVal CurveType As Config_SensorAIN8, ByVal SensorValue As JianKong, ByVal LblC As Label, ByVal LblV As Label)
         ' If either configuration value is 0, the channel is greyed out and shows "- - -".
         If (ContrMonitor.RWConfigList(17).ConfigList(CurveType).ModValue = 0) Or (ContrMonitor.RWConfigList(17).ConfigList(SensorType).ModValue = 0) Then
             LblC.Enabled = False

@@ -2,7 +2,7 @@ Public Class Frm_PipePressCurve
     Dim isLoad As Boolean = False
     Dim tempRecord() As _PressEventRecord
     Private Sub Frm_PipePressCurve_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Text = Frm_PipePressure.TSBCurve.Text & "-kPa"
+        Me.Text = CType(fr, Frm_PipePressure).TSBCurve.Text & "-kPa"
         Me.TSBTime.Text = ""
         PageSize = 20
         MinY = 500

@@ -95,6 +95,40 @@ Partial Public Class Frm_Calibrate_FPC915
 
     End Sub
 
+    ''' <summary>
+    ''' 单个传感器校准: sensor n gets ratio slot n or offset slot n + 34 as in Btn_All_1; the other slots
+    ''' stay 0xFFFF, so only that register is written.
+    ''' </summary>
+    Private Sub Btn_1n_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_11.Click, Btn_12.Click, _
+        Btn_13.Click, Btn_14.Click, Btn_15.Click, Btn_16.Click, Btn_17.Click, Btn_18.Click, Btn_19.Click, Btn_110.Click
+        If ComCmd.WriteJZData Then Return
+        Dim Num() As NumericUpDown = {NumericUpDown11, NumericUpDown12, NumericUpDown13, NumericUpDown14, NumericUpDown15, _
+                                      NumericUpDown16, NumericUpDown17, NumericUpDown18, NumericUpDown19, NumericUpDown110}
+        Dim n As Integer = Array.IndexOf(New Button() {Btn_11, Btn_12, Btn_13, Btn_14, Btn_15, Btn_16, Btn_17, Btn_18, Btn_19, Btn_110}, sender)
+
+        ReDim JZDataBuf(43)
+        For i As Byte = 0 To 43
+            JZDataBuf(i) = &HFFFF
+        Next
+        ErrorProvider1.SetError(Num(n), "")
+        Try
+            If CUShort(Num(n).Tag) = 2 Then
+                JZDataBuf(n) = Num(n).Value * 100 * RXishu.Sensor(n) / (RValue.Sensor(n) * 10)
+                If JZDataBuf(n) < 700 Or JZDataBuf(n) > 1300 Then JZDataBuf(n) = &HFFFF
+            Else
+                JZDataBuf(n + 34) = Cuint16(Cint16(CUShort(Num(n).Value * 10)) - Cint16(RValue.Sensor(n)) + Cint16(RXishu.Sensor(n)))
+                If JZDataBuf(n + 34) < 65536 - 200 And JZDataBuf(n + 34) > 200 Then JZDataBuf(n + 34) = &HFFFF
+            End If
+        Catch ex As Exception
+        End Try
+        If JZDataBuf(n) = &HFFFF And JZDataBuf(n + 34) = &HFFFF Then
+            ErrorProvider1.SetIconAlignment(Num(n), ErrorIconAlignment.MiddleLeft)
+            ErrorProvider1.SetError(Num(n), Info(ParaSet.info_Text.误差太大_不能写入))
+            Return
+        End If
+        ComCmd.WriteJZData = 1 + CompanyJZAddr
+    End Sub
+
     Private Sub Btn_Init_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Init_1.Click
         If ComCmd.WriteJZData Then Return
 
@@ -421,10 +455,12 @@ Partial Public Class Frm_Calibrate_FPC915
                 ' Value must lie within the control's Minimum and Maximum or the setter throws, so
                 ' those limits must admit both 12 and 300.
                 NumericUpDown11.Value = 12
+                RadioButton12.Checked = True
                 NumericUpDown11.DecimalPlaces = 1
                 NumericUpDown11.Increment = 0.1
             Else
                 NumericUpDown11.Value = 300
+                RadioButton11.Checked = True
                 NumericUpDown11.DecimalPlaces = 1
                 NumericUpDown11.Increment = 0.1
             End If
@@ -442,10 +478,12 @@ Partial Public Class Frm_Calibrate_FPC915
         If Tag <> SensorType Then
             If SensorType = 2 Then
                 NumericUpDown12.Value = 12
+                RadioButton22.Checked = True
                 NumericUpDown12.DecimalPlaces = 1
                 NumericUpDown12.Increment = 0.1
             Else
                 NumericUpDown12.Value = 300
+                RadioButton21.Checked = True
                 NumericUpDown12.DecimalPlaces = 1
                 NumericUpDown12.Increment = 0.1
             End If
