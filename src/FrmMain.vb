@@ -186,7 +186,8 @@ Public Class FrmMain
             fr.WindowState = FormWindowState.Maximized
             fr.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowAndShrink
             fr.AutoScroll = True
-            fr.AutoSize = True
+            ' A maximized child ignores AutoSize; under Mono it sends the MDI layout into a loop.
+            fr.AutoSize = False
             fr.MdiParent = Me                                                  'MdiParent子窗体父窗体绑定
             fr.ControlBox = False
             InitControlsName(IIf(fr.Name = "Frm_Calibrate_FPC915_2", "Frm_Calibrate_FPC915A", fr.Name), fr)
@@ -415,7 +416,7 @@ Public Class FrmMain
         fr.Close()
         fr = Frm_Translate
         fr.AutoScroll = True
-        fr.AutoSize = True
+        fr.AutoSize = False
         fr.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowAndShrink
         fr.MdiParent = Me                                                  'MdiParent子窗体父窗体绑定
         fr.ControlBox = False

@@ -2,7 +2,8 @@
 ' serial line). It answers the Modbus-RTU-style frames that Common.ReadWriteData and
 ' Common.ReadWritePic send, from a register map: 3 reads, 5 records a coil write, 6 stores a
 ' register, 9 and 10 are the flash operations. USB_HID.vb and ControllerHost/ hand frames to it.
-' Initial register values come from the file named by NORLENIX_REGISTERS (lines register=value,
+' Reset leaves every register 0 except the model code (217) and an erased character table
+' (20000); the file named by NORLENIX_REGISTERS then sets initial values (lines register=value,
 ' # starts a comment). NORLENIX_COILLOG names a file that gets one line per coil write.
 Public Module ControllerStandIn
     Public Registers(65535) As UShort
@@ -21,6 +22,7 @@ Public Module ControllerStandIn
         Coils.Clear()
         Flash.Clear()
         Registers(217) = 915    '型号
+        Registers(20000) = &HFFFF    'erased character table: above 1000 means none (MainWork step 15)
         Dim f As String = Environment.GetEnvironmentVariable("NORLENIX_REGISTERS")
         If f = "" Then Exit Sub
         For Each line As String In IO.File.ReadAllLines(f)
