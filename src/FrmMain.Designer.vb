@@ -148,7 +148,6 @@ Partial Class FrmMain
         Me.FPC915BToolStripMenuItem.Name = "FPC915BToolStripMenuItem"
         Me.FPC915BToolStripMenuItem.Size = New System.Drawing.Size(144, 22)
         Me.FPC915BToolStripMenuItem.Text = "FPC915B"
-        Me.FPC915BToolStripMenuItem.Visible = False
         '
         'FPC615ToolStripMenuItem
         '
@@ -204,7 +203,6 @@ Partial Class FrmMain
         Me.PrintToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
         Me.PrintToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
         Me.PrintToolStripMenuItem.Text = "打印(&P)"
-        Me.PrintToolStripMenuItem.Visible = False
         '
         'PrintPreviewToolStripMenuItem
         '
@@ -321,7 +319,6 @@ Partial Class FrmMain
         Me.ToolsMenu.Name = "ToolsMenu"
         Me.ToolsMenu.Size = New System.Drawing.Size(96, 22)
         Me.ToolsMenu.Text = "系统工具(&T)"
-        Me.ToolsMenu.Visible = False
         '
         'HelpMenu
         '
@@ -362,7 +359,6 @@ Partial Class FrmMain
         Me.UpdateToolStripMenuItem.Name = "UpdateToolStripMenuItem"
         Me.UpdateToolStripMenuItem.Size = New System.Drawing.Size(151, 22)
         Me.UpdateToolStripMenuItem.Text = "检测更新"
-        Me.UpdateToolStripMenuItem.Visible = False
         '
         'ToolStripComboBox3
         '
@@ -414,7 +410,6 @@ Partial Class FrmMain
         Me.FPC915BToolStripMenuItem1.Name = "FPC915BToolStripMenuItem1"
         Me.FPC915BToolStripMenuItem1.Size = New System.Drawing.Size(144, 22)
         Me.FPC915BToolStripMenuItem1.Text = "FPC915B"
-        Me.FPC915BToolStripMenuItem1.Visible = False
         '
         'FPC615ToolStripMenuItem1
         '

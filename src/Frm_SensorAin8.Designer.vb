@@ -146,7 +146,6 @@ Partial Class Frm_SensorAIN8
         Me.FlowLayoutPanel1.Controls.Add(Me.Panel7)
         Me.FlowLayoutPanel1.Controls.Add(Me.FlowLayoutPanel2)
         Me.FlowLayoutPanel1.Controls.Add(Me.Panel6)
-        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Location = New System.Drawing.Point(4, 22)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"

@@ -338,7 +338,7 @@ Public Class Frm_Sensor_Pipe
         Frm_curve.Close()
     End Sub
 
-    Private Sub ComboBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.TextChanged
+    Private Sub ComboBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         Dim L1, L2 As Long
         Dim f, f1 As Double
         ' Skips the rescale until Load has finished.

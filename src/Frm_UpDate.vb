@@ -1,12 +1,15 @@
 ''' <summary>
 ''' 在线更新: 用 FrmMain.GetPage 读更新网页 (My.Settings.更新网址) 上的最新版本, 与本程序的版本
 ''' (程序集版本) 比较.
-''' 页面在 Timer1 到时前没有回答时为网络连接超时. 不是点击菜单 (Click_OnLineUpdate) 进来的检测,
+''' 网页在另一线程上读, Timer1 等它; 10 秒没有回答为网络连接超时. 不是点击菜单 (Click_OnLineUpdate) 进来的检测,
 ''' 没有新版本时不显示.
 ''' </summary>
 Public Class Frm_UpDate
     Dim Main As FrmMain
     Dim NewVer As String
+    Dim Done As Boolean         '网页已读完
+    Dim NetFail As Boolean      '没有读到网页
+    Dim Waited As Integer       'Timer1 的次数, 100 次 (10 秒) 为超时
 
     Private Sub Frm_UpDate_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then Exit Sub
@@ -16,25 +19,29 @@ Public Class Frm_UpDate
         Button1.Enabled = False
         CheckBox1.Checked = SysSetting.StartUpdate
         Main = FrmMain
-        If Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
+        Done = False
+        Waited = 0
+        Threading.ThreadPool.QueueUserWorkItem(AddressOf GetVersion, My.Settings.更新网址)
         Timer1.Start()
     End Sub
 
-    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        e.Result = Main.GetPage(My.Settings.更新网址)
+    Private Sub GetVersion(ByVal Url As Object)
+        Try
+            NewVer = Main.GetPage(Url)
+            NetFail = GetType(FrmMain).GetField("NetErr", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Main) 'TEMP: Main.NetErr once FrmMain has Public NetErr
+        Catch ex As Exception       '网址有误 (GetPage 的 New Uri)
+            NetFail = True
+        End Try
+        Done = True
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Waited += 1
+        If Not Done And Waited < 100 Then Exit Sub
         Timer1.Stop()
-        Label3.Text = Info(ParaSet.info_Text.网络连接超时)
-        If Not Click_OnLineUpdate Then Me.Close()
-    End Sub
-
-    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        If Not Timer1.Enabled Then Exit Sub '已超时
-        Timer1.Stop()
-        NewVer = e.Result
-        If GetType(FrmMain).GetField("NetErr", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Main) Then 'TEMP: Main.NetErr once FrmMain has Public NetErr
+        If Not Done Then
+            Label3.Text = Info(ParaSet.info_Text.网络连接超时)
+        ElseIf NetFail Then
             Label3.Text = Info(ParaSet.info_Text.网络检测失败)
         ElseIf NewVer = "" Then
             Label3.Text = Info(ParaSet.info_Text.该控制器软件尚未上传_请通知厂商)
@@ -53,7 +60,12 @@ Public Class Frm_UpDate
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If MsgBox(Info(ParaSet.info_Text.您确定要更新吗), vbQuestion + vbOKCancel, Info(ParaSet.info_Text.提示)) = MsgBoxResult.Ok Then
-            Process.Start(New Uri(New Uri(My.Settings.更新网址), "soft/shuomingshu/FPC915" + NewVer + ".rar").ToString)
+            Dim Link As String = New Uri(New Uri(My.Settings.更新网址), "soft/shuomingshu/FPC915" + NewVer + ".rar").ToString
+            Try
+                Process.Start(Link)
+            Catch ex As Exception       '没有能打开网址的程序 (如 Mono)
+                MsgBox(ex.Message + vbCrLf + Link, MsgBoxStyle.Exclamation, Info(ParaSet.info_Text.提示))
+            End Try
             Me.Close()
         End If
     End Sub

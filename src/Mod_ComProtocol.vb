@@ -1,6 +1,6 @@
 ' Register addresses of the controller and the entry indices of the configuration groups.
 ' Registers: bits 0-47, model code 217, JianKongAddr 300-545, JianKongAIN8Addr 560-575,
-' CompanyJZAddr 600-660, groups 1000-3743 (Data\Groups.xml), event log 10000.., pressure
+' CompanyJZAddr 600-660, groups 1000-3743 (Data\Common.xml), event log 10000.., pressure
 ' records 15000.., character table 20000..
 '
 ' 自定义字符串: every text of Define._Config_string is 10 entries (20 bytes) of one group,

@@ -29,7 +29,7 @@ Public Class ReadXml
 
     Private Function Load(ByVal FileName As String) As System.Xml.XmlElement
         Dim doc As New System.Xml.XmlDocument
-        doc.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", FileName))
+        doc.Load(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ReadXml).Assembly.Location), "Data", FileName))
         Return doc.DocumentElement
     End Function
 
@@ -109,7 +109,7 @@ Public Class ReadXml
             Dim key As String = i.GetAttribute("Name")
             Dim found As New List(Of ToolStripItem)
             For Each c As Control In frm.Controls
-                If TypeOf c Is ToolStrip Then found.AddRange(CType(c, ToolStrip).Items.Find(key, True))
+                If TypeOf c Is ToolStrip Then FindItems(CType(c, ToolStrip).Items, key, found)
             Next
             ' 只找主窗体自己的控件, 不进页面
             For Each c As Control In frm.Controls.Find(key, False)
@@ -131,6 +131,16 @@ Public Class ReadXml
                     t.Text = i.InnerText
                 End If
             Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Items of this name among the items and their drop-down items.
+    ''' </summary>
+    Private Sub FindItems(ByVal items As ToolStripItemCollection, ByVal key As String, ByVal found As List(Of ToolStripItem))
+        For Each t As ToolStripItem In items
+            If t.Name = key Then found.Add(t)
+            If TypeOf t Is ToolStripDropDownItem Then FindItems(CType(t, ToolStripDropDownItem).DropDownItems, key, found)
         Next
     End Sub
 

@@ -145,7 +145,7 @@ Public Class DialogTests
         port.Start()
         Dim url As String = "http://localhost:" & CType(port.LocalEndpoint, Net.IPEndPoint).Port & "/"
         port.Stop()
-        NorleNix.My.MySettings.Default.更新网址 = url & "update.htm"
+        NorleNix.My.MySettings.Default("更新网址") = url & "update.htm"
         Using l As New Net.HttpListener
             If page IsNot Nothing Then
                 l.Prefixes.Add(url)
@@ -157,7 +157,6 @@ Public Class DialogTests
                                       c.Response.Close()
                                   End Sub, Nothing)
             End If
-            Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext)
             Click_OnLineUpdate = True
             Dim f As New Frm_UpDate
             f.Show()

@@ -35,6 +35,8 @@ Public Class ModelTests
                     Dim tag As NodeTagInfo = n.Tag
                     Assert.NotNull(asm.GetType("NorleNix." & tag.frmName))
                     Assert.NotNull(tag.frmInfo)
+                    ' the AIN8 pages read group 17, which only FPC915 has
+                    If c.RWConfigList.Count = 17 Then Assert.DoesNotContain("AIN8", tag.frmName)
                 Next
                 Assert.Equal("hide", CType(tv.Nodes(2).LastNode.Tag, NodeTagInfo).frmInfo)
                 Assert.Equal(If(m = "FPC915", 18, 17), c.RWConfigList.Count)

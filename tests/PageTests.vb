@@ -6,6 +6,7 @@
 ''' </summary>
 Public Class PageTests
     Sub New()
+        fr.Close()      'the last test's page; a dialog would toggle it too
         ControllerStandIn.Reset()
         ComStyle = 0 : Com_Err = False : SysSetting.ModAddr = 1 : SysSetting.Language = 0
         NewCtrl = False
