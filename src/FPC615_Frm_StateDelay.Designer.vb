@@ -92,7 +92,6 @@ Partial Class FPC615_Frm_StateDelay
         Me.Panel2.AutoSize = True
         Me.Panel2.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.Panel2.Controls.Add(Me.FlowLayoutPanel2)
-        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel2.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.Panel2.Location = New System.Drawing.Point(5, 22)
         Me.Panel2.Margin = New System.Windows.Forms.Padding(3, 3, 3, 10)
@@ -438,7 +437,6 @@ Partial Class FPC615_Frm_StateDelay
         '
         Me.Panel3.AutoSize = True
         Me.Panel3.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel3.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.Panel3.Location = New System.Drawing.Point(5, 22)
         Me.Panel3.Name = "Panel3"

@@ -13,6 +13,7 @@ Public Class Frm_UpDate
 
     Private Sub Frm_UpDate_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then Exit Sub
+        Me.DialogResult = Windows.Forms.DialogResult.None     'Mono 的 ShowDialog 不复位上一次的结果; 关闭也都用 DialogResult (Mono 下 Close 后再显示会一点就关)
         Label1.Text = Info(ParaSet.info_Text.当前版本) + ": V" + My.Application.Info.Version.ToString
         Label2.Text = Info(ParaSet.info_Text.最新版本) + ": "
         Label3.Text = ""
@@ -55,7 +56,7 @@ Public Class Frm_UpDate
                     Label3.Text = Info(ParaSet.info_Text.您的版本号有误_请通知厂商)
             End Select
         End If
-        If Not Click_OnLineUpdate And Not Button1.Enabled Then Me.Close()
+        If Not Click_OnLineUpdate And Not Button1.Enabled Then Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -66,7 +67,7 @@ Public Class Frm_UpDate
             Catch ex As Exception       '没有能打开网址的程序 (如 Mono)
                 MsgBox(ex.Message + vbCrLf + Link, MsgBoxStyle.Exclamation, Info(ParaSet.info_Text.提示))
             End Try
-            Me.Close()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         End If
     End Sub
 
