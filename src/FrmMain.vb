@@ -7,7 +7,7 @@ Public Class FrmMain
     Public SplitState As Boolean = True
     Dim SplitRefresh As Boolean = False
     Dim AdjustNode As TreeNode
-    Dim NetErr As Boolean = False
+    Public NetErr As Boolean = False
     Public newControl As Boolean = False
     Dim i As Long
     Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
@@ -39,6 +39,7 @@ Public Class FrmMain
 
         ReadConfig()
         InitValue()
+        If SysSetting.StartUpdate Then Frm_UpDate.ShowDialog()
         TmrMain.Start()
     End Sub
 
@@ -124,6 +125,8 @@ Public Class FrmMain
                 fr.Visible = True
                 fr.Enabled = True
             End If
+            ' 读入后改回保存: Mono 的模态对话框也会使页面失效, 不能再覆盖未保存的修改
+            ReadWriteFlag = False
         End If
         If (Not ShouldSave) Then
             ContrConfig = New Controller(ConName, ConName2, False)
@@ -648,6 +651,8 @@ Public Class FrmMain
                 Config_string.AIN8传感器8字符串 = SomeConfigString(35)
                 ReadWriteFlag = True
                 fr.Enabled = True
+                ' 读入后改回保存: Mono 的模态对话框也会使页面失效, 不能再覆盖未保存的修改
+                ReadWriteFlag = False
             Else
                 ToolStripTextBox4.Text = ""
                 ToolStripTextBox4.Visible = False

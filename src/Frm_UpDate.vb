@@ -13,8 +13,8 @@ Public Class Frm_UpDate
 
     Private Sub Frm_UpDate_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then Exit Sub
-        Me.DialogResult = Windows.Forms.DialogResult.None     'Mono 的 ShowDialog 不复位上一次的结果; 关闭也都用 DialogResult (Mono 下 Close 后再显示会一点就关)
-        Label1.Text = Info(ParaSet.info_Text.当前版本) + ": V" + My.Application.Info.Version.ToString
+        Me.DialogResult = Windows.Forms.DialogResult.None     'Mono 的 ShowDialog 不复位上次的结果, Close 后再显示会一点就关: 都用 DialogResult
+        Label1.Text = Info(ParaSet.info_Text.当前版本) + ": V" + Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString
         Label2.Text = Info(ParaSet.info_Text.最新版本) + ": "
         Label3.Text = ""
         Button1.Enabled = False
@@ -29,7 +29,7 @@ Public Class Frm_UpDate
     Private Sub GetVersion(ByVal Url As Object)
         Try
             NewVer = Main.GetPage(Url)
-            NetFail = GetType(FrmMain).GetField("NetErr", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Main) 'TEMP: Main.NetErr once FrmMain has Public NetErr
+            NetFail = Main.NetErr
         Catch ex As Exception       '网址有误 (GetPage 的 New Uri)
             NetFail = True
         End Try
@@ -49,7 +49,7 @@ Public Class Frm_UpDate
         Else
             Label2.Text = Info(ParaSet.info_Text.最新版本) + ": " + NewVer
             ' 0 有新版本, 1 已是最新, 2 本程序版本号错误, 3 网页上的版本号错误
-            Select Case ChkVersionType(My.Application.Info.Version.ToString, NewVer)
+            Select Case ChkVersionType(Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString, NewVer)
                 Case 0
                     Button1.Enabled = True
                 Case 2, 3

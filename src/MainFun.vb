@@ -119,6 +119,8 @@ Module MainFun
                     ReadWriteFlag = True
                     fr.Enabled = False
                     fr.Enabled = True
+                    ' 读入后改回保存: Mono 的模态对话框也会使页面失效, 不能再覆盖未保存的修改
+                    ReadWriteFlag = False
                     MsgBox(Info(info_Text.读取配置完成), MsgBoxStyle.Information, Info(info_Text.提示))
                 Else
                     MsgBox(Info(info_Text.读取数据失败), MsgBoxStyle.Information, Info(info_Text.提示))

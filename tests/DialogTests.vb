@@ -9,6 +9,7 @@ Public Class DialogTests
     Dim Shown As New List(Of String)        'each dialog that came up: a message box's text, or the form's name
     Dim Passwords As New Queue(Of String)   'typed into InPW in turn; cancelled when none is left
     Dim Answer As Boolean = True            'FrmWarning and the print dialog: OK or cancel
+    Dim Answered As New List(Of Form)
     Dim WithEvents Closer As New Timer With {.Interval = 50}
 
     Sub New()
@@ -21,11 +22,18 @@ Public Class DialogTests
         Clear_Config_String()
         SysSetting.EngineerPw = "e1"
         SysSetting.UserPw = "t1"
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is FrmMain Then CType(f, FrmMain).TmrMain.Stop()     'a shown main form would run MainWork between the steps here
+        Next
         Closer.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Closer.Stop()
+        Answered.Add(NorleNix.My.MyProject.Forms.InPW)
+        For Each f As Form In Answered
+            f.Dispose()     'a shown form left to the finalizer breaks Mono's exit
+        Next
     End Sub
 
     ' Answers the topmost modal dialog; clicks go through BeginInvoke so that a box they raise is
@@ -50,6 +58,7 @@ Public Class DialogTests
                 End If
             Case Else
                 Shown.Add(f.GetType.Name)
+                Answered.Add(f)
                 If Answer And f.AcceptButton IsNot Nothing And f.GetType.Name <> "OperateSet" Then
                     f.BeginInvoke(New MethodInvoker(AddressOf CType(f.AcceptButton, Button).PerformClick))
                 Else

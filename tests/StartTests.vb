@@ -7,7 +7,8 @@ Public Class StartTests
     ''' </summary>
     <Fact>
     Public Sub StartOpensFrmMainWithTheDefaultModelsTree()
-        NorleNix.My.MySettings.Default.模块名称 = ""
+        ' 保存过的设置不算: 从头启动
+        NorleNix.My.MySettings.Default.Reset()
         Dim app As New NorleNix.My.MyApplication
         Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
         GetType(NorleNix.My.MyApplication).GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
@@ -17,5 +18,7 @@ Public Class StartTests
         Assert.Equal(3, main.TreeView1.Nodes.Count)
         Assert.Equal("Frm_GensState", CType(main.TreeView1.Nodes(1).Tag, NodeTagInfo).frmName)
         Assert.True(main.TreeView1.Nodes(0).Nodes.Count > 0)
+        main.TmrMain.Stop()
+        main.Hide()
     End Sub
 End Class

@@ -101,14 +101,11 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8765/update.htm")> _
-        Public Property 更新网址() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8765/update.htm")> _
+        Public ReadOnly Property 更新网址() As String
             Get
                 Return CType(Me("更新网址"), String)
             End Get
-            Set(ByVal value As String)
-                Me("更新网址") = value
-            End Set
         End Property
     End Class
 End Namespace
