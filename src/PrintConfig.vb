@@ -9,6 +9,10 @@ Module PrintConfig
         Dim Doc As New System.Drawing.Printing.PrintDocument
         Dim Dlg As New PrintDialog
         Try
+            '先让打开的页面把值交回配置 (同 FrmMain.SaveFile)
+            ReadWriteFlag = False
+            fr.Enabled = False
+            fr.Enabled = True
             PrintLines = New List(Of String())
             PrintLines.Add(New String() {ContrConfig.Name.Replace("_", "-") + "  " + Format(Now, "yyyy-MM-dd HH:mm"), Nothing})
             For Each rw As RWConfig In ContrConfig.RWConfigList
@@ -37,6 +41,8 @@ Module PrintConfig
     Private Sub Doc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim f As New Font("宋体", 9)
         Dim fb As New Font("宋体", 10, FontStyle.Bold)
+        'Mono 的打印不理 PageUnit, 一个单位画成一点 (1/72 英寸); 缩成 MarginBounds 的 1/100 英寸, 一页才放得下它画的行
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
         Dim h As Single = fb.GetHeight(e.Graphics)
         Dim y As Single = e.MarginBounds.Top
         While LineNum < PrintLines.Count And y + h <= e.MarginBounds.Bottom

@@ -232,29 +232,43 @@ Public Class DialogTests
         Assert.False(ComCmd.WritePicture)
     End Sub
 
-    ' File > Print: the print dialog's OK prints to the PDF printer; the PDF has the title, the
-    ' group, its entries' names and values and the custom texts.
+    ' File > Print: the print dialog's OK prints to the PDF printer; the PDF has the title, every
+    ' group with its entries' names and values past the page breaks, the custom texts, and a value
+    ' typed on the open page.
     <Fact>
     Public Sub PrintPutsTheConfigurationInAPdf()
         Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim since As Date = Now
-        ContrConfig.RWConfigList.RemoveRange(1, ContrConfig.RWConfigList.Count - 1)
         ContrConfig.RWConfigList(0).ConfigList(1).IndataValue = 4321
         Config_string.传感器1字符串 = "油压A"
+        Dim page As New Frm_Mains_Option
+        fr = page
+        page.Show()
+        CType(page.EditConfig_3.Controls(0), NumericUpDown).Value = 3217     '市电正常延时, not yet handed on
         PrintConfig.StartPrintFrmFun()
+        page.Close()
         Assert.Equal(Info(info_Text.打印完毕), Shown.Last)
-        Dim pdf As String = Nothing
-        Dim until As Date = Now.AddSeconds(30)
-        Do While pdf Is Nothing And Now < until
-            Threading.Thread.Sleep(200)
+        Dim expected As New List(Of String) From {"FPC915"}       'each line's name, in order
+        For Each rw As RWConfig In ContrConfig.RWConfigList
+            expected.Add(rw.Name)
+            expected.AddRange(rw.ConfigList.Select(Function(c) c.Name))
+        Next
+        expected.Add("自定义字符串")
+        expected.AddRange(GetType(_Config_string).GetFields.Select(Function(fi) fi.Name))
+        Dim lastText As String = expected.Last
+        Dim text As String = ""
+        Dim until As Date = Now.AddSeconds(60)
+        Do While Not text.Contains(lastText) And Now < until
+            Threading.Thread.Sleep(500)
+            Dim pdf As String = Nothing
             If IO.Directory.Exists(dir) Then pdf = IO.Directory.GetFiles(dir, "*.pdf").FirstOrDefault(Function(n) IO.File.GetLastWriteTime(n) >= since.AddSeconds(-1))
+            If pdf Is Nothing Then Continue Do
+            Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            text = p.StandardOutput.ReadToEnd
         Loop
-        Assert.NotNull(pdf)
-        Threading.Thread.Sleep(500)
-        Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim text As String = p.StandardOutput.ReadToEnd
-        For Each s As String In {"FPC915", ContrConfig.RWConfigList(0).Name, ContrConfig.RWConfigList(0).ConfigList(1).Name, "4321", "传感器1字符串", "油压A"}
-            Assert.Contains(s, text)
+        Assert.Equal(expected, text.Split(vbLf).Select(Function(l) l.Trim.Split(" "c)(0)).Where(Function(w) w <> ""))
+        For Each s As String In {ContrConfig.RWConfigList(0).ConfigList(1).Name & " +4321", "传感器1字符串 +油压A", "市电正常延时 +3217"}
+            Assert.Matches(s, text)
         Next
     End Sub
 End Class
