@@ -334,6 +334,7 @@ Public Class Frm_Sensor_Pipe
         ' opens.
         Curve_Type = 5
         Curve_CommBox = ComboBox2
+        Curve_Caption = Me.Text
         Frm_curve.ShowDialog()
         Frm_curve.Close()
     End Sub

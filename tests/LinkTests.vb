@@ -32,8 +32,13 @@ Public Class LinkTests
     <Fact>
     Public Sub GensStateShowsTheSpeedRegister()
         ControllerStandIn.Registers(JianKongAddr + 93) = 1500
+        For Each w As Integer In New Integer() {35, 36, 37, 38, 43}    'inputs, outputs, states
+            ControllerStandIn.Registers(w) = &HFFFF
+        Next
         ContrMonitor = New Controller("FPC915", "FPC915_C", True)
+        ContrMonitor.InitAlarm()
         Assert.True(ContrMonitor.ReadMonitoring())
+        Assert.DoesNotContain(ContrMonitor.AlarmList, Function(a) a.State And a.AlarmType > 0)
         Dim f As New Frm_GensState
         f.Show()
         Dim until As Date = Now.AddSeconds(3)

@@ -165,13 +165,15 @@ Public Class PageTests
     <Fact>
     Public Sub CurveOfSensorPipeInItsUnit()
         Dim f = Open(New Frm_Sensor_Pipe, "1")      'sensor 4
+        f.Text = "可编程传感器1"                      'as FrmMain names it; another page's title is left
+        Curve_Caption = "扩展传感器1--压力传感器"
         f.ComboBox2.SelectedIndex = 1
         Dim shown As String = ""
         Curve(NorleNix.My.MyProject.Forms.Frm_curve, f.Button1, Sub(d) d.DataGridView1.Rows(1).Cells(1).Value = "250")
         Assert.Equal(250, Stored(9, Config_Sensor.传感器4曲线Y2))
         f.ComboBox4.SelectedIndex = 1               'MPa: the same point shows 25.0
-        Curve(NorleNix.My.MyProject.Forms.Frm_curve, f.Button1, Sub(d) shown = d.ColumnY.HeaderText & Grid(d))
-        Assert.StartsWith("Y(MPa)0,0.0;0,25.0;", shown)
+        Curve(NorleNix.My.MyProject.Forms.Frm_curve, f.Button1, Sub(d) shown = d.Text & d.ColumnY.HeaderText & Grid(d))
+        Assert.StartsWith("可编程传感器1Y(MPa)0,0.0;0,25.0;", shown)
     End Sub
 
     <Fact>
