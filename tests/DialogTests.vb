@@ -263,7 +263,7 @@ Public Class DialogTests
             Dim pdf As String = Nothing
             If IO.Directory.Exists(dir) Then pdf = IO.Directory.GetFiles(dir, "*.pdf").FirstOrDefault(Function(n) IO.File.GetLastWriteTime(n) >= since.AddSeconds(-1))
             If pdf Is Nothing Then Continue Do
-            Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             text = p.StandardOutput.ReadToEnd
         Loop
         Assert.Equal(expected, text.Split(vbLf).Select(Function(l) l.Trim.Split(" "c)(0)).Where(Function(w) w <> ""))
