@@ -297,9 +297,8 @@ l2:
             Calc_CRC(SendInfo(k))
             Application.DoEvents()
         Next
-        ' Function 10 replies are not CRC-checked. Judge becomes True whatever arrived, including
-        ' nothing after a timeout.
-        If FunNum = 10 Or (SendInfo(SendInfo.Length - 2) = CRCL And SendInfo(SendInfo.Length - 1) = CRCH) Then
+        ' Function 9 and 10 replies are CRC-checked alike, so a timeout (nothing arrived) fails.
+        If SendInfo(SendInfo.Length - 2) = CRCL And SendInfo(SendInfo.Length - 1) = CRCH Then
             Judge = True
         End If
 
@@ -392,7 +391,7 @@ l1:
 l2:
         Judge = False
         If Com_Err Then GoTo L10
-        If ByteNum = 0 Then
+        If ByteNum = 0 Or FunNum = 5 Or FunNum = 6 Then
             If FunNum = 3 Then
                 ' Reply is address, function, byte count, data and CRC, so the data starts at
                 ' offset 3. Example: 10 registers give a 25-byte reply.
@@ -400,8 +399,8 @@ l2:
                 SndLeng = ByteNum - 5
                 ErrorCount = 3
             ElseIf FunNum = 5 Then
-                ' Function 5 and 6 replies are 8 bytes long. One word is taken from offset 4 for
-                ' function 5 and from offset 3 for function 6.
+                ' Function 5 and 6 replies are 8 bytes long, on retries too. One word is taken from
+                ' offset 4 for function 5 and from offset 3 for function 6.
                 ByteNum = 8
                 SndLeng = ByteNum - 6
                 ErrorCount = 4
@@ -531,6 +530,7 @@ l2:
         If Not Judge Then
             ReTryNum = ReTryNum - 1
             If ReTryNum > 0 Then GoTo l2
+            GoTo L10
         End If
 
         If DataLeng > everyClock And FunNum <> 1 And FunNum <> 5 And FunNum <> 6 Then
@@ -729,6 +729,7 @@ L10:
             ' A failure partway keeps the widest width measured so far.
             Com.DropDownWidth = maxLen
         End Try
+        gdi.Dispose()
     End Sub
 #End Region
     ''' <summary>

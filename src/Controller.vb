@@ -389,7 +389,7 @@ Public Class Controller
             Case 85
                 Return getStr(1, Define.Monitor_string.AIN8传感器2字符串, Str)
             Case 86
-                Return getStr(3, Define.Monitor_string.AIN8传感器2字符串, Str)
+                Return getStr(2, Define.Monitor_string.AIN8传感器2字符串, Str)
             Case 88
                 Return getStr(0, Define.Monitor_string.AIN8传感器3字符串, Str)
             Case 89
@@ -404,8 +404,10 @@ Public Class Controller
                 Return getStr(2, Define.Monitor_string.AIN8传感器4字符串, Str)
             Case 96
                 Return getStr(0, Define.Monitor_string.AIN8传感器5字符串, Str)
-            Case 98
+            Case 97
                 Return getStr(1, Define.Monitor_string.AIN8传感器5字符串, Str)
+            Case 98
+                Return getStr(2, Define.Monitor_string.AIN8传感器5字符串, Str)
             Case 100
                 Return getStr(0, Define.Monitor_string.AIN8传感器6字符串, Str)
             Case 101

@@ -1,4 +1,5 @@
 Public Class FPC615_Frm_Sensor_OilTemp
+    Dim ReadFailed As Boolean    'the last ReadValue stopped partway: WriteValue stores nothing
 
     Private Sub Frm_Sensor_Temp_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         ' While FrmMain.newControl is True, this does nothing; otherwise Define.ReadWriteFlag
@@ -29,6 +30,7 @@ Public Class FPC615_Frm_Sensor_OilTemp
     ''' </summary>
     Private Sub ReadValue()
         Try
+            ReadFailed = False
             Dim Index As Integer
             ' Index is never assigned, so it is 0 and this is always entry 9 of RWConfigList.
             ' WriteValue must use the same entry and slots.
@@ -46,11 +48,14 @@ Public Class FPC615_Frm_Sensor_OilTemp
             EditConfig_5.CValue = RWConfig.ConfigList(3 * 20 + 3).IndataValue
             RWConfig = Nothing
         Catch ex As Exception
+            ReadFailed = True
+            ReadWriteFlag = False    'the read ends here: the box disabling the page must not read again
             MsgBox(ex.Message & vbCr & "Error:" & Name & ".ReadValue", MsgBoxStyle.Critical)
         End Try
     End Sub
 
     Private Sub WriteValue()
+        If ReadFailed Then Exit Sub
         Try
             Dim Index As Integer
             Dim RWConfig As RWConfig = Define.ContrConfig.RWConfigList(Index + 3 * 3)

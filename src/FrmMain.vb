@@ -26,7 +26,7 @@ Public Class FrmMain
             If Me.TreeView1.Nodes(2).LastNode Is AdjustNode Then
                 AdjustNode = Me.TreeView1.Nodes(2).LastNode
                 Me.TreeView1.Nodes(2).LastNode.Remove()
-            Else
+            ElseIf AdjustNode IsNot Nothing Then
                 Me.TreeView1.Nodes(2).Nodes.Add(AdjustNode)
                 Me.TreeView1.SelectedNode = Me.TreeView1.Nodes(2).LastNode
             End If
@@ -441,6 +441,8 @@ Public Class FrmMain
             g.DrawString(">", f, brush, Splitter1.Width / 2 - 8, Splitter1.Height / 2 - 20)
         End If
         g.Dispose()
+        f.Dispose()
+        brush.Dispose()
     End Sub
 
     Private Sub Splitter1_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Splitter1.MouseCaptureChanged
@@ -494,7 +496,7 @@ Public Class FrmMain
     Private Sub PortToolStripMenuItem_DropDownItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles PortToolStripMenuItem.DropDownItemClicked
         Dim PortNum As Byte
 
-        For PortNum = 0 To PortToolStripMenuItem.DropDownItems.Count
+        For PortNum = 0 To PortToolStripMenuItem.DropDownItems.Count - 1
             If PortToolStripMenuItem.DropDownItems(PortNum).Selected Then
                 ToolStripSplitButton1.SelectedIndex = PortNum
                 Exit For
@@ -657,6 +659,7 @@ Public Class FrmMain
                 ToolStripTextBox4.Text = ""
                 ToolStripTextBox4.Visible = False
                 ConfigFileToolStrip.Visible = False
+                fr.Enabled = True
                 MsgBox(Info(ParaSet.info_Text.打开文件时出错), vbExclamation, Info(ParaSet.info_Text.提示))
             End If
         End If

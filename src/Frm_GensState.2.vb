@@ -92,7 +92,7 @@ Partial Public Class Frm_GensState
             Case 85
                 getAIN8StringAlarm = getStr(1, Monitor_string.AIN8传感器2字符串, Str)
             Case 86
-                getAIN8StringAlarm = getStr(3, Monitor_string.AIN8传感器2字符串, Str)
+                getAIN8StringAlarm = getStr(2, Monitor_string.AIN8传感器2字符串, Str)
             Case 88
                 getAIN8StringAlarm = getStr(0, Monitor_string.AIN8传感器3字符串, Str)
             Case 89
@@ -107,8 +107,10 @@ Partial Public Class Frm_GensState
                 getAIN8StringAlarm = getStr(2, Monitor_string.AIN8传感器4字符串, Str)
             Case 96
                 getAIN8StringAlarm = getStr(0, Monitor_string.AIN8传感器5字符串, Str)
-            Case 98
+            Case 97
                 getAIN8StringAlarm = getStr(1, Monitor_string.AIN8传感器5字符串, Str)
+            Case 98
+                getAIN8StringAlarm = getStr(2, Monitor_string.AIN8传感器5字符串, Str)
             Case 100
                 getAIN8StringAlarm = getStr(0, Monitor_string.AIN8传感器6字符串, Str)
             Case 101

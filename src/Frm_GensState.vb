@@ -267,7 +267,7 @@ Partial Public Class Frm_GensState
                     ElseIf RealTimeData(115) = 32766 Then
                         LblV_33.Text = "####°C,####°F"
                     Else
-                        LblV_33.Text = CStr(Common.Cint16(RealTimeData(115))) + "°C" + Format(32 + (Common.Cint16(RealTimeData(115)) * 1.8), "###") + "°F"
+                        LblV_33.Text = CStr(Common.Cint16(RealTimeData(115))) + "°C," + Format(32 + (Common.Cint16(RealTimeData(115)) * 1.8), "###") + "°F"
                     End If
 
                     If RealTimeData(119) = 32767 Then              '排气A温度
@@ -275,7 +275,7 @@ Partial Public Class Frm_GensState
                     ElseIf RealTimeData(119) = 32766 Then
                         LblV_34.Text = "####°C,####°F"
                     Else
-                        LblV_34.Text = CStr(Common.Cint16(RealTimeData(119))) + "°C" + Format(32 + (Common.Cint16(RealTimeData(119)) * 1.8), "###") + "°F"
+                        LblV_34.Text = CStr(Common.Cint16(RealTimeData(119))) + "°C," + Format(32 + (Common.Cint16(RealTimeData(119)) * 1.8), "###") + "°F"
                     End If
 
                     If RealTimeData(120) = 32767 Then              '排气B温度
@@ -283,7 +283,7 @@ Partial Public Class Frm_GensState
                     ElseIf RealTimeData(120) = 32766 Then
                         LblV_35.Text = "####°C,####°F"
                     Else
-                        LblV_35.Text = CStr(Common.Cint16(RealTimeData(120))) + "°C" + Format(32 + (Common.Cint16(RealTimeData(120)) * 1.8), "###") + "°F"
+                        LblV_35.Text = CStr(Common.Cint16(RealTimeData(120))) + "°C," + Format(32 + (Common.Cint16(RealTimeData(120)) * 1.8), "###") + "°F"
                     End If
 
                     If RealTimeData(121) = 32767 Then              '进气压力

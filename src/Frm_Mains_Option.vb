@@ -3,6 +3,7 @@
 ''' default. The values are entries 0-9 of group 5 (市电设置).
 ''' </summary>
 Public Class Frm_Mains_Option
+    Dim ReadFailed As Boolean    'the last ReadValue stopped partway: WriteValue stores nothing
 
     Private Sub Frm_Mains_Option_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If ReadWriteFlag Then
@@ -23,6 +24,7 @@ Public Class Frm_Mains_Option
 
     Private Sub ReadValue()
         Try
+            ReadFailed = False
             With ContrConfig.RWConfigList(5)
                 ComboBox1.SelectedIndex = .ConfigList(0).IndataValue
                 EditConfig_1.CValue = .ConfigList(1).IndataValue
@@ -36,11 +38,14 @@ Public Class Frm_Mains_Option
                 EditConfig_6.CValue = .ConfigList(9).IndataValue
             End With
         Catch ex As Exception
+            ReadFailed = True
+            ReadWriteFlag = False    'the read ends here: the box disabling the page must not read again
             MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)
         End Try
     End Sub
 
     Private Sub WriteValue()
+        If ReadFailed Then Exit Sub
         Try
             With ContrConfig.RWConfigList(5)
                 .ConfigList(0).IndataValue = ComboBox1.SelectedIndex

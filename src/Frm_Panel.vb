@@ -103,6 +103,7 @@ Public Class Frm_Panel
             Common.LedDisplayN1(Pic_4, Define.BitData(43), 5, True)
 
             Common.LedDisplayN1(Pic_5, Define.BitData(43), 3, True)
+            Common.LedDisplayN1(Pic_6, Define.BitData(43), 4, True)
 
             Common.LedDisplayN1(Pic_7, Define.BitData(0), 0, True)
             Common.LedDisplayN1(Pic_8, Define.BitData(0), 2, True)
@@ -147,6 +148,7 @@ Public Class Frm_Panel
             Case Label6.Name
                 Define.ComCmd.RemoteControl = 7
             Case Label7.Name
+                Define.ComCmd.RemoteControl = 6
             Case Label8.Name
                 Define.ComCmd.RemoteControl = 8
             Case Label9.Name

@@ -76,7 +76,7 @@ Public Class Frm_PipePressCurve
     Dim CurrentPage As Integer
     Dim PageSize As Integer
     Private Sub TSBPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBPrevious.Click
-        If Me.AxTChart1.Series(0).XScreenToValue(0) < 50 Then
+        If Me.AxTChart1.Series(0).XScreenToValue(0) < PageSize Then
             Me.AxTChart1.Axis.Bottom.Scroll(-Me.AxTChart1.Series(0).XScreenToValue(0) - 3, False)
         Else
             Me.AxTChart1.Axis.Bottom.Scroll(-PageSize, False)

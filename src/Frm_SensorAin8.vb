@@ -3,6 +3,7 @@ Imports NorleNix.Define
 Imports NorleNix.ParaSet
 
 Public Class Frm_SensorAIN8
+    Dim ReadFailed As Boolean    'the last ReadValue stopped partway: WriteValue stores nothing
     Dim ComboBoxLoad As Boolean = False
     Dim frmTagSensorNum As Byte
     Dim SensorID As Byte
@@ -110,6 +111,7 @@ Public Class Frm_SensorAIN8
     Private Sub ReadValue()
         Dim CustomSensorName As String = ""
         Try
+            ReadFailed = False
 
             ' Every field of this form lives in group 17 of the configuration list. ReadValue and
             ' WriteValue must use the same group and the same indices.
@@ -174,6 +176,8 @@ Public Class Frm_SensorAIN8
             End If
 
         Catch ex As Exception
+            ReadFailed = True
+            ReadWriteFlag = False    'the read ends here: the box disabling the page must not read again
             MsgBox(ex.Message & ControlChars.Cr & _
                     "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)
         End Try
@@ -182,6 +186,7 @@ Public Class Frm_SensorAIN8
     Private Sub WriteValue()
         ' Nothing is written while NewCtrl is set.
         If NewCtrl Then Exit Sub
+        If ReadFailed Then Exit Sub
         Dim CustomSensorName As String = ""
         Try
 
@@ -392,6 +397,13 @@ Public Class Frm_SensorAIN8
                 EditConfig_6.CRange = "(0-9000)mm/s"
                 EditConfig_8.CRange = "(0-9000)mm/s"
                 EditConfig_9.CRange = "(0-9000)mm/s"
+
+                EditConfig_1.CView = EditConfig_1.CValue & "mm/s"
+                EditConfig_3.CView = EditConfig_3.CValue & "mm/s"
+                EditConfig_5.CView = EditConfig_5.CValue & "mm/s"
+                EditConfig_6.CView = EditConfig_6.CValue & "mm/s"
+                EditConfig_8.CView = EditConfig_8.CValue & "mm/s"
+                EditConfig_9.CView = EditConfig_9.CValue & "mm/s"
         End Select
 
         ' This resets the curve and the open-circuit action to the first entry whenever the type

@@ -4,6 +4,7 @@
 ''' number.
 ''' </summary>
 Public Class Frm_Sensor_Pipe
+    Dim ReadFailed As Boolean    'the last ReadValue stopped partway: WriteValue stores nothing
     Private isLoad As Boolean = False
     Private ComboBoxLoad As Boolean = False
     Private frmTagSensorNum, SensorID As Byte
@@ -125,6 +126,7 @@ Public Class Frm_Sensor_Pipe
         Dim sStr As String = ""
         Dim Config As RWConfig
         Try
+            ReadFailed = False
             Config = ContrConfig.RWConfigList(9)
             ' A stored value outside the item range throws here and stops the rest of the load.
             ComboBox2.SelectedIndex = Config.ConfigList(CurveType_Index).IndataValue
@@ -188,6 +190,8 @@ Public Class Frm_Sensor_Pipe
             End If
 
         Catch ex As Exception
+            ReadFailed = True
+            ReadWriteFlag = False    'the read ends here: the box disabling the page must not read again
             MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -196,6 +200,7 @@ Public Class Frm_Sensor_Pipe
     ''' stores the name string for this SensorID.
     ''' </summary>
     Private Sub WriteValue()
+        If ReadFailed Then Exit Sub
         Dim sStr As String = ""
         Dim Config As RWConfig
         Try
@@ -324,8 +329,8 @@ Public Class Frm_Sensor_Pipe
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Index 0 gives kPa and every other index, Bar included, gives MPa.
-        If ComboBox4.SelectedIndex = 0 Then
+        ' Index 1 gives MPa and every other index, Bar included, gives kPa, as on the page.
+        If ComboBox4.SelectedIndex <> 1 Then
             PressureUnit = Pressure_Unit.kPa
         Else
             PressureUnit = Pressure_Unit.MPa

@@ -1,4 +1,5 @@
 Public Class Frm_SpeedAdjust
+    Dim ReadFailed As Boolean    'the last ReadValue stopped partway: WriteValue stores nothing
     Private Sub Frm_SpeedAdjust_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.EnabledChanged
         ' ReadWriteFlag picks the direction: reload the fields from ContrConfig, or save the edits
         ' back.
@@ -25,6 +26,7 @@ Public Class Frm_SpeedAdjust
 
     Private Sub ReadValue()
         Try
+            ReadFailed = False
             ' The items must be added before this runs. An exception here skips every later field.
             ComboBox1.SelectedIndex = ContrConfig.RWConfigList(13).ConfigList(3).IndataValue
             ComboBox2.SelectedIndex = ContrConfig.RWConfigList(13).ConfigList(5).IndataValue
@@ -39,11 +41,14 @@ Public Class Frm_SpeedAdjust
             CheckBox4.Checked = IIf(ContrConfig.RWConfigList(13).ConfigList(2).IndataValue = 1, True, False)
 
         Catch ex As Exception
+            ReadFailed = True
+            ReadWriteFlag = False    'the read ends here: the box disabling the page must not read again
             MsgBox(ex.Message + Chr(13) + "Error:" + Me.Name + ".ReadValue", MsgBoxStyle.Critical)
         End Try
     End Sub
 
     Private Sub WriteValue()
+        If ReadFailed Then Exit Sub
         Try
             ' When nothing is selected, -1 is stored.
             ContrConfig.RWConfigList(13).ConfigList(3).IndataValue = ComboBox1.SelectedIndex

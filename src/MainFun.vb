@@ -40,6 +40,7 @@ Module MainFun
                     End If
                 Else
                     WorkNum = 0
+                    Exit Sub
                 End If
                 ' After Case 1, the next call lands on 15, so the character table is read before
                 ' the first monitoring read in Case 2.

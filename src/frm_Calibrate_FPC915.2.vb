@@ -10,6 +10,9 @@ Partial Public Class Frm_Calibrate_FPC915
         ' A nonzero WriteJZData means a write is queued. Every handler here returns so the shared
         ' JZDataBuf is not overwritten while that write is pending.
         If ComCmd.WriteJZData Then Return
+        ' A ratio factor that cannot be computed (reading 0, or above 65535) leaves its slot at 0,
+        ' which the range check below flags like any factor out of range.
+        On Error Resume Next
 
         ' There are 44 slots: 0..9 hold ratio factors and 34..43 hold offsets for the same ten
         ' sensors. Slots 5..7 and 10..33 stay 0xFFFF.
@@ -23,6 +26,7 @@ Partial Public Class Frm_Calibrate_FPC915
             ' In ratio mode (Tag 2) the new factor is the entered value ×10 × the old factor ÷ the
             ' reading. For example, 12.0 entered with reading 120 and factor 1000 gives 1000. Only
             ' one of a sensor's two slots gets a value; the other stays 0xFFFF.
+            JZDataBuf(0) = 0
             JZDataBuf(0) = NumericUpDown11.Value * 100 * RXishu.Sensor(0) / (RValue.Sensor(0) * 10)
         Else
             ' In offset mode the new offset is the entered value ×10, minus the current reading,
@@ -31,32 +35,38 @@ Partial Public Class Frm_Calibrate_FPC915
             JZDataBuf(34) = Cuint16(Cint16(CUShort(NumericUpDown11.Value * 10)) - Cint16(RValue.Sensor(0)) + Cint16(RXishu.Sensor(0)))
         End If
         If CUShort(NumericUpDown12.Tag) = 2 Then
+            JZDataBuf(1) = 0
             JZDataBuf(1) = NumericUpDown12.Value * 100 * RXishu.Sensor(1) / (RValue.Sensor(1) * 10)
         Else
             JZDataBuf(35) = Cuint16(Cint16(CUShort(NumericUpDown12.Value * 10)) - Cint16(RValue.Sensor(1)) + Cint16(RXishu.Sensor(1)))
         End If
         If CUShort(NumericUpDown13.Tag) = 2 Then
+            JZDataBuf(2) = 0
             JZDataBuf(2) = NumericUpDown13.Value * 100 * RXishu.Sensor(2) / (RValue.Sensor(2) * 10)
         Else
             JZDataBuf(36) = Cuint16(Cint16(CUShort(NumericUpDown13.Value * 10)) - Cint16(RValue.Sensor(2)) + Cint16(RXishu.Sensor(2)))
         End If
         If CUShort(NumericUpDown14.Tag) = 2 Then
+            JZDataBuf(3) = 0
             JZDataBuf(3) = NumericUpDown14.Value * 100 * RXishu.Sensor(3) / (RValue.Sensor(3) * 10)
         Else
             JZDataBuf(37) = Cuint16(Cint16(CUShort(NumericUpDown14.Value * 10)) - Cint16(RValue.Sensor(3)) + Cint16(RXishu.Sensor(3)))
         End If
         If CUShort(NumericUpDown15.Tag) = 2 Then
+            JZDataBuf(4) = 0
             JZDataBuf(4) = NumericUpDown15.Value * 100 * RXishu.Sensor(4) / (RValue.Sensor(4) * 10)
         Else
             JZDataBuf(38) = Cuint16(Cint16(CUShort(NumericUpDown15.Value * 10)) - Cint16(RValue.Sensor(4)) + Cint16(RXishu.Sensor(4)))
         End If
 
         If CUShort(NumericUpDown19.Tag) = 2 Then
+            JZDataBuf(8) = 0
             JZDataBuf(8) = NumericUpDown19.Value * 100 * RXishu.Sensor(8) / (RValue.Sensor(8) * 10)
         Else
             JZDataBuf(42) = Cuint16(Cint16(CUShort(NumericUpDown19.Value * 10)) - Cint16(RValue.Sensor(8)) + Cint16(RXishu.Sensor(8)))
         End If
         If CUShort(NumericUpDown110.Tag) = 2 Then
+            JZDataBuf(9) = 0
             JZDataBuf(9) = NumericUpDown110.Value * 100 * RXishu.Sensor(9) / (RValue.Sensor(9) * 10)
         Else
             JZDataBuf(43) = Cuint16(Cint16(CUShort(NumericUpDown110.Value * 10)) - Cint16(RValue.Sensor(9)) + Cint16(RXishu.Sensor(9)))

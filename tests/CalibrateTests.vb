@@ -74,6 +74,15 @@ Public Class CalibrateTests
         f.Close()
     End Sub
 
+    ' A ratio reading of 0 gives no factor: calibrating all flags it like a factor out of range.
+    <Fact>
+    Public Sub CalibrateAllFlagsARatioItCannotCompute()
+        Dim f As Frm_Calibrate_FPC915 = OpenPage(2, 0)
+        f.Btn_All_1.PerformClick()
+        Assert.NotEqual("", f.ErrorProvider1.GetError(f.NumericUpDown11))
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub PendingWriteBlocksTheNext()
         Dim f As Frm_Calibrate_FPC915 = OpenPage(1, 2990)

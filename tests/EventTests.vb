@@ -91,6 +91,25 @@ Public Class EventTests
         page.Close()
     End Sub
 
+    ' AIN8 shutdown alarms in the log and on the state page: offsets 0, 1 and 2 of a sensor's block
+    ' of four are open, high and low.
+    <Fact>
+    Public Sub Ain8ShutdownAlarmsNameTheirKind()
+        PutLog(10000, 3, 3, 1)
+        ControllerStandIn.Registers(10002) = &H146    'items 70, 81, 82: alarms 86, 97, 98
+        ControllerStandIn.Registers(10006) = &H151
+        ControllerStandIn.Registers(10010) = &H152
+        SysSetting.Language = 0
+        ContrMonitor.RWConfigList(17).ConfigList(Config_SensorAIN8.传感器2字符串1).ModValue = &H5332    '"S2"
+        ContrMonitor.RWConfigList(17).ConfigList(Config_SensorAIN8.传感器5字符串1).ModValue = &H5335
+        Dim f As Frm_Event = ReadEvents()
+        Assert.Equal({"S5低停机", "S5高停机", "S2低停机"}, Column(f.ListView1, 1))
+        Dim g As New Frm_GensState
+        Assert.Equal({"S2低停机", "S5高停机", "S5低停机"}, {g.getAIN8StringAlarm(86, ""), g.getAIN8StringAlarm(97, ""), g.getAIN8StringAlarm(98, "")})
+        g.Dispose()
+        f.Close()
+    End Sub
+
     ' A full log (99 records) is reversed on each side of the pointer: 2, 1, 0, 98, ..., 3.
     <Fact>
     Public Sub FullEventLogIsReversedAroundThePointer()

@@ -63,6 +63,46 @@ Public Class LinkTests
     End Sub
 
     <Fact>
+    Public Sub PanelButtonAreaSendsItsCommandAndItsLampsShowTheStates()
+        ContrMonitor = New Controller("FPC915", "FPC915_C")
+        Dim f As New Frm_Panel
+        f.Show()
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        GetType(Frm_Panel).GetMethod("Label4_Click", flags).Invoke(f, {f.Label7, EventArgs.Empty})
+        WorkNum = 3
+        MainWork()                 'step 4 sends function 5 to coil RemoteControl - 1
+        Assert.Equal(New Integer() {5}, ControllerStandIn.Coils.ToArray())
+        BitData(43) = &H18         'bits 3 and 4: Pic_5 and Pic_6 lit
+        GetType(Frm_Panel).GetMethod("Timer1_Tick", flags).Invoke(f, {f.Timer1, EventArgs.Empty})
+        Dim lit As Color = CType(f.Pic_5.Image, Bitmap).GetPixel(8, 8)
+        Assert.NotEqual(lit, CType(f.Pic_1.Image, Bitmap).GetPixel(8, 8))
+        Assert.Equal(lit, CType(f.Pic_6.Image, Bitmap).GetPixel(8, 8))
+        f.Close()
+    End Sub
+
+    ''' <summary>
+    ''' After a communication error the AIN8 page goes on refreshing once the link is back.
+    ''' </summary>
+    <Fact>
+    Public Sub MonitorAin8RefreshesAgainAfterAnError()
+        ContrMonitor = New Controller("FPC915", "FPC915_C")
+        RealTimeData(170) = 39
+        ComData_Err = True
+        Dim f As New Frm_MonitorAIN8
+        f.Show()
+        Dim until As Date = Now.AddSeconds(3)
+        Do While f.LblV_1.Text <> "---" And Now < until
+            Application.DoEvents()
+        Loop
+        ComData_Err = False
+        Do While f.LblV_1.Text = "---" And Now < until
+            Application.DoEvents()
+        Loop
+        Assert.Equal("- - -", f.LblV_1.Text)     'channel 1 not configured
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub CalcCrcIsTheModbusCrcLowByteFirst()
         CRCL = &HFF
         CRCH = &HFF
@@ -101,6 +141,31 @@ Public Class LinkTests
             ControllerStandIn.OverSerial = True
             Assert.Equal("FPC615", c.ReadName())        'a failed read keeps the current name
             Assert.True(ComData_Err)
+        Finally
+            ControllerStandIn.OverSerial = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A chunk whose three tries go unanswered fails the read though a later chunk is answered; a
+    ''' picture write with no reply fails; a coil write answered on its second try reads the reply
+    ''' as the first try would.
+    ''' </summary>
+    <Fact>
+    Public Sub UnansweredTriesFailAndARetryReadsItsReplyRight()
+        YzCode = 0
+        ControllerStandIn.Address = 99
+        ControllerStandIn.OverSerial = True     'answers address 99 only: the frames go unanswered
+        Try
+            Using t As New Threading.Timer(Sub(o) ControllerStandIn.OverSerial = False, Nothing, 2500, -1)
+                Assert.False(ReadWriteData(1, 3, 15000, 200))     'tries at 0, 1 and 2 s; the next chunk would be answered
+            End Using
+            ControllerStandIn.OverSerial = True
+            Assert.False(ReadWritePic(1, 10, &H1000, 2, "ABCD"))
+            Using t As New Threading.Timer(Sub(o) ControllerStandIn.OverSerial = False, Nothing, 500, -1)
+                Assert.True(ReadWriteData(1, 5, 20, &HFF00))
+            End Using
+            Assert.Equal(&HFF00, CInt(InData(0)))
         Finally
             ControllerStandIn.OverSerial = False
         End Try

@@ -108,6 +108,25 @@ Public Class PageTests
         Assert.Equal(1, Stored(14, 21))
     End Sub
 
+    ' A list value the page has no entry for stops its load with one message: the page then stores
+    ' nothing, and the fields after that one keep what was read.
+    <Fact>
+    Public Sub SensorPipeKeepsTheConfigurationWhenItsLoadFails()
+        Dim closer As New Timer With {.Interval = 300}
+        AddHandler closer.Tick, Sub()
+                                    For Each fm As Form In Application.OpenForms
+                                        If fm.GetType.Name = "MessageBoxForm" Then fm.Close() : Exit For
+                                    Next
+                                End Sub
+        closer.Start()
+        Open(New Frm_Sensor_Pipe, "1")              'sensor 4
+        ControllerStandIn.Registers(ContrConfig.RWConfigList(9).Addr + Config_Sensor.传感器4曲线类型) = 99
+        Read(9, Config_Sensor.传感器4上限停机值阈值或百分比, 350)
+        closer.Stop()
+        Assert.Equal(350, Stored(9, Config_Sensor.传感器4上限停机值阈值或百分比))
+        Assert.Equal(99, Stored(9, Config_Sensor.传感器4曲线类型))
+    End Sub
+
     <Fact>
     Public Sub SensorAIN8AndItsTypeChange()
         Dim f = Open(New Frm_SensorAIN8, "3")
@@ -121,6 +140,8 @@ Public Class PageTests
         Assert.Equal("kPa", f.EditConfig_1.CUnit)
         Assert.Equal(2, Stored(17, Config_SensorAIN8.传感器3类型))
         Assert.Equal(0, Stored(17, Config_SensorAIN8.传感器3曲线类型))
+        f.ComboBox1.SelectedIndex = 4               'vibration: the limits in mm/s
+        Assert.Equal("90mm/s", f.EditConfig_1.CView)
     End Sub
 
     <Fact>
@@ -174,6 +195,9 @@ Public Class PageTests
         f.ComboBox4.SelectedIndex = 1               'MPa: the same point shows 25.0
         Curve(NorleNix.My.MyProject.Forms.Frm_curve, f.Button1, Sub(d) shown = d.Text & d.ColumnY.HeaderText & Grid(d))
         Assert.StartsWith("可编程传感器1Y(MPa)0,0.0;0,25.0;", shown)
+        f.ComboBox4.SelectedIndex = 2               'Bar: the page keeps kPa, and so does the curve
+        Curve(NorleNix.My.MyProject.Forms.Frm_curve, f.Button1, Sub(d) shown = d.ColumnY.HeaderText & Grid(d))
+        Assert.StartsWith("Y(kPa)0,0;0,250;", shown)
     End Sub
 
     <Fact>
