@@ -31,10 +31,8 @@ Public Class FPC615_Frm_Sensor_OilTemp
     Private Sub ReadValue()
         Try
             ReadFailed = False
-            Dim Index As Integer
-            ' Index is never assigned, so it is 0 and this is always entry 9 of RWConfigList.
-            ' WriteValue must use the same entry and slots.
-            Dim RWConfig As RWConfig = Define.ContrConfig.RWConfigList(Index + 3 * 3)
+            ' WriteValue must use the same group and slots.
+            Dim RWConfig As RWConfig = Define.ContrConfig.RWConfigList(BigConfig.传感器设置)
             ' Slots run 52, 53, 54 for curve, open action and shutdown; 55 and 56 for its
             ' threshold and delay; 60 to 63 for warning enable, threshold, return and delay.
             ComboBox1.SelectedIndex = RWConfig.ConfigList(3 * 17 + 1).IndataValue
@@ -57,8 +55,7 @@ Public Class FPC615_Frm_Sensor_OilTemp
     Private Sub WriteValue()
         If ReadFailed Then Exit Sub
         Try
-            Dim Index As Integer
-            Dim RWConfig As RWConfig = Define.ContrConfig.RWConfigList(Index + 3 * 3)
+            Dim RWConfig As RWConfig = Define.ContrConfig.RWConfigList(BigConfig.传感器设置)
             RWConfig.ConfigList(3 * 17 + 1).IndataValue = ComboBox1.SelectedIndex
             RWConfig.ConfigList(3 * 17 + 2).IndataValue = ComboBox2.SelectedIndex
             ' Check boxes are stored as 1 or 0.

@@ -26,7 +26,7 @@ Public Class FPC615_Frm_StateDelay
     Private Sub ReadValue()
 
         Try
-            With ContrConfig.RWConfigList(1)
+            With ContrConfig.RWConfigList(BigConfig.延时设置)
                 EditConfig_1.CValue = .ConfigList(0).IndataValue
                 EditConfig_3.CValue = .ConfigList(3).IndataValue
                 EditConfig_4.CValue = .ConfigList(4).IndataValue
@@ -41,14 +41,14 @@ Public Class FPC615_Frm_StateDelay
                 EditConfig_13.CValue = .ConfigList(12).IndataValue
             End With
             ' The pulse stop output time is kept in table 2, slot 44, not in table 1.
-            EditConfig_2.CValue = ContrConfig.RWConfigList(2).ConfigList(44).IndataValue
+            EditConfig_2.CValue = ContrConfig.RWConfigList(BigConfig.发动机设置).ConfigList(44).IndataValue
         Catch ex As Exception
             MsgBox(ex.Message + vbCr + "Error:" + Me.Name + ".ReadValue", MsgBoxStyle.Critical)
         End Try
     End Sub
 
     Private Sub WriteValue()
-        With ContrConfig.RWConfigList(1)
+        With ContrConfig.RWConfigList(BigConfig.延时设置)
             .ConfigList(0).IndataValue = EditConfig_1.CValue
             .ConfigList(3).IndataValue = EditConfig_3.CValue
             .ConfigList(4).IndataValue = EditConfig_4.CValue
@@ -60,7 +60,7 @@ Public Class FPC615_Frm_StateDelay
             .ConfigList(11).IndataValue = EditConfig_12.CValue
             .ConfigList(12).IndataValue = EditConfig_13.CValue
         End With
-        ContrConfig.RWConfigList(2).ConfigList(44).IndataValue = EditConfig_2.CValue
+        ContrConfig.RWConfigList(BigConfig.发动机设置).ConfigList(44).IndataValue = EditConfig_2.CValue
     End Sub
 
 

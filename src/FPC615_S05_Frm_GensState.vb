@@ -57,7 +57,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 Else
                     LblV_15.Text = CType(RealTimeData(99), UInt32) & " %"
                 End If
-                If ContrMonitor.RWConfigList(9).ConfigList(1).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(1).ModValue = 0 Then
                     LblC_210.Enabled = False
                     LblV_210.Enabled = False
                     LblV_210.Text = "++++°C,++++°F" '冷却液温度
@@ -75,14 +75,14 @@ Partial Public Class FPC615_S05_Frm_GensState
                     LblV_210.Enabled = True
                 End If
                 '---------油温---------
-                If ContrMonitor.RWConfigList(9).ConfigList(51).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(51).ModValue = 0 Then
                     ' ConfigList(51) decides how register 103 is shown: 0 off, 1 temperature, 2
                     ' pressure, 3 percentage. Any other value matches no branch, so the label
                     ' keeps whatever text and enabled state it had before.
                     LblC_21.Enabled = False
                     LblV_21.Enabled = False
                     LblV_21.Text = "++++°C,++++°F"
-                ElseIf ContrMonitor.RWConfigList(9).ConfigList(51).ModValue = 1 Then
+                ElseIf ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(51).ModValue = 1 Then
                     If RealTimeData(103) = &H7FFF Then
                         LblV_21.Text = "++++°C,++++°F"
                     ElseIf RealTimeData(103) = &H7FFE Then
@@ -92,7 +92,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                     End If
                     LblC_21.Enabled = True
                     LblV_21.Enabled = True
-                ElseIf ContrMonitor.RWConfigList(9).ConfigList(51).ModValue = 2 Then
+                ElseIf ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(51).ModValue = 2 Then
                     If RealTimeData(103) = &H7FFF Then
                         LblV_21.Text = "++++kPa,++++psi,++++bar" '机油压力
                     ElseIf RealTimeData(103) = &H7FFE Then
@@ -104,7 +104,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                     End If
                     LblC_21.Enabled = True
                     LblV_21.Enabled = True
-                ElseIf ContrMonitor.RWConfigList(9).ConfigList(51).ModValue = 3 Then
+                ElseIf ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(51).ModValue = 3 Then
                     If RealTimeData(103) = &H7FFF Then
                         LblV_21.Text = "++++%" '机油液位
                     ElseIf RealTimeData(103) = &H7FFE Then
@@ -117,7 +117,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 End If
 
                 '--------------机油压力-------------
-                If ContrMonitor.RWConfigList(9).ConfigList(95).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(95).ModValue = 0 Then
                     LblC_22.Enabled = False
                     LblV_22.Enabled = False
                     LblV_22.Text = "++++kPa,++++bar,++++psi"
@@ -161,7 +161,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 LblV_52.Text = CType(RealTimeData(154), UInt32) '累计次数
 
                 '----------------维护倒计时----------------
-                If ContrMonitor.RWConfigList(15).ConfigList(0).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(0).ModValue = 0 Then
                     ' Each countdown is switched by every 20th entry of config list 15 (0, 20, 40,
                     ' 60, 80). A zero shows the placeholder instead of the registers.
                     LblV_1201.Text = "- - -"
@@ -170,22 +170,22 @@ Partial Public Class FPC615_S05_Frm_GensState
                     ' fields, so 12, 5 and 9 give "12:05:09".
                     LblV_1201.Text = Format(RealTimeData(163), "######0:") & Format(RealTimeData(164), "00:") & Format(RealTimeData(165), "00")
                 End If
-                If ContrMonitor.RWConfigList(15).ConfigList(20).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(20).ModValue = 0 Then
                     LblV_1202.Text = "- - -"
                 Else
                     LblV_1202.Text = Format(RealTimeData(210), "######0:") & Format(RealTimeData(211), "00:") & Format(RealTimeData(212), "00")
                 End If
-                If ContrMonitor.RWConfigList(15).ConfigList(40).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(40).ModValue = 0 Then
                     LblV_1203.Text = "- - -"
                 Else
                     LblV_1203.Text = Format(RealTimeData(213), "######0:") & Format(RealTimeData(214), "00:") & Format(RealTimeData(215), "00")
                 End If
-                If ContrMonitor.RWConfigList(15).ConfigList(60).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(60).ModValue = 0 Then
                     LblV_1204.Text = "- - -"
                 Else
                     LblV_1204.Text = Format(RealTimeData(216), "######0:") & Format(RealTimeData(217), "00:") & Format(RealTimeData(218), "00")
                 End If
-                If ContrMonitor.RWConfigList(15).ConfigList(80).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(80).ModValue = 0 Then
                     LblV_1205.Text = "- - -"
                 Else
                     LblV_1205.Text = Format(RealTimeData(219), "######0:") & Format(RealTimeData(220), "00:") & Format(RealTimeData(221), "00")
@@ -345,10 +345,10 @@ Partial Public Class FPC615_S05_Frm_GensState
     ''' characters gives a negative length, and Mid throws.
     ''' </summary>
     Private Function GetInputString(ByVal Index As Config_Input, ByVal MonitorStr As String, ByVal ID As String) As String
-        GetInputString = StrList.Input(ContrMonitor.RWConfigList(10).ConfigList(Index).ModValue)
+        GetInputString = StrList.Input(ContrMonitor.RWConfigList(BigConfig.输入口设置).ConfigList(Index).ModValue)
         GetInputString = ID & "  " & Mid(GetInputString, 4, GetInputString.Length - 3)
         ' Only config value 0 lets a non-blank custom monitor string replace the list text.
-        If ContrMonitor.RWConfigList(10).ConfigList(Index).ModValue = 0 Then
+        If ContrMonitor.RWConfigList(BigConfig.输入口设置).ConfigList(Index).ModValue = 0 Then
             Return IIf(Trim(MonitorStr) = "", GetInputString, ID & "  " & MonitorStr)
         Else
             Return GetInputString
@@ -359,12 +359,12 @@ Partial Public Class FPC615_S05_Frm_GensState
     ''' number.
     ''' </summary>
     Private Function GetOutputString(ByVal Index As Config_Output, ByVal ID As Byte) As String
-        GetOutputString = StrList.Output(ContrMonitor.RWConfigList(11).ConfigList(Index).ModValue)
+        GetOutputString = StrList.Output(ContrMonitor.RWConfigList(BigConfig.输出口设置).ConfigList(Index).ModValue)
         GetOutputString = ID & "  " & Mid(GetOutputString, 5, GetOutputString.Length - 4)
     End Function
     Private Sub RemoteOutput(ByVal Index As Config_Output, ByVal btn1 As Button, ByVal btn2 As Button)
         ' Both buttons are shown only for config value 26. Every other value hides them.
-        If ContrMonitor.RWConfigList(11).ConfigList(Index).ModValue = 26 Then
+        If ContrMonitor.RWConfigList(BigConfig.输出口设置).ConfigList(Index).ModValue = 26 Then
             btn1.Visible = True
             btn2.Visible = True
         Else
@@ -379,14 +379,14 @@ Partial Public Class FPC615_S05_Frm_GensState
     ''' </summary>
     Private Sub ReadConfigSensor(ByVal SensorType As Config_Sensor, ByVal CurveType As Config_Sensor, ByVal SensorValue As JianKong, _
             ByVal LblC As Label, ByVal LblV As Label)
-        If ContrMonitor.RWConfigList(9).ConfigList(CurveType).ModValue = 0 Or ContrMonitor.RWConfigList(9).ConfigList(SensorType).ModValue = 0 Then
+        If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(CurveType).ModValue = 0 Or ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(SensorType).ModValue = 0 Then
             LblC.Enabled = False
             LblV.Enabled = False
             LblV.Text = "- - -"
         Else
             LblC.Enabled = True
             LblV.Enabled = True
-            If ContrMonitor.RWConfigList(9).ConfigList(SensorType).ModValue = 1 Then '温度
+            If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(SensorType).ModValue = 1 Then '温度
                 If RealTimeData(SensorValue) = &H7FFF Then
                     LblV.Text = "++++°C,++++°F"
                 ElseIf RealTimeData(SensorValue) = &H7FFE Then
@@ -394,7 +394,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 Else
                     LblV.Text = CType(Cint16(RealTimeData(SensorValue)), Int32) & "°C," & Format(32 + Cint16(RealTimeData(SensorValue)) * 1.8, "###") & "°F"
                 End If
-            ElseIf ContrMonitor.RWConfigList(9).ConfigList(SensorType).ModValue = 2 Then '压力
+            ElseIf ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(SensorType).ModValue = 2 Then '压力
                 If RealTimeData(SensorValue) = &H7FFF Then
                     LblV.Text = "++++kPa,++++bar,++++psi"
                 ElseIf RealTimeData(SensorValue) = &H7FFE Then
@@ -402,7 +402,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 Else
                     LblV.Text = CType(RealTimeData(SensorValue), UInt32) & "kPa," & Format(RealTimeData(SensorValue) / 100, "0.00") & "bar," & Format(RealTimeData(SensorValue) * 0.145, "0.00") & "psi"
                 End If
-            ElseIf ContrMonitor.RWConfigList(9).ConfigList(SensorType).ModValue = 3 Then '百分比
+            ElseIf ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(SensorType).ModValue = 3 Then '百分比
                 If RealTimeData(SensorValue) = &H7FFF Then
                     LblV.Text = "++++%"
                 ElseIf RealTimeData(SensorValue) = &H7FFE Then

@@ -603,14 +603,14 @@ Public Class FrmMain
             If ContrConfig.LoadConfigs(loatFilePath, SomeConfigString) Then             '有些参数，来自motower／modem需要判断
 
                 If (ContrConfig.Name = "FPC615") Then
-                    If ContrConfig.RWConfigList(11).ConfigList(3).IndataValue > 1 Then
-                        ContrConfig.RWConfigList(11).ConfigList(3).IndataValue = ContrConfig.RWConfigList(11).ConfigList(3).InitValue
+                    If ContrConfig.RWConfigList(BigConfig.输出口设置).ConfigList(3).IndataValue > 1 Then
+                        ContrConfig.RWConfigList(BigConfig.输出口设置).ConfigList(3).IndataValue = ContrConfig.RWConfigList(BigConfig.输出口设置).ConfigList(3).InitValue
                     End If
                 ElseIf (ContrConfig.Name = "FPC915") Then 'max=2
 
-                    TempU16 = ContrConfig.RWConfigList(14).ConfigList(21).IndataValue
+                    TempU16 = ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue
                     If TempU16 > 2 Then
-                        ContrConfig.RWConfigList(14).ConfigList(21).IndataValue = ContrConfig.RWConfigList(14).ConfigList(21).InitValue
+                        ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue = ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).InitValue
                     End If
 
                 End If

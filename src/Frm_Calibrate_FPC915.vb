@@ -139,7 +139,7 @@ Partial Public Class Frm_Calibrate_FPC915
     End Sub
 
     ''' <summary>
-    ''' Shows what MainWork step 10 read into JZSJData (layout at RValue in Frm_Calibrate_FPC915.3.vb)
+    ''' Shows what MainWork step 10 read into JZSJData (layout at RValue in Frm_Calibrate_FPC915.Sensors.vb)
     ''' and enables the calibrate buttons once there is data to calibrate against.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick

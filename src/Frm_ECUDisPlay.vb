@@ -29,7 +29,7 @@ Public Class Frm_ECUDisPlay
         Dim ii As UShort
 
         Try
-            With ContrConfig.RWConfigList(2)
+            With ContrConfig.RWConfigList(BigConfig.发动机设置)
                 sourceValue1 = .ConfigList(44).IndataValue
 
                 For ii = 0 To checkBoxs1.Length - 1
@@ -49,7 +49,7 @@ Public Class Frm_ECUDisPlay
         Dim ii As UShort
 
         Try
-            With ContrConfig.RWConfigList(2)
+            With ContrConfig.RWConfigList(BigConfig.发动机设置)
                 _value1 = &HFFFF
                 _checked = False
 

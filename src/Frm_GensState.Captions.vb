@@ -250,20 +250,20 @@ Partial Public Class Frm_GensState
     Private Function GetInputString(ByVal Index As Config_Input, ByVal MonitorStr As String, ByVal ID As Byte) As String
         ' Config list 10 holds the input functions. ModValue indexes the StrList.Input text for
         ' this input.
-        GetInputString = StrList.Input(ContrMonitor.RWConfigList(10).ConfigList(Index).ModValue)
+        GetInputString = StrList.Input(ContrMonitor.RWConfigList(BigConfig.输入口设置).ConfigList(Index).ModValue)
         ' Mid is 1-based, so this drops the first three characters and puts the ID and two spaces
         ' in front. For example, "abcdef" with ID 3 becomes "3  def". A text shorter than three
         ' characters gives Mid a negative length, which throws.
         GetInputString = ID & "  " & Mid(GetInputString, 4, GetInputString.Length - 3)
         ' Function 0 uses the caller's MonitorStr instead, unless that is blank, in which case the
         ' list text is kept.
-        If ContrMonitor.RWConfigList(10).ConfigList(Index).ModValue = 0 Then
+        If ContrMonitor.RWConfigList(BigConfig.输入口设置).ConfigList(Index).ModValue = 0 Then
             GetInputString = IIf(Trim(MonitorStr) = "", GetInputString, ID & "  " & MonitorStr)
         End If
 
     End Function
     Private Function GetOutputString(ByVal Index As Config_Output, ByVal ID As Byte) As String
-        GetOutputString = StrList.Output(ContrMonitor.RWConfigList(11).ConfigList(Index).ModValue)
+        GetOutputString = StrList.Output(ContrMonitor.RWConfigList(BigConfig.输出口设置).ConfigList(Index).ModValue)
         ' Output texts lose their first four characters, one more than inputs. For example,
         ' "abcdef" with ID 2 becomes "2  ef". A text shorter than four characters throws, as it
         ' does for inputs.
@@ -271,7 +271,7 @@ Partial Public Class Frm_GensState
     End Function
     Private Sub RemoteOutput(ByVal Index As Config_Output, ByVal btn1 As Button, ByVal btn2 As Button)
         ' Only output function 26 gets the on/off buttons; every other function hides both.
-        If ContrMonitor.RWConfigList(11).ConfigList(Index).ModValue = 26 Then
+        If ContrMonitor.RWConfigList(BigConfig.输出口设置).ConfigList(Index).ModValue = 26 Then
             btn1.Visible = True
             btn2.Visible = True
         Else
@@ -285,7 +285,7 @@ Partial Public Class Frm_GensState
     Private Sub ReadConfigSensor(ByVal SensorType As Config_Sensor, ByVal CurveType As Config_Sensor, ByVal SensorValue As JianKong, ByVal LblC As Label, ByVal LblV As Label)
         ' If either the curve or the sensor type is 0, the reading is turned off: both labels are
         ' greyed and the value shows "- - -" instead of a number.
-        If ContrMonitor.RWConfigList(9).ConfigList(CurveType).ModValue = 0 Or ContrMonitor.RWConfigList(9).ConfigList(SensorType).ModValue = 0 Then
+        If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(CurveType).ModValue = 0 Or ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(SensorType).ModValue = 0 Then
             LblC.Enabled = False
             LblV.Enabled = False
             LblV.Text = "- - -"
@@ -294,7 +294,7 @@ Partial Public Class Frm_GensState
             LblV.Enabled = True
             ' Only types 1, 2 and 3 produce text. Any other sensor type leaves the labels enabled
             ' with whatever text they last held.
-            Select Case ContrMonitor.RWConfigList(9).ConfigList(SensorType).ModValue
+            Select Case ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(SensorType).ModValue
                 Case 1
                     ' The raw values &H7FFF and &H7FFE are never converted. They are shown as
                     ' "++++" and "####" placeholders in every unit, here and in the pressure and

@@ -77,7 +77,7 @@ Partial Public Class Frm_GensState
 
                 ' A zero in this configuration entry greys the caption and value and shows the
                 ' placeholder, whatever the reading is.
-                If ContrMonitor.RWConfigList(9).ConfigList(95).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(95).ModValue = 0 Then
                     LblC_21.Enabled = False
                     LblV_21.Enabled = False
                     LblV_21.Text = "++++%"
@@ -93,7 +93,7 @@ Partial Public Class Frm_GensState
                     LblV_21.Enabled = True
                 End If
 
-                If ContrMonitor.RWConfigList(9).ConfigList(1).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(1).ModValue = 0 Then
                     LblC_210.Enabled = False
                     LblV_210.Enabled = False
                     LblV_210.Text = "++++°C,++++°F"
@@ -112,7 +112,7 @@ Partial Public Class Frm_GensState
                     LblV_210.Enabled = True
                 End If
 
-                If ContrMonitor.RWConfigList(9).ConfigList(52).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(52).ModValue = 0 Then
                     LblC_22.Enabled = False
                     LblV_22.Enabled = False
                     LblV_22.Text = "++++kPa,++++bar,++++psi"
@@ -162,8 +162,8 @@ Partial Public Class Frm_GensState
 
                 ' j picks the unit for the value below. With 1 it is scaled as MPa, and with any
                 ' other value it is shown as plain kPa.
-                j = ContrMonitor.RWConfigList(14).ConfigList(34).ModValue
-                If ContrMonitor.RWConfigList(9).ConfigList(400).ModValue = 0 Then
+                j = ContrMonitor.RWConfigList(BigConfig.管网设置).ConfigList(34).ModValue
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(400).ModValue = 0 Then
                     LblC_23.Enabled = False
                     LblV_23.Enabled = False
                     If j = 1 Then
@@ -199,8 +199,8 @@ Partial Public Class Frm_GensState
                 End If
 
                 ' Same unit switch, taken from a different configuration entry for this pressure.
-                j = ContrMonitor.RWConfigList(14).ConfigList(21).ModValue
-                If ContrMonitor.RWConfigList(9).ConfigList(357).ModValue = 0 Then
+                j = ContrMonitor.RWConfigList(BigConfig.管网设置).ConfigList(21).ModValue
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(357).ModValue = 0 Then
                     LblC_28.Enabled = False
                     LblV_28.Enabled = False
                     If j = 1 Then
@@ -235,7 +235,7 @@ Partial Public Class Frm_GensState
                 ' Per the existing comment, zero in this configuration entry means no engine.
                 ' Every control in GroupBox3 is walked as a Label, so the group must hold Labels
                 ' only or the loop throws.
-                If ContrMonitor.RWConfigList(2).ConfigList(0).ModValue = 0 Then                                 'no engine
+                If ContrMonitor.RWConfigList(BigConfig.发动机设置).ConfigList(0).ModValue = 0 Then                                 'no engine
                     GroupBox3.Enabled = False
                     For Each lbl In GroupBox3.Controls
                         ' Only value labels are blanked, and captions keep their text.
@@ -433,31 +433,31 @@ Partial Public Class Frm_GensState
                 ' Each maintenance counter is shown only when its enable entry is non-zero. The
                 ' enable entries are 20 apart (0, 20, 40, 60, 80), and each counter has its own
                 ' three registers.
-                If ContrMonitor.RWConfigList(15).ConfigList(0).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(0).ModValue = 0 Then
                     LblV_1201.Text = "- - -"
                 Else
                     LblV_1201.Text = Format(RealTimeData(163), "######0:") + Format(RealTimeData(164), "00:") + Format(RealTimeData(165), "00")
                 End If
 
-                If ContrMonitor.RWConfigList(15).ConfigList(20).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(20).ModValue = 0 Then
                     LblV_1202.Text = "- - -"
                 Else
                     LblV_1202.Text = Format(RealTimeData(210), "######0:") + Format(RealTimeData(211), "00:") + Format(RealTimeData(212), "00")
                 End If
 
-                If ContrMonitor.RWConfigList(15).ConfigList(40).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(40).ModValue = 0 Then
                     LblV_1203.Text = "- - -"
                 Else
                     LblV_1203.Text = Format(RealTimeData(213), "######0:") + Format(RealTimeData(214), "00:") + Format(RealTimeData(215), "00")
                 End If
 
-                If ContrMonitor.RWConfigList(15).ConfigList(60).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(60).ModValue = 0 Then
                     LblV_1204.Text = "- - -"
                 Else
                     LblV_1204.Text = Format(RealTimeData(216), "######0:") + Format(RealTimeData(217), "00:") + Format(RealTimeData(218), "00")
                 End If
 
-                If ContrMonitor.RWConfigList(15).ConfigList(80).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(80).ModValue = 0 Then
                     LblV_1205.Text = "- - -"
                 Else
                     LblV_1205.Text = Format(RealTimeData(219), "######0:") + Format(RealTimeData(220), "00:") + Format(RealTimeData(221), "00")

@@ -25,7 +25,7 @@ Public Class Frm_Mains_Option
     Private Sub ReadValue()
         Try
             ReadFailed = False
-            With ContrConfig.RWConfigList(5)
+            With ContrConfig.RWConfigList(BigConfig.市电设置)
                 ComboBox1.SelectedIndex = .ConfigList(0).IndataValue
                 EditConfig_1.CValue = .ConfigList(1).IndataValue
                 EditConfig_2.CValue = .ConfigList(2).IndataValue
@@ -47,7 +47,7 @@ Public Class Frm_Mains_Option
     Private Sub WriteValue()
         If ReadFailed Then Exit Sub
         Try
-            With ContrConfig.RWConfigList(5)
+            With ContrConfig.RWConfigList(BigConfig.市电设置)
                 .ConfigList(0).IndataValue = ComboBox1.SelectedIndex
                 .ConfigList(1).IndataValue = EditConfig_1.CValue
                 .ConfigList(2).IndataValue = EditConfig_2.CValue

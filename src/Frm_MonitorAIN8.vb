@@ -94,7 +94,7 @@ Public Class Frm_MonitorAIN8
 
     Private Sub ReadConfigSensor(ByVal SensorType As Config_SensorAIN8, ByVal CurveType As Config_SensorAIN8, ByVal SensorValue As JianKong, ByVal LblC As Label, ByVal LblV As Label)
         ' If either configuration value is 0, the channel is greyed out and shows "- - -".
-        If (ContrMonitor.RWConfigList(17).ConfigList(CurveType).ModValue = 0) Or (ContrMonitor.RWConfigList(17).ConfigList(SensorType).ModValue = 0) Then
+        If (ContrMonitor.RWConfigList(BigConfig.AIN8设置).ConfigList(CurveType).ModValue = 0) Or (ContrMonitor.RWConfigList(BigConfig.AIN8设置).ConfigList(SensorType).ModValue = 0) Then
             LblC.Enabled = False
             LblV.Enabled = False
             LblV.Text = "- - -"
@@ -103,7 +103,7 @@ Public Class Frm_MonitorAIN8
             LblV.Enabled = True
             ' 1 is temperature, 2 is pressure, 3 is percent and 4 is mm/s. Any other value leaves
             ' the previous reading on screen.
-            Select Case ContrMonitor.RWConfigList(17).ConfigList(SensorType).ModValue
+            Select Case ContrMonitor.RWConfigList(BigConfig.AIN8设置).ConfigList(SensorType).ModValue
                 Case 1
                     ' &H7FFF and &H7FFE are checked before conversion so they show as "++++" or
                     ' "####" and never as numbers.

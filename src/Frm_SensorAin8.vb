@@ -115,7 +115,7 @@ Public Class Frm_SensorAIN8
 
             ' Every field of this form lives in group 17 of the configuration list. ReadValue and
             ' WriteValue must use the same group and the same indices.
-            With ContrConfig.RWConfigList(17)
+            With ContrConfig.RWConfigList(BigConfig.AIN8设置)
                 ' ComboBox1 must be set before ComboBox2 and ComboBox3. Its change handler refills
                 ' the curve list and resets both boxes to index 0, so the stored curve and
                 ' open-circuit action are applied only after that reset.
@@ -190,7 +190,7 @@ Public Class Frm_SensorAIN8
         Dim CustomSensorName As String = ""
         Try
 
-            With ContrConfig.RWConfigList(17)
+            With ContrConfig.RWConfigList(BigConfig.AIN8设置)
 
                 .ConfigList(SensorType_Index).IndataValue = ComboBox1.SelectedIndex
                 .ConfigList(CurveType_Index).IndataValue = ComboBox2.SelectedIndex

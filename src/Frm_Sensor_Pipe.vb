@@ -29,9 +29,9 @@ Public Class Frm_Sensor_Pipe
             End If
 
             ' Sensor number 2 gives SensorID 5, the same sensor that ReadValue names by default
-            ' when the flag at RWConfigList(13).ConfigList(5) equals 1.
+            ' when the flag at RWConfigList(BigConfig.调速设置).ConfigList(5) equals 1.
             If frmTagSensorNum = 2 Then
-                If ContrConfig.RWConfigList(13).ConfigList(5).IndataValue = 1 Then
+                If ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(5).IndataValue = 1 Then
                     If SysSetting.Language = 0 Then
                         GroupBox1.Text = "可编程传感器2(进水压力)"
                         FrmMain.Label1.Text = GroupBox1.Text
@@ -119,7 +119,7 @@ Public Class Frm_Sensor_Pipe
     End Sub
 
     ''' <summary>
-    ''' Loads controls from RWConfigList(9) in order. An exception on any field jumps to the message
+    ''' Loads controls from RWConfigList(BigConfig.传感器设置) in order. An exception on any field jumps to the message
     ''' box and leaves all later fields unread.
     ''' </summary>
     Private Sub ReadValue()
@@ -127,14 +127,14 @@ Public Class Frm_Sensor_Pipe
         Dim Config As RWConfig
         Try
             ReadFailed = False
-            Config = ContrConfig.RWConfigList(9)
+            Config = ContrConfig.RWConfigList(BigConfig.传感器设置)
             ' A stored value outside the item range throws here and stops the rest of the load.
             ComboBox2.SelectedIndex = Config.ConfigList(CurveType_Index).IndataValue
             ComboBox3.SelectedIndex = Config.ConfigList(Action_Index).IndataValue
             ' Unit index and rated pressure use fixed slots that do not depend on SensorID, so
             ' every sensor page reads and writes the same two values.
-            ComboBox4.SelectedIndex = ContrConfig.RWConfigList(14).ConfigList(21).IndataValue
-            EditConfig_00.CValue = ContrConfig.RWConfigList(9).ConfigList(469).IndataValue
+            ComboBox4.SelectedIndex = ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue
+            EditConfig_00.CValue = ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(469).IndataValue
             ' Any nonzero stored value checks the box; WriteValue stores only 1 or 0. Setting
             ' Checked also raises CheckedChanged, which enables or disables the matching panel.
             CheckBox1.Checked = Config.ConfigList(OverStEn_Index).IndataValue
@@ -160,7 +160,7 @@ Public Class Frm_Sensor_Pipe
                     ' Sensor 5 shows a default inlet-pressure name only when the flag equals 1 and
                     ' no name is stored; the default is display text and is saved like any typed
                     ' name.
-                    If ContrConfig.RWConfigList(13).ConfigList(5).IndataValue = 1 And Trim(Config_string.传感器5字符串) = "" Then
+                    If ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(5).IndataValue = 1 And Trim(Config_string.传感器5字符串) = "" Then
                         If SysSetting.Language = 0 Then
                             sStr = "进水压力"
                         Else
@@ -196,7 +196,7 @@ Public Class Frm_Sensor_Pipe
         End Try
     End Sub
     ''' <summary>
-    ''' Writes every control back into RWConfigList(9) in the same order ReadValue reads them, then
+    ''' Writes every control back into RWConfigList(BigConfig.传感器设置) in the same order ReadValue reads them, then
     ''' stores the name string for this SensorID.
     ''' </summary>
     Private Sub WriteValue()
@@ -204,11 +204,11 @@ Public Class Frm_Sensor_Pipe
         Dim sStr As String = ""
         Dim Config As RWConfig
         Try
-            Config = ContrConfig.RWConfigList(9)
+            Config = ContrConfig.RWConfigList(BigConfig.传感器设置)
             Config.ConfigList(CurveType_Index).IndataValue = ComboBox2.SelectedIndex
             Config.ConfigList(Action_Index).IndataValue = ComboBox3.SelectedIndex
-            ContrConfig.RWConfigList(14).ConfigList(21).IndataValue = ComboBox4.SelectedIndex
-            ContrConfig.RWConfigList(9).ConfigList(469).IndataValue = EditConfig_00.CValue
+            ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue = ComboBox4.SelectedIndex
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(469).IndataValue = EditConfig_00.CValue
             Config.ConfigList(OverStEn_Index).IndataValue = IIf(CheckBox1.Checked, 1, 0)
             Config.ConfigList(OverStSetVal_Index).IndataValue = EditConfig_1.CValue
             Config.ConfigList(OverStDelay_Index).IndataValue = EditConfig_2.CValue

@@ -28,17 +28,17 @@ Public Class Frm_SpeedAdjust
         Try
             ReadFailed = False
             ' The items must be added before this runs. An exception here skips every later field.
-            ComboBox1.SelectedIndex = ContrConfig.RWConfigList(13).ConfigList(3).IndataValue
-            ComboBox2.SelectedIndex = ContrConfig.RWConfigList(13).ConfigList(5).IndataValue
-            EditConfig_3.CValue = ContrConfig.RWConfigList(13).ConfigList(25).IndataValue
-            EditConfig_4.CValue = ContrConfig.RWConfigList(13).ConfigList(23).IndataValue
-            EditConfig_5.CValue = ContrConfig.RWConfigList(13).ConfigList(24).IndataValue
-            EditConfig_6.CValue = ContrConfig.RWConfigList(13).ConfigList(22).IndataValue
-            EditConfig_14.CValue = ContrConfig.RWConfigList(13).ConfigList(20).IndataValue
-            EditConfig_15.CValue = ContrConfig.RWConfigList(13).ConfigList(21).IndataValue
-            EditConfig_16.CValue = ContrConfig.RWConfigList(13).ConfigList(19).IndataValue
+            ComboBox1.SelectedIndex = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(3).IndataValue
+            ComboBox2.SelectedIndex = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(5).IndataValue
+            EditConfig_3.CValue = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(25).IndataValue
+            EditConfig_4.CValue = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(23).IndataValue
+            EditConfig_5.CValue = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(24).IndataValue
+            EditConfig_6.CValue = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(22).IndataValue
+            EditConfig_14.CValue = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(20).IndataValue
+            EditConfig_15.CValue = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(21).IndataValue
+            EditConfig_16.CValue = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(19).IndataValue
             ' Only a stored 1 checks the box. Any other value leaves it unchecked.
-            CheckBox4.Checked = IIf(ContrConfig.RWConfigList(13).ConfigList(2).IndataValue = 1, True, False)
+            CheckBox4.Checked = IIf(ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(2).IndataValue = 1, True, False)
 
         Catch ex As Exception
             ReadFailed = True
@@ -51,16 +51,16 @@ Public Class Frm_SpeedAdjust
         If ReadFailed Then Exit Sub
         Try
             ' When nothing is selected, -1 is stored.
-            ContrConfig.RWConfigList(13).ConfigList(3).IndataValue = ComboBox1.SelectedIndex
-            ContrConfig.RWConfigList(13).ConfigList(5).IndataValue = ComboBox2.SelectedIndex
-            ContrConfig.RWConfigList(13).ConfigList(25).IndataValue = EditConfig_3.CValue
-            ContrConfig.RWConfigList(13).ConfigList(23).IndataValue = EditConfig_4.CValue
-            ContrConfig.RWConfigList(13).ConfigList(24).IndataValue = EditConfig_5.CValue
-            ContrConfig.RWConfigList(13).ConfigList(22).IndataValue = EditConfig_6.CValue
-            ContrConfig.RWConfigList(13).ConfigList(20).IndataValue = EditConfig_14.CValue
-            ContrConfig.RWConfigList(13).ConfigList(21).IndataValue = EditConfig_15.CValue
-            ContrConfig.RWConfigList(13).ConfigList(19).IndataValue = EditConfig_16.CValue
-            ContrConfig.RWConfigList(13).ConfigList(2).IndataValue = IIf(CheckBox4.Checked, 1, 0)
+            ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(3).IndataValue = ComboBox1.SelectedIndex
+            ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(5).IndataValue = ComboBox2.SelectedIndex
+            ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(25).IndataValue = EditConfig_3.CValue
+            ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(23).IndataValue = EditConfig_4.CValue
+            ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(24).IndataValue = EditConfig_5.CValue
+            ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(22).IndataValue = EditConfig_6.CValue
+            ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(20).IndataValue = EditConfig_14.CValue
+            ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(21).IndataValue = EditConfig_15.CValue
+            ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(19).IndataValue = EditConfig_16.CValue
+            ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(2).IndataValue = IIf(CheckBox4.Checked, 1, 0)
 
         Catch ex As Exception
             MsgBox(ex.Message + Chr(13) + "Error:" + Me.Name + ".WriteValue", MsgBoxStyle.Critical)
@@ -83,7 +83,7 @@ Public Class Frm_SpeedAdjust
         End If
 
         ' Live values come from ContrMonitor. The edited copy is kept in ContrConfig.
-        Dim Cfg As RWConfig = ContrMonitor.RWConfigList(13) '模拟量数据
+        Dim Cfg As RWConfig = ContrMonitor.RWConfigList(BigConfig.调速设置) '模拟量数据
 
         ' The raw value is hundredths, matching EditConfig_3's scale of 100, so a raw 125 shows as
         ' "1.25".
@@ -106,43 +106,43 @@ Public Class Frm_SpeedAdjust
         ' this field's ConfigList index in ReadValue, here 25.
         JZDataBuf = New UInt16(0) {}
         JZDataBuf(0) = EditConfig_3.CValue
-        ComCmd.WriteJZData = ContrConfig.RWConfigList(13).Addr + 25
+        ComCmd.WriteJZData = ContrConfig.RWConfigList(BigConfig.调速设置).Addr + 25
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         JZDataBuf = New UInt16(0) {}
         JZDataBuf(0) = EditConfig_4.CValue
-        ComCmd.WriteJZData = ContrConfig.RWConfigList(13).Addr + 23
+        ComCmd.WriteJZData = ContrConfig.RWConfigList(BigConfig.调速设置).Addr + 23
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         JZDataBuf = New UInt16(0) {}
         JZDataBuf(0) = EditConfig_5.CValue
-        ComCmd.WriteJZData = ContrConfig.RWConfigList(13).Addr + 24
+        ComCmd.WriteJZData = ContrConfig.RWConfigList(BigConfig.调速设置).Addr + 24
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         JZDataBuf = New UInt16(0) {}
         JZDataBuf(0) = EditConfig_6.CValue
-        ComCmd.WriteJZData = ContrConfig.RWConfigList(13).Addr + 22
+        ComCmd.WriteJZData = ContrConfig.RWConfigList(BigConfig.调速设置).Addr + 22
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         JZDataBuf = New UInt16(0) {}
         JZDataBuf(0) = EditConfig_14.CValue
-        ComCmd.WriteJZData = ContrConfig.RWConfigList(13).Addr + 20
+        ComCmd.WriteJZData = ContrConfig.RWConfigList(BigConfig.调速设置).Addr + 20
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         JZDataBuf = New UInt16(0) {}
         JZDataBuf(0) = EditConfig_15.CValue
-        ComCmd.WriteJZData = ContrConfig.RWConfigList(13).Addr + 21
+        ComCmd.WriteJZData = ContrConfig.RWConfigList(BigConfig.调速设置).Addr + 21
     End Sub
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         JZDataBuf = New UInt16(0) {}
         JZDataBuf(0) = EditConfig_16.CValue
-        ComCmd.WriteJZData = ContrConfig.RWConfigList(13).Addr + 19
+        ComCmd.WriteJZData = ContrConfig.RWConfigList(BigConfig.调速设置).Addr + 19
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged

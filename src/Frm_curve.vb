@@ -6,7 +6,7 @@ Imports NorleNix.Mod_ComProtocol
 ''' Write carry them; DisCurve holds them while the dialog is open.
 ''' </summary>
 Public Class Frm_curve
-    Protected Group As Integer = 9
+    Protected Group As Integer = BigConfig.传感器设置
     Protected FirstX As Integer
     Dim MPa As Boolean
 

@@ -4,7 +4,7 @@
 Public Class Frm_curveAIN8
     Inherits Frm_curve
     Protected Overrides Sub InitEntries()
-        Group = 17
+        Group = BigConfig.AIN8设置
         FirstX = [Enum].Parse(GetType(Mod_ComProtocol.Config_SensorAIN8), "传感器" & Val(CType(fr.Tag, NodeTagInfo).frmInfo) & "曲线X1")
     End Sub
 End Class

@@ -70,7 +70,7 @@ Module MainFun
                     ' When ReadGOVModconfig is set, configuration block 13 is also read on every
                     ' monitoring pass, and a failure restarts the cycle.
                     If ReadGOVModconfig Then
-                        If Not ContrMonitor.RWConfigList(13).ReadModValue() Then
+                        If Not ContrMonitor.RWConfigList(BigConfig.调速设置).ReadModValue() Then
                             WorkNum = 0
                             Exit Sub
                         Else
@@ -370,48 +370,48 @@ Module MainFun
         ' Seven single registers are read from configuration block 9, at offsets 1, 52, 95, 142,
         ' 185, 357 and 400. Each value goes into ConfigList at the same index, and a failed read
         ' leaves that entry unchanged.
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(9).Addr + 1, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 1, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(9).ConfigList(1).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(1).ModValue = InData(0)
             getSensorType = True
         End If
         ' Each read reassigns getSensorType, so the value returned is the result of the final read
         ' at offset 400.
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(9).Addr + 52, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 52, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(9).ConfigList(52).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(52).ModValue = InData(0)
             getSensorType = True
         End If
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(9).Addr + 95, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 95, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(9).ConfigList(95).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(95).ModValue = InData(0)
             getSensorType = True
         End If
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(9).Addr + 142, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 142, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(9).ConfigList(142).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(142).ModValue = InData(0)
             getSensorType = True
         End If
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(9).Addr + 185, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 185, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(9).ConfigList(185).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(185).ModValue = InData(0)
             getSensorType = True
         End If
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(9).Addr + 357, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 357, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(9).ConfigList(357).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(357).ModValue = InData(0)
             getSensorType = True
         End If
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(9).Addr + 400, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 400, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(9).ConfigList(400).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(400).ModValue = InData(0)
             getSensorType = True
         End If
     End Function

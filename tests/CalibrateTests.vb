@@ -14,7 +14,7 @@ Public Class CalibrateTests
         JZSJData = Nothing
         ContrConfig = New Controller("FPC915", "FPC915_C")
         Dim r() As UShort = ControllerStandIn.Registers
-        r(ContrConfig.RWConfigList(9).Addr + 1) = kind
+        r(ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 1) = kind
         r(CompanyJZAddr + 1) = 1000
         r(CompanyJZAddr + 19) = reading
         r(CompanyJZAddr + 29) = 125

@@ -85,9 +85,9 @@ Public Class DialogTests
         Dim entered As Boolean = pw = "e1" Or limit > 0
         SysSetting.UserLimit = limit
         For Each g As RWConfig In ContrConfig.RWConfigList
-            g.IfRWValue = g Is ContrConfig.RWConfigList(0)     'one group keeps the write short
+            g.IfRWValue = g Is ContrConfig.RWConfigList(BigConfig.模块设置)     'one group keeps the write short
         Next
-        ContrConfig.RWConfigList(0).ConfigList(0).IndataValue = 77
+        ContrConfig.RWConfigList(BigConfig.模块设置).ConfigList(0).IndataValue = 77
         Passwords.Enqueue(pw)
         Assert.Equal(IIf(entered, DialogResult.OK, DialogResult.Cancel), NorleNix.My.MyProject.Forms.InPW.ShowDialog())
         Assert.Equal(Not entered, Shown.Contains(Info(info_Text.密码错误或无权操作)))
@@ -95,7 +95,7 @@ Public Class DialogTests
         ComCmd.WConfig = True
         RunStep(6)
         Assert.Equal(canWrite, Shown.Contains(Info(info_Text.模块配置写入完成)))
-        Assert.Equal(canWrite, ControllerStandIn.Registers(ContrConfig.RWConfigList(0).Addr) = 77)
+        Assert.Equal(canWrite, ControllerStandIn.Registers(ContrConfig.RWConfigList(BigConfig.模块设置).Addr) = 77)
 
         ComCmd.ClrEventLog = True
         RunStep(8)
@@ -239,7 +239,7 @@ Public Class DialogTests
     Public Sub PrintPutsTheConfigurationInAPdf()
         Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim since As Date = Now
-        ContrConfig.RWConfigList(0).ConfigList(1).IndataValue = 4321
+        ContrConfig.RWConfigList(BigConfig.模块设置).ConfigList(1).IndataValue = 4321
         Config_string.传感器1字符串 = "油压A"
         Dim page As New Frm_Mains_Option
         fr = page
@@ -267,7 +267,7 @@ Public Class DialogTests
             text = p.StandardOutput.ReadToEnd
         Loop
         Assert.Equal(expected, text.Split(vbLf).Select(Function(l) l.Trim.Split(" "c)(0)).Where(Function(w) w <> ""))
-        For Each s As String In {ContrConfig.RWConfigList(0).ConfigList(1).Name & " +4321", "传感器1字符串 +油压A", "市电正常延时 +3217"}
+        For Each s As String In {ContrConfig.RWConfigList(BigConfig.模块设置).ConfigList(1).Name & " +4321", "传感器1字符串 +油压A", "市电正常延时 +3217"}
             Assert.Matches(s, text)
         Next
     End Sub

@@ -100,8 +100,8 @@ Public Class EventTests
         ControllerStandIn.Registers(10006) = &H151
         ControllerStandIn.Registers(10010) = &H152
         SysSetting.Language = 0
-        ContrMonitor.RWConfigList(17).ConfigList(Config_SensorAIN8.传感器2字符串1).ModValue = &H5332    '"S2"
-        ContrMonitor.RWConfigList(17).ConfigList(Config_SensorAIN8.传感器5字符串1).ModValue = &H5335
+        ContrMonitor.RWConfigList(BigConfig.AIN8设置).ConfigList(Config_SensorAIN8.传感器2字符串1).ModValue = &H5332    '"S2"
+        ContrMonitor.RWConfigList(BigConfig.AIN8设置).ConfigList(Config_SensorAIN8.传感器5字符串1).ModValue = &H5335
         Dim f As Frm_Event = ReadEvents()
         Assert.Equal({"S5低停机", "S5高停机", "S2低停机"}, Column(f.ListView1, 1))
         Dim g As New Frm_GensState

@@ -56,12 +56,12 @@ Public Class ModelTests
     Public Sub GroupReadsIsEditedAndWritesBack()
         Connect()
         Dim c As New Controller("FPC915", "FPC915_C")
-        Dim g As RWConfig = c.RWConfigList(13)
+        Dim g As RWConfig = c.RWConfigList(BigConfig.调速设置)
         ControllerStandIn.Registers(g.Addr + 3) = 2
-        ControllerStandIn.Registers(c.RWConfigList(17).Addr + Mod_ComProtocol.Config_SensorAIN8.传感器8类型) = 4
+        ControllerStandIn.Registers(c.RWConfigList(BigConfig.AIN8设置).Addr + Mod_ComProtocol.Config_SensorAIN8.传感器8类型) = 4
         Assert.True(c.ReadConfigs())
         Assert.Equal(2, CInt(g.ConfigList(3).IndataValue))
-        Assert.Equal(4, CInt(c.RWConfigList(17).ConfigList(Mod_ComProtocol.Config_SensorAIN8.传感器8类型).IndataValue))
+        Assert.Equal(4, CInt(c.RWConfigList(BigConfig.AIN8设置).ConfigList(Mod_ComProtocol.Config_SensorAIN8.传感器8类型).IndataValue))
         g.ConfigList(3).IndataValue = 1
         CancelFlag = False
         Assert.True(c.WriteConfigs())
@@ -74,7 +74,7 @@ Public Class ModelTests
     Public Sub CancelStopsWritingAndInitValueRestores()
         Connect()
         Dim c As New Controller("FPC915", "FPC915_C")
-        Dim g As RWConfig = c.RWConfigList(13)
+        Dim g As RWConfig = c.RWConfigList(BigConfig.调速设置)
         Assert.Equal(100, CInt(g.ConfigList(25).IndataValue))
         g.ConfigList(25).IndataValue = 7
         CancelFlag = True
@@ -115,18 +115,18 @@ Public Class ModelTests
             names(i) = "Name" & i & "=" & If(i = 3, "泵房", "")
         Next
         Dim f As String = IO.Path.GetTempFileName & ".hgm"
-        c.RWConfigList(14).ConfigList(21).IndataValue = 2
+        c.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue = 2
         Assert.True(c.SaveConfigs(f, names))
-        c.RWConfigList(14).ConfigList(21).IndataValue = 0
+        c.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue = 0
         Dim back(35) As String
         Assert.True(c.LoadConfigs(f, back))
-        Assert.Equal(2, CInt(c.RWConfigList(14).ConfigList(21).IndataValue))
+        Assert.Equal(2, CInt(c.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue))
         Assert.Equal("泵房", back(3))
 
         Dim lines As New List(Of String) From {"ConName=FPC915"}
         For Each g In c.RWConfigList
             For Each cf In g.ConfigList
-                lines.Add(cf.Name & "=" & If(g Is c.RWConfigList(13) AndAlso cf Is g.ConfigList(25), "300", "0"))
+                lines.Add(cf.Name & "=" & If(g Is c.RWConfigList(BigConfig.调速设置) AndAlso cf Is g.ConfigList(25), "300", "0"))
             Next
         Next
         For i = 0 To 35
@@ -134,8 +134,8 @@ Public Class ModelTests
         Next
         IO.File.WriteAllLines(f, lines)
         Assert.True(c.LoadConfigs(f, back))
-        Assert.Equal(300, CInt(c.RWConfigList(13).ConfigList(25).IndataValue))
-        Assert.Equal(0, CInt(c.RWConfigList(14).ConfigList(21).IndataValue))
+        Assert.Equal(300, CInt(c.RWConfigList(BigConfig.调速设置).ConfigList(25).IndataValue))
+        Assert.Equal(0, CInt(c.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue))
         Assert.Equal("站35", back(35))
 
         lines(0) = "ConName=FPC615"
@@ -149,7 +149,7 @@ Public Class ModelTests
     Public Sub ReadConfigsFailsWhenTheLinkFails()
         Connect()
         Dim c As New Controller("FPC915", "FPC915_C")
-        ControllerStandIn.Registers(c.RWConfigList(0).Addr) = 9
+        ControllerStandIn.Registers(c.RWConfigList(BigConfig.模块设置).Addr) = 9
         Com_Err = True
         Dim closer As New Timer With {.Interval = 300}
         AddHandler closer.Tick, Sub()
@@ -161,6 +161,6 @@ Public Class ModelTests
         Assert.False(c.ReadConfigs())
         Com_Err = False
         Assert.False(ProgressBar.Visible)
-        Assert.Equal(0, CInt(c.RWConfigList(0).ConfigList(0).IndataValue))
+        Assert.Equal(0, CInt(c.RWConfigList(BigConfig.模块设置).ConfigList(0).IndataValue))
     End Sub
 End Class

@@ -120,7 +120,7 @@ Public Class PageTests
                                 End Sub
         closer.Start()
         Open(New Frm_Sensor_Pipe, "1")              'sensor 4
-        ControllerStandIn.Registers(ContrConfig.RWConfigList(9).Addr + Config_Sensor.传感器4曲线类型) = 99
+        ControllerStandIn.Registers(ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + Config_Sensor.传感器4曲线类型) = 99
         Read(9, Config_Sensor.传感器4上限停机值阈值或百分比, 350)
         closer.Stop()
         Assert.Equal(350, Stored(9, Config_Sensor.传感器4上限停机值阈值或百分比))

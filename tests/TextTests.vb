@@ -56,7 +56,7 @@ Public Class TextTests
     End Sub
 
     Private Function Entry(ByVal i As Integer) As UShort
-        Return ControllerStandIn.Registers(ContrConfig.RWConfigList(17).Addr + Config_SensorAIN8.传感器1字符串1 + i)
+        Return ControllerStandIn.Registers(ContrConfig.RWConfigList(BigConfig.AIN8设置).Addr + Config_SensorAIN8.传感器1字符串1 + i)
     End Function
 
     <Fact>
@@ -124,9 +124,9 @@ Public Class TextTests
     <Fact>
     Public Sub BlankNamesAreZerosAndReadBackEmpty()
         Config_string.维护报警显示字符串 = Nothing        'Clear_Config_String leaves it
-        ContrConfig.RWConfigList(17).ConfigList(Config_SensorAIN8.传感器1字符串1).IndataValue = &H4142
+        ContrConfig.RWConfigList(BigConfig.AIN8设置).ConfigList(Config_SensorAIN8.传感器1字符串1).IndataValue = &H4142
         Set_Config_string_Position()
-        Assert.Equal(0, CInt(ContrConfig.RWConfigList(17).ConfigList(Config_SensorAIN8.传感器1字符串1).IndataValue))
+        Assert.Equal(0, CInt(ContrConfig.RWConfigList(BigConfig.AIN8设置).ConfigList(Config_SensorAIN8.传感器1字符串1).IndataValue))
         Assert.Equal("", ZK.ByteNum)
         Config_string.AIN8传感器1字符串 = "x"
         Get_Config_string()
@@ -142,7 +142,7 @@ Public Class TextTests
         Application.DoEvents()
         Assert.Contains("油", Shown(Shown.Count - 1))
         Assert.True(CancelFlag)
-        Assert.Equal(0, CInt(ContrConfig.RWConfigList(17).ConfigList(Config_SensorAIN8.传感器1字符串1).IndataValue))
+        Assert.Equal(0, CInt(ContrConfig.RWConfigList(BigConfig.AIN8设置).ConfigList(Config_SensorAIN8.传感器1字符串1).IndataValue))
         Dim f As New Frm_Translate
         f.Show()
         f.Button3.PerformClick()
