@@ -177,7 +177,7 @@ l1:
 
         ' Over USB the address byte is replaced by a rolling counter 1..255. After 255 it restarts
         ' at 1, so 0 is never sent and SysSetting.ModAddr never goes out on this path.
-        If ComStyle = 0 Then
+        If ComStyle = ComType.USB Then
             If YzCode = 255 Then YzCode = &H0
             YzCode = YzCode + 1
             Addr = YzCode
@@ -237,7 +237,7 @@ l2:
         End If
         debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWritePic发送数据" & vbTab & ByteArray2HexString(SendInfo))
 
-        If ComStyle = 0 Then
+        If ComStyle = ComType.USB Then
             If USB_HID.WriteReport(SendInfo) = 0 Then
                 GoTo L10
             End If
@@ -258,7 +258,7 @@ l2:
         Tmr_Rxd_Flag = False
         Tmr_Rxd.Interval = 1000
         Tmr_Rxd.Enabled = True
-        If ComStyle = 0 Then
+        If ComStyle = ComType.USB Then
             Do
                 If Tmr_Rxd_Flag Then
                     Exit Do
@@ -362,7 +362,7 @@ L10:
 
         '-------------读写通讯口-------------
 l1:
-        If ComStyle = 0 Then
+        If ComStyle = ComType.USB Then
             everyClock = 93
             If YzCode = 255 Then YzCode = &H0
             YzCode = YzCode + 1
@@ -442,9 +442,9 @@ l2:
         Calc_CRC(SendInfo(5))
         SendInfo(6) = CRCL
         SendInfo(7) = CRCH
-        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData" & IIf(ComStyle = 0, "USB", "COM") & "发送数据" & vbTab & ByteArray2HexString(SendInfo))
+        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData" & IIf(ComStyle = ComType.USB, "USB", "COM") & "发送数据" & vbTab & ByteArray2HexString(SendInfo))
 
-        If ComStyle = 0 Then
+        If ComStyle = ComType.USB Then
             If USB_HID.WriteReport(SendInfo) = 0 Then
                 debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteDataUSB发送数据失败")
                 GoTo L10
@@ -468,7 +468,7 @@ l2:
         Tmr_Rxd_Flag = False
         Tmr_Rxd.Interval = 1000
         Tmr_Rxd.Enabled = True
-        If ComStyle = 0 Then
+        If ComStyle = ComType.USB Then
             Do
                 If Tmr_Rxd_Flag Then
                     Exit Do
@@ -612,9 +612,9 @@ L10:
         If My.Settings.语言 = &HFF Then
             '默认为中文
             If Mid(Thread.CurrentThread.CurrentUICulture.CompareInfo.Name, 1, 2) = "zh" Then
-                SysSetting.Language = 0
+                SysSetting.Language = LanguageType.简体中文
             Else
-                SysSetting.Language = 1
+                SysSetting.Language = LanguageType.英文
             End If
         Else
             SysSetting.Language = My.Settings.语言
@@ -645,7 +645,7 @@ L10:
     ''' </summary>
     Public Function OpenCom() As Boolean
         Try
-            If ComStyle = 0 Then
+            If ComStyle = ComType.USB Then
                 If COM.IsOpen Then COM.Close()
             Else
                 If COM.IsOpen Then

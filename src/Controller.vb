@@ -211,19 +211,19 @@ Public Class Controller
         If Common.ReadWriteData(Define.SysSetting.ModAddr, 3, 217, 1, 0) = False Then
             Return (Name)
         Else
-            Dim Name As UInt16
-            Name = Define.InData(0)
+            Dim ModelCode As UInt16
+            ModelCode = Define.InData(0)
             Dim strname As String
-            If Name = 915 Then
-                strname = "FPC915"
-            ElseIf Name = 10915 Then
-                strname = "FPC915A"
-            ElseIf Name = 615 Then
-                strname = "FPC615"
-            ElseIf Name = 61505 Then
-                strname = "FPC615_S05"
+            If ModelCode = Define.ControllType.FPC915_UShort Then
+                strname = Define.ControllType.FPC915
+            ElseIf ModelCode = Define.ControllType.FPC915A_UShort Then
+                strname = Define.ControllType.FPC915A
+            ElseIf ModelCode = Define.ControllType.FPC615_UShort Then
+                strname = Define.ControllType.FPC615
+            ElseIf ModelCode = Define.ControllType.FPC615_S05_UShort Then
+                strname = Define.ControllType.FPC615_S05
             Else
-                strname = "FPC915"
+                strname = Define.ControllType.FPC915
 
             End If
 
@@ -270,7 +270,7 @@ Public Class Controller
 
     '读历史记录
     Public Function ReadEventlogF() As Boolean
-        If Common.ReadWriteData(Define.SysSetting.ModAddr, 3, 10000, 2, 0) = False Then
+        If Common.ReadWriteData(Define.SysSetting.ModAddr, 3, Define.EventAddr, 2, 0) = False Then
             Return False
         Else
             Dim EventNumber As Int16 = Convert.ToInt16(Define.InData(0))
@@ -284,7 +284,7 @@ Public Class Controller
                 ReDim Define.EventRecord(EventNumber - 1)
             End If
 
-            If Common.ReadWriteData(Define.SysSetting.ModAddr, 3, 10002, 4 * EventNumber, 0) = False Then
+            If Common.ReadWriteData(Define.SysSetting.ModAddr, 3, Define.EventAddr + 2, 4 * EventNumber, 0) = False Then
                 Return False
             End If
             ' Monitor_string must be refreshed before the loop, because the AIN8 names built in
@@ -488,7 +488,7 @@ Public Class Controller
         Select Case type
             Case 0
                 If (Str.Trim.Length > 0) Then
-                    If Define.SysSetting.Language = 1 Then
+                    If Define.SysSetting.Language = LanguageType.英文 Then
                         Str = Str & "Open"
                     Else
                         Str = Str & "开路"
@@ -498,7 +498,7 @@ Public Class Controller
                 End If
             Case 1
                 If (Str.Trim.Length > 0) Then
-                    If Define.SysSetting.Language = 1 Then
+                    If Define.SysSetting.Language = LanguageType.英文 Then
                         Str = Str & "High"
                     Else
                         Str = Str & "高停机"
@@ -508,7 +508,7 @@ Public Class Controller
                 End If
             Case 2
                 If (Str.Trim.Length > 0) Then
-                    If Define.SysSetting.Language = 1 Then
+                    If Define.SysSetting.Language = LanguageType.英文 Then
                         Str = Str & "Low"
                     Else
                         Str = Str & "低停机"
@@ -518,7 +518,7 @@ Public Class Controller
                 End If
             Case 3
                 If (Str.Trim.Length > 0) Then
-                    If Define.SysSetting.Language = 1 Then
+                    If Define.SysSetting.Language = LanguageType.英文 Then
                         Str = Str & "High"
                     Else
                         Str = Str & "高警告"
@@ -528,7 +528,7 @@ Public Class Controller
                 End If
             Case 4
                 If (Str.Trim.Length > 0) Then
-                    If Define.SysSetting.Language = 1 Then
+                    If Define.SysSetting.Language = LanguageType.英文 Then
                         Str = Str & "Low"
                     Else
                         Str = Str & "低警告"
@@ -544,10 +544,10 @@ Public Class Controller
     Public Function ClearEvent() As Boolean
         ' The count at 10000 is cleared before the pointer at 10001, using unit address 0. If the
         ' first write fails, the pointer is left as it was and Clear_Event is not raised.
-        If Common.ReadWriteData(0, 6, 10000, 0, 0) = False Then
+        If Common.ReadWriteData(0, 6, Define.EventAddr, 0, 0) = False Then
             Return False
         Else
-            If Common.ReadWriteData(0, 6, 10001, 0, 0) = False Then
+            If Common.ReadWriteData(0, 6, Define.EventAddr + 1, 0, 0) = False Then
                 Return False
             Else
                 RaiseEvent Clear_Event()
@@ -560,7 +560,7 @@ Public Class Controller
     Public Function ReadPressEvent() As Boolean
         '发送压力记录
 
-        If Common.ReadWriteData(Define.SysSetting.ModAddr, 3, 15000, 2, 0) = False Then
+        If Common.ReadWriteData(Define.SysSetting.ModAddr, 3, Define.PressEventAddr, 2, 0) = False Then
             Return False
         Else
             Dim EventNumber As Int16 = Convert.ToInt16(Define.InData(0))
@@ -573,7 +573,7 @@ Public Class Controller
             Else
                 ReDim Define.PressEventRecord(EventNumber - 1)
             End If
-            If Common.ReadWriteData(Define.SysSetting.ModAddr, 3, 15002, 4 * EventNumber, 0) = False Then
+            If Common.ReadWriteData(Define.SysSetting.ModAddr, 3, Define.PressEventAddr + 2, 4 * EventNumber, 0) = False Then
                 Return False
             End If
 
@@ -589,7 +589,7 @@ Public Class Controller
 
             ' Same reordering as the event log, but the wrap limit here is 2016 entries: with 2016
             ' entries and pointer 10 the order becomes 9..0, then 2015..10.
-            If EventNumber < 2016 Then
+            If EventNumber < Define.PressEventCount Then
                 Array.Reverse(Define.PressEventRecord)
             Else
                 If EventPointer = 0 Then
@@ -607,10 +607,10 @@ Public Class Controller
     End Function
     '清除历史记录
     Public Function ClearPressEvent() As Boolean
-        If Common.ReadWriteData(0, 6, 15000, 0, 0) = False Then
+        If Common.ReadWriteData(0, 6, Define.PressEventAddr, 0, 0) = False Then
             Return False
         Else
-            If Common.ReadWriteData(0, 6, 15001, 0, 0) = False Then
+            If Common.ReadWriteData(0, 6, Define.PressEventAddr + 1, 0, 0) = False Then
                 Return False
             Else
                 RaiseEvent Clear_PressEvent()

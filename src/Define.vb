@@ -153,7 +153,7 @@ Module Define
 #End Region
 #Region "通信转换码定义"
     Public YzCode As Byte
-    Public ComStyle As Byte = 0
+    Public ComStyle As Byte = ComType.USB
 
 #End Region
 #Region " CRC码定义"

@@ -57,7 +57,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 Else
                     LblV_15.Text = CType(RealTimeData(99), UInt32) & " %"
                 End If
-                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(1).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器1类型).ModValue = 0 Then
                     LblC_210.Enabled = False
                     LblV_210.Enabled = False
                     LblV_210.Text = "++++°C,++++°F" '冷却液温度
@@ -117,7 +117,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 End If
 
                 '--------------机油压力-------------
-                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(95).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器3类型).ModValue = 0 Then
                     LblC_22.Enabled = False
                     LblV_22.Enabled = False
                     LblV_22.Text = "++++kPa,++++bar,++++psi"

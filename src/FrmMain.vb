@@ -64,7 +64,7 @@ Public Class FrmMain
 
         COM.BaudRate = 9600
         COM.DataBits = 8
-        COM.StopBits = IIf(SysSetting.StopBit = 2, 2, 1)
+        COM.StopBits = IIf(SysSetting.StopBit = 2, StopBits.Two, StopBits.One)
         ToolStripComboBox3.Tag = IIf(SysSetting.StopBit = 2, 1, 0)
     End Sub
 
@@ -74,11 +74,11 @@ Public Class FrmMain
         newControl = True
         Dim ConName2 As String
         Select Case SysSetting.Language
-            Case 0
+            Case LanguageType.简体中文
                 ConName2 = ConName + "_C"
                 ChineseToolStripMenuItem.Checked = True
                 EnglishToolStripMenuItem.Checked = False
-            Case 2
+            Case LanguageType.繁体中文
                 ConName2 = ConName + "_F"
             Case Else
                 ConName2 = ConName + "_E"
@@ -206,18 +206,18 @@ Public Class FrmMain
         SysSetting.ComName = ToolStripSplitButton1.Text
 
         If SysSetting.ComName = "USB" Then
-            ComStyle = 0
+            ComStyle = ComType.USB
             AddressToolStrip.Visible = False
             ToolStripTextBox3.Visible = False
             ToolStripComboBox3.Visible = False
         Else
-            ComStyle = 1
+            ComStyle = ComType.Com
             AddressToolStrip.Visible = True
             ToolStripTextBox3.Visible = True
             ToolStripComboBox3.Visible = True
         End If
 
-        If ComStyle <> 0 Then
+        If ComStyle <> ComType.USB Then
             OpenCom()
         End If
     End Sub
@@ -333,7 +333,7 @@ Public Class FrmMain
                 ToolStripSplitButton1.SelectedIndex = 0
                 PortToolStripMenuItem.DropDownItems(0).[Select]()
 
-                ComStyle = 0
+                ComStyle = ComType.USB
             Else
                 ToolStripSplitButton1.SelectedItem = SysSetting.ComName
 
@@ -342,7 +342,7 @@ Public Class FrmMain
                 End If
             End If
 
-            If ComStyle <> 0 Then
+            If ComStyle <> ComType.USB Then
                 OpenCom()
             End If
         End If
@@ -403,13 +403,13 @@ Public Class FrmMain
     End Sub
 
     Private Sub ChineseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChineseToolStripMenuItem.Click
-        SysSetting.Language = 0
+        SysSetting.Language = LanguageType.简体中文
         ChangeLanguage(ContrConfig.Name, ShouldSave:=True)
         InitControlsName(fr.Name, fr)
         Clear_Config_String()
     End Sub
     Private Sub EnglishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishToolStripMenuItem.Click
-        SysSetting.Language = 1
+        SysSetting.Language = LanguageType.英文
         ChangeLanguage(ContrConfig.Name, ShouldSave:=True)
         InitControlsName(fr.Name, fr)
         Clear_Config_String()
@@ -603,8 +603,8 @@ Public Class FrmMain
             If ContrConfig.LoadConfigs(loatFilePath, SomeConfigString) Then             '有些参数，来自motower／modem需要判断
 
                 If (ContrConfig.Name = "FPC615") Then
-                    If ContrConfig.RWConfigList(BigConfig.输出口设置).ConfigList(3).IndataValue > 1 Then
-                        ContrConfig.RWConfigList(BigConfig.输出口设置).ConfigList(3).IndataValue = ContrConfig.RWConfigList(BigConfig.输出口设置).ConfigList(3).InitValue
+                    If ContrConfig.RWConfigList(BigConfig.输出口设置).ConfigList(Config_Output.开关量输出口1与输出有效类型).IndataValue > 1 Then
+                        ContrConfig.RWConfigList(BigConfig.输出口设置).ConfigList(Config_Output.开关量输出口1与输出有效类型).IndataValue = ContrConfig.RWConfigList(BigConfig.输出口设置).ConfigList(Config_Output.开关量输出口1与输出有效类型).InitValue
                     End If
                 ElseIf (ContrConfig.Name = "FPC915") Then 'max=2
 

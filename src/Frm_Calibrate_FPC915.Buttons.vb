@@ -360,7 +360,7 @@ Partial Public Class Frm_Calibrate_FPC915
             JZDataBuf(0) = 2
         End If
 
-        ComCmd.WriteJZData = 1 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
+        ComCmd.WriteJZData = Config_Sensor.传感器1类型 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
     End Sub
 
     Private Sub Btn_52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_52.Click
@@ -373,7 +373,7 @@ Partial Public Class Frm_Calibrate_FPC915
             JZDataBuf(0) = 2
         End If
 
-        ComCmd.WriteJZData = 52 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
+        ComCmd.WriteJZData = Config_Sensor.传感器2类型 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
     End Sub
 
     Private Sub Btn_53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_53.Click
@@ -386,7 +386,7 @@ Partial Public Class Frm_Calibrate_FPC915
             JZDataBuf(0) = 2
         End If
 
-        ComCmd.WriteJZData = 95 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
+        ComCmd.WriteJZData = Config_Sensor.传感器3类型 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
     End Sub
 
     Private Sub Btn_54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_54.Click
@@ -399,7 +399,7 @@ Partial Public Class Frm_Calibrate_FPC915
             JZDataBuf(0) = 2
         End If
 
-        ComCmd.WriteJZData = 142 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
+        ComCmd.WriteJZData = Config_Sensor.传感器4类型 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
     End Sub
 
     Private Sub Btn_55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_55.Click
@@ -413,7 +413,7 @@ Partial Public Class Frm_Calibrate_FPC915
             JZDataBuf(0) = 2
         End If
 
-        ComCmd.WriteJZData = 185 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
+        ComCmd.WriteJZData = Config_Sensor.传感器5类型 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
     End Sub
 
     Private Sub Btn_56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_56.Click
@@ -426,7 +426,7 @@ Partial Public Class Frm_Calibrate_FPC915
             JZDataBuf(0) = 2
         End If
 
-        ComCmd.WriteJZData = 357 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
+        ComCmd.WriteJZData = Config_Sensor.传感器9类型 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
     End Sub
 
     Private Sub Btn_57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_57.Click
@@ -439,7 +439,7 @@ Partial Public Class Frm_Calibrate_FPC915
             JZDataBuf(0) = 2
         End If
 
-        ComCmd.WriteJZData = 400 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
+        ComCmd.WriteJZData = Config_Sensor.传感器10类型 + ContrConfig.RWConfigList(BigConfig.传感器设置).Addr
 
     End Sub
 
@@ -456,7 +456,7 @@ Partial Public Class Frm_Calibrate_FPC915
 
 #Region "温度传感器InitValue"
     Private Sub 温度传感器InitValue()
-        Dim SensorType As UInt16 = ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(1).ModValue
+        Dim SensorType As UInt16 = ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器1类型).ModValue
         Dim Tag As UInt16 = NumericUpDown11.Tag
         ' Resetting only on a type change keeps the user's entry across repeated calls. Tag is
         ' what Btn_All_1 reads to choose ratio or offset mode.
@@ -482,8 +482,8 @@ Partial Public Class Frm_Calibrate_FPC915
 
 #Region "压力传感器InitValue"
     Private Sub 压力传感器InitValue()
-        ' Follows the same rule as 温度传感器InitValue, using ConfigList(52) and NumericUpDown12.
-        Dim SensorType As UInt16 = ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(52).ModValue
+        ' Follows the same rule as 温度传感器InitValue, using 传感器2类型 and NumericUpDown12.
+        Dim SensorType As UInt16 = ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器2类型).ModValue
         Dim Tag As UInt16 = NumericUpDown12.Tag
         If Tag <> SensorType Then
             If SensorType = 2 Then

@@ -16,7 +16,7 @@ Partial Public Class Frm_Calibrate_FPC915
     Dim RXishu As ReadXishu
     '获取液位传感器单位的更新节点个数
     Private Sub 液位传感器InitValue()
-        Dim StartPos As UShort = Define.ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(95).ModValue
+        Dim StartPos As UShort = Define.ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器3类型).ModValue
         ' Tag holds the unit code last applied, so the value is reset only when the unit changes,
         ' and user edits survive repeated calls. A Nothing Tag converts to 0, so a unit code of 0
         ' never triggers a reset.
@@ -43,7 +43,7 @@ Partial Public Class Frm_Calibrate_FPC915
 
 
     Private Sub 可编程传感器1InitValue()
-        Dim StartPos As UShort = Define.ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(142).ModValue
+        Dim StartPos As UShort = Define.ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器4类型).ModValue
         Dim OldPos As UShort = CType(NumericUpDown14.Tag, UShort)
         If OldPos <> StartPos Then
             If StartPos = 2 Then
@@ -62,7 +62,7 @@ Partial Public Class Frm_Calibrate_FPC915
     End Sub
 
     Private Sub 可编程传感器2InitValue()
-        Dim StartPos As UShort = Define.ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(185).ModValue
+        Dim StartPos As UShort = Define.ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器5类型).ModValue
         Dim OldPos As UShort = CType(NumericUpDown15.Tag, UShort)
         If OldPos <> StartPos Then
             If StartPos = 2 Then
@@ -81,7 +81,7 @@ Partial Public Class Frm_Calibrate_FPC915
     End Sub
 
     Private Sub 管网压力InitValue()
-        Dim StartPos As UShort = Define.ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(357).ModValue
+        Dim StartPos As UShort = Define.ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器9类型).ModValue
         Dim OldPos As UShort = CType(NumericUpDown19.Tag, UShort)
         If OldPos <> StartPos Then
             If StartPos = 2 Then
@@ -101,7 +101,7 @@ Partial Public Class Frm_Calibrate_FPC915
 
 
     Private Sub 出水压力传感器InitValue()
-        Dim StartPos As UShort = Define.ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(400).ModValue
+        Dim StartPos As UShort = Define.ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器10类型).ModValue
         Dim OldPos As UShort = CType(NumericUpDown110.Tag, UShort)
         If OldPos <> StartPos Then
             If StartPos = 2 Then

@@ -195,7 +195,7 @@ Partial Public Class Frm_GensState
                 ' A blank or whitespace-only name never gets a suffix. The caller's OldStr comes
                 ' back instead, so the alarm keeps its default text.
                 If Str.Trim.Length > 0 Then
-                    If SysSetting.Language = 1 Then
+                    If SysSetting.Language = LanguageType.英文 Then
                         Str += "Open"
                     Else
                         Str += "开路"
@@ -205,7 +205,7 @@ Partial Public Class Frm_GensState
                 End If
             Case 1
                 If Str.Trim.Length > 0 Then
-                    If SysSetting.Language = 1 Then
+                    If SysSetting.Language = LanguageType.英文 Then
                         Str += "High"
                     Else
                         Str += "高停机"
@@ -215,7 +215,7 @@ Partial Public Class Frm_GensState
                 End If
             Case 2
                 If Str.Trim.Length > 0 Then
-                    If SysSetting.Language = 1 Then
+                    If SysSetting.Language = LanguageType.英文 Then
                         Str += "Low"
                     Else
                         Str += "低停机"
@@ -225,7 +225,7 @@ Partial Public Class Frm_GensState
                 End If
             Case 3
                 If Str.Trim.Length > 0 Then
-                    If SysSetting.Language = 1 Then
+                    If SysSetting.Language = LanguageType.英文 Then
                         Str += "High"
                     Else
                         Str += "高警告"
@@ -235,7 +235,7 @@ Partial Public Class Frm_GensState
                 End If
             Case 4
                 If Str.Trim.Length > 0 Then
-                    If SysSetting.Language = 1 Then
+                    If SysSetting.Language = LanguageType.英文 Then
                         Str += "Low"
                     Else
                         Str += "低警告"

@@ -14,7 +14,7 @@ Partial Public Class Frm_GensState
 
         Dim i As Integer
         Dim m As Byte
-        Dim j As UInt16
+        Dim 压力单位 As UInt16
         Dim lbl As Label
         Dim 监控项 As Alarm
 
@@ -77,7 +77,7 @@ Partial Public Class Frm_GensState
 
                 ' A zero in this configuration entry greys the caption and value and shows the
                 ' placeholder, whatever the reading is.
-                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(95).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器3类型).ModValue = 0 Then
                     LblC_21.Enabled = False
                     LblV_21.Enabled = False
                     LblV_21.Text = "++++%"
@@ -93,7 +93,7 @@ Partial Public Class Frm_GensState
                     LblV_21.Enabled = True
                 End If
 
-                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(1).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器1类型).ModValue = 0 Then
                     LblC_210.Enabled = False
                     LblV_210.Enabled = False
                     LblV_210.Text = "++++°C,++++°F"
@@ -112,7 +112,7 @@ Partial Public Class Frm_GensState
                     LblV_210.Enabled = True
                 End If
 
-                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(52).ModValue = 0 Then
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器2类型).ModValue = 0 Then
                     LblC_22.Enabled = False
                     LblV_22.Enabled = False
                     LblV_22.Text = "++++kPa,++++bar,++++psi"
@@ -160,32 +160,32 @@ Partial Public Class Frm_GensState
                 ' sentinel check.
                 LblV_27.Text = CStr((CInt(RealTimeData(156)) << 16) + RealTimeData(155)) + " m³"
 
-                ' j picks the unit for the value below. With 1 it is scaled as MPa, and with any
+                ' 压力单位 picks the unit for the value below. With 1 it is scaled as MPa, and with any
                 ' other value it is shown as plain kPa.
-                j = ContrMonitor.RWConfigList(BigConfig.管网设置).ConfigList(34).ModValue
-                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(400).ModValue = 0 Then
+                压力单位 = ContrMonitor.RWConfigList(BigConfig.管网设置).ConfigList(34).ModValue
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器10类型).ModValue = 0 Then
                     LblC_23.Enabled = False
                     LblV_23.Enabled = False
-                    If j = 1 Then
+                    If 压力单位 = Pressure_Unit.MPa Then
                         LblV_23.Text = "++++MPa,++++bar,++++psi"
                     Else
                         LblV_23.Text = "++++kPa,++++bar,++++psi"
                     End If
                 Else
                     If RealTimeData(130) = 32767 Then
-                        If j = 1 Then
+                        If 压力单位 = Pressure_Unit.MPa Then
                             LblV_23.Text = "++++MPa,++++bar,++++psi"
                         Else
                             LblV_23.Text = "++++kPa,++++bar,++++psi"
                         End If
                     ElseIf RealTimeData(130) = 32766 Then
-                        If j = 1 Then
+                        If 压力单位 = Pressure_Unit.MPa Then
                             LblV_23.Text = "####MPa,####bar,####psi"
                         Else
                             LblV_23.Text = "####kPa,####bar,####psi"
                         End If
                     Else
-                        If j = 1 Then
+                        If 压力单位 = Pressure_Unit.MPa Then
                             ' In this mode the raw value is in 0.1 MPa steps. Raw*1000/10/100
                             ' comes back to raw, and psi is raw*100*0.145. For example, 15 gives
                             ' "1.5MPa,15.0bar,217.5psi".
@@ -199,30 +199,30 @@ Partial Public Class Frm_GensState
                 End If
 
                 ' Same unit switch, taken from a different configuration entry for this pressure.
-                j = ContrMonitor.RWConfigList(BigConfig.管网设置).ConfigList(21).ModValue
-                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(357).ModValue = 0 Then
+                压力单位 = ContrMonitor.RWConfigList(BigConfig.管网设置).ConfigList(21).ModValue
+                If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器9类型).ModValue = 0 Then
                     LblC_28.Enabled = False
                     LblV_28.Enabled = False
-                    If j = 1 Then
+                    If 压力单位 = Pressure_Unit.MPa Then
                         LblV_28.Text = "++++MPa,++++bar,++++psi"
                     Else
                         LblV_28.Text = "++++kPa,++++bar,++++psi"
                     End If
                 Else
                     If RealTimeData(128) = 32767 Then
-                        If j = 1 Then
+                        If 压力单位 = Pressure_Unit.MPa Then
                             LblV_28.Text = "++++MPa,++++bar,++++psi"
                         Else
                             LblV_28.Text = "++++kPa,++++bar,++++psi"
                         End If
                     ElseIf RealTimeData(128) = 32766 Then
-                        If j = 1 Then
+                        If 压力单位 = Pressure_Unit.MPa Then
                             LblV_28.Text = "####MPa,####bar,####psi"
                         Else
                             LblV_28.Text = "####kPa,####bar,####psi"
                         End If
                     Else
-                        If j = 1 Then
+                        If 压力单位 = Pressure_Unit.MPa Then
                             LblV_28.Text = Format((RealTimeData(128) / 10), "0.0") + "MPa," + Format(((RealTimeData(128) * 1000) / 10 / 100), "0.0#") + "bar," + Format((((RealTimeData(128) * 1000) / 10) * 0.145), "0.0#") + "psi"
                         Else
                             LblV_28.Text = CStr(RealTimeData(128)) + "kPa," + Format((RealTimeData(128) / 100), "0.0#") + "bar," + Format((RealTimeData(128) * 0.145), "0.0#") + "psi"

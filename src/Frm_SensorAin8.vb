@@ -476,14 +476,14 @@ Public Class Frm_SensorAIN8
         ' Curve_Type as it was.
         Select Case ComboBox1.SelectedIndex - 1
             Case 0
-                Define.Curve_Type = 0
+                Define.Curve_Type = CurveType.温度曲线
             Case 1
                 ' The curve editor is given kPa, matching the kPa units that the ComboBox1 handler
                 ' sets for pressure.
                 Define.PressureUnit = Pressure_Unit.kPa
-                Define.Curve_Type = 1
+                Define.Curve_Type = CurveType.油压曲线
             Case 2
-                Define.Curve_Type = 2
+                Define.Curve_Type = CurveType.液位曲线
             Case 3
                 Define.Curve_Type = 6
 

@@ -32,7 +32,7 @@ Public Class Frm_Sensor_Pipe
             ' when the flag at RWConfigList(BigConfig.调速设置).ConfigList(5) equals 1.
             If frmTagSensorNum = 2 Then
                 If ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(5).IndataValue = 1 Then
-                    If SysSetting.Language = 0 Then
+                    If SysSetting.Language = LanguageType.简体中文 Then
                         GroupBox1.Text = "可编程传感器2(进水压力)"
                         FrmMain.Label1.Text = GroupBox1.Text
                     Else
@@ -109,7 +109,7 @@ Public Class Frm_Sensor_Pipe
         ComboBox2.Items.AddRange(ParaSet.StrList.PressureType)
         ' Panel6 is hidden in the designer and shown only once the unit list is usable.
         Panel6.Visible = True
-        If SysSetting.Language = 0 Then
+        If SysSetting.Language = LanguageType.简体中文 Then
             CheckBox1.Text = "开机返回"
             CheckBox2.Text = "过低开机"
         Else
@@ -134,7 +134,7 @@ Public Class Frm_Sensor_Pipe
             ' Unit index and rated pressure use fixed slots that do not depend on SensorID, so
             ' every sensor page reads and writes the same two values.
             ComboBox4.SelectedIndex = ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue
-            EditConfig_00.CValue = ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(469).IndataValue
+            EditConfig_00.CValue = ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.管网额定压力).IndataValue
             ' Any nonzero stored value checks the box; WriteValue stores only 1 or 0. Setting
             ' Checked also raises CheckedChanged, which enables or disables the matching panel.
             CheckBox1.Checked = Config.ConfigList(OverStEn_Index).IndataValue
@@ -161,7 +161,7 @@ Public Class Frm_Sensor_Pipe
                     ' no name is stored; the default is display text and is saved like any typed
                     ' name.
                     If ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(5).IndataValue = 1 And Trim(Config_string.传感器5字符串) = "" Then
-                        If SysSetting.Language = 0 Then
+                        If SysSetting.Language = LanguageType.简体中文 Then
                             sStr = "进水压力"
                         Else
                             sStr = "Inlet Pressure"
@@ -208,7 +208,7 @@ Public Class Frm_Sensor_Pipe
             Config.ConfigList(CurveType_Index).IndataValue = ComboBox2.SelectedIndex
             Config.ConfigList(Action_Index).IndataValue = ComboBox3.SelectedIndex
             ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue = ComboBox4.SelectedIndex
-            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(469).IndataValue = EditConfig_00.CValue
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.管网额定压力).IndataValue = EditConfig_00.CValue
             Config.ConfigList(OverStEn_Index).IndataValue = IIf(CheckBox1.Checked, 1, 0)
             Config.ConfigList(OverStSetVal_Index).IndataValue = EditConfig_1.CValue
             Config.ConfigList(OverStDelay_Index).IndataValue = EditConfig_2.CValue
@@ -229,9 +229,9 @@ Public Class Frm_Sensor_Pipe
 
             Config = Nothing
 
-            ' Text equal to info_Text(50) is taken as the prompt and stored as an empty name.
+            ' Text equal to the 输入传感器名称 text is taken as the prompt and stored as an empty name.
             ' Anything else is only left-trimmed, so trailing spaces are kept.
-            If TextBox1.Text <> ParaSet.StrList.info_Text(50) Then
+            If TextBox1.Text <> ParaSet.StrList.info_Text(ParaSet.info_Text.输入传感器名称) Then
                 sStr = LTrim(TextBox1.Text)
                 ' Assigning the text raises TextChanged, which applies the length check again.
                 TextBox1.Text = sStr
@@ -307,14 +307,14 @@ Public Class Frm_Sensor_Pipe
     End Sub
     Private Sub TextBox1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox1.MouseClick
         ' Clicking clears the prompt so the user types into an empty black box.
-        If TextBox1.Text = ParaSet.StrList.info_Text(50) Then
+        If TextBox1.Text = ParaSet.StrList.info_Text(ParaSet.info_Text.输入传感器名称) Then
             TextBox1.Text = ""
             TextBox1.ForeColor = Color.Black
         End If
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        If TextBox1.Text <> ParaSet.StrList.info_Text(50) Then
+        If TextBox1.Text <> ParaSet.StrList.info_Text(ParaSet.info_Text.输入传感器名称) Then
             ' The prompt itself is exempt from the 20 limit passed to ChkTxtMaxByte.
             ChkTxtMaxByte(TextBox1, 20)
         End If
@@ -337,7 +337,7 @@ Public Class Frm_Sensor_Pipe
         End If
         ' These shared values are set before ShowDialog so they are in place when the curve dialog
         ' opens.
-        Curve_Type = 5
+        Curve_Type = CurveType.水压曲线
         Curve_CommBox = ComboBox2
         Curve_Caption = Me.Text
         Frm_curve.ShowDialog()

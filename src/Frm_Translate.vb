@@ -51,7 +51,7 @@ Public Class Frm_Translate
 
     '写入控制器: 新的字符与写配置时一样先经第12, 13步写入, 然后第14步写字符串
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If ComStyle <> 0 Then
+        If ComStyle <> ComType.USB Then
             MsgBox(Info(info_Text.仅当端口通过USB连接时可用), MsgBoxStyle.Exclamation, Info(info_Text.提示))
             Exit Sub
         End If

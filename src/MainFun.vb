@@ -8,7 +8,7 @@ Module MainFun
         Dim k, kk, m, mm, n, nn As Integer
 
         ' IIf only ever yields 2 or 1, so any setting other than 2 means one stop bit.
-        If SysSetting.StopBit <> COM.StopBits Then COM.StopBits = IIf(SysSetting.StopBit = 2, 2, 1)
+        If SysSetting.StopBit <> COM.StopBits Then COM.StopBits = IIf(SysSetting.StopBit = 2, IO.Ports.StopBits.Two, IO.Ports.StopBits.One)
         ' WorkNum advances once per call, and each Case is one step of the cycle. Setting WorkNum
         ' = 0 on a failure makes the next call run Case 1, which clears every pending command and
         ' reopens the port.
@@ -51,9 +51,9 @@ Module MainFun
                     ' The text resource name depends on the language: 0 adds "_C", 2 adds "_F",
                     ' and any other value adds "_E".
                     Select Case SysSetting.Language
-                        Case 0
+                        Case LanguageType.简体中文
                             Str = ModeName & "_C"
-                        Case 2
+                        Case LanguageType.繁体中文
                             Str = ModeName & "_F"
                         Case Else
                             Str = ModeName & "_E"
@@ -276,7 +276,7 @@ Module MainFun
                 ' The flag is cleared before the read. A failure resets the cycle, and step 1 sets
                 ' the flag again.
                 ComCmd.ReadUcode = False
-                If Not ReadWriteData(SysSetting.ModAddr, &H3, 20000, 4, 0) Then
+                If Not ReadWriteData(SysSetting.ModAddr, &H3, ZK.ChineseUcode_Addr, 4, 0) Then
                     WorkNum = 0
                     Exit Sub
                 Else
@@ -293,7 +293,7 @@ Module MainFun
                         ' The four counts just read sit at 20000 (&H4E20) to 20003, so the
                         ' characters start at &H4E24 = 20004. The read length is the sum of the
                         ' four counts, and the groups follow each other in InData in that order.
-                        If Not ReadWriteData(SysSetting.ModAddr, &H3, &H4E24, ZK.ZK_Num_HZ + ZK.ZK_Num_OHZ + ZK.ZK_Num_OASC + ZK.ZK_Num_Label, 0) Then
+                        If Not ReadWriteData(SysSetting.ModAddr, &H3, ZK.ChineseUcode_Addr + 4, ZK.ZK_Num_HZ + ZK.ZK_Num_OHZ + ZK.ZK_Num_OASC + ZK.ZK_Num_Label, 0) Then
                             WorkNum = 0
                             Exit Sub
                         Else
@@ -370,48 +370,48 @@ Module MainFun
         ' Seven single registers are read from configuration block 9, at offsets 1, 52, 95, 142,
         ' 185, 357 and 400. Each value goes into ConfigList at the same index, and a failed read
         ' leaves that entry unchanged.
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 1, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + Config_Sensor.传感器1类型, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(1).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器1类型).ModValue = InData(0)
             getSensorType = True
         End If
         ' Each read reassigns getSensorType, so the value returned is the result of the final read
         ' at offset 400.
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 52, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + Config_Sensor.传感器2类型, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(52).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器2类型).ModValue = InData(0)
             getSensorType = True
         End If
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 95, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + Config_Sensor.传感器3类型, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(95).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器3类型).ModValue = InData(0)
             getSensorType = True
         End If
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 142, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + Config_Sensor.传感器4类型, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(142).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器4类型).ModValue = InData(0)
             getSensorType = True
         End If
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 185, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + Config_Sensor.传感器5类型, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(185).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器5类型).ModValue = InData(0)
             getSensorType = True
         End If
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 357, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + Config_Sensor.传感器9类型, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(357).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器9类型).ModValue = InData(0)
             getSensorType = True
         End If
-        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + 400, 1, 0) Then
+        If Not ReadWriteData(SysSetting.ModAddr, &H3, ContrConfig.RWConfigList(BigConfig.传感器设置).Addr + Config_Sensor.传感器10类型, 1, 0) Then
             getSensorType = False
         Else
-            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(400).ModValue = InData(0)
+            ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器10类型).ModValue = InData(0)
             getSensorType = True
         End If
     End Function

@@ -101,7 +101,7 @@ Module RWWords
         For i = 0 To TextPos.GetLength(0) - 1
             If HasText(ContrConfig, i) Then Bytes(i) = TextToBytes(s.GetType.GetField(TextPos(i, 0)).GetValue(s))
         Next
-        If NewWord <> "" And ComStyle <> 0 Then
+        If NewWord <> "" And ComStyle <> ComType.USB Then
             MsgBox(Info(info_Text.用户自定标签中存在以下新的字符_您可以通过USB连接后写入_或者您选择其它字符代替) & vbCrLf & NewWord, MsgBoxStyle.Exclamation, Info(info_Text.字符不存在_请选用其它字符))
             NewWord = ""
             CancelFlag = True

@@ -9,7 +9,7 @@ Public Class CalibrateTests
     ' 电池1 reading 12.5, date 2025-06-30.
     Private Function OpenPage(ByVal kind As UShort, ByVal reading As UShort) As Frm_Calibrate_FPC915
         ControllerStandIn.Reset()
-        ComStyle = 0 : Com_Err = False : SysSetting.ModAddr = 1 : OperatePower = 1
+        ComStyle = ComType.USB : Com_Err = False : SysSetting.ModAddr = 1 : OperatePower = 1
         ComCmd = New Define.Cmd
         JZSJData = Nothing
         ContrConfig = New Controller("FPC915", "FPC915_C")

@@ -14,7 +14,7 @@ Public Class DialogTests
 
     Sub New()
         ControllerStandIn.Reset()
-        ComStyle = 0 : Com_Err = False : SysSetting.ModAddr = 1 : OperatePower = 0
+        ComStyle = ComType.USB : Com_Err = False : SysSetting.ModAddr = 1 : OperatePower = 0
         ComCmd = New Define.Cmd
         CancelFlag = False
         ContrConfig = New Controller("FPC915", "FPC915_C")

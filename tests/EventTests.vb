@@ -8,7 +8,7 @@ Public Class EventTests
     ' item 0, or pressure 1000 + k; dated 2025-06-30 10:mm:ss with k = mm * 60 + ss.
     Private Sub PutLog(ByVal log As Integer, ByVal count As Integer, ByVal pointer As Integer, Optional ByVal typ As Integer = 0)
         ControllerStandIn.Reset()
-        ComStyle = 0 : Com_Err = False : SysSetting.ModAddr = 1
+        ComStyle = ComType.USB : Com_Err = False : SysSetting.ModAddr = 1
         ComCmd = New Define.Cmd
         ContrConfig = New Controller("FPC915", "FPC915_C")
         ContrMonitor = New Controller("FPC915", "FPC915_C")
@@ -99,7 +99,7 @@ Public Class EventTests
         ControllerStandIn.Registers(10002) = &H146    'items 70, 81, 82: alarms 86, 97, 98
         ControllerStandIn.Registers(10006) = &H151
         ControllerStandIn.Registers(10010) = &H152
-        SysSetting.Language = 0
+        SysSetting.Language = LanguageType.简体中文
         ContrMonitor.RWConfigList(BigConfig.AIN8设置).ConfigList(Config_SensorAIN8.传感器2字符串1).ModValue = &H5332    '"S2"
         ContrMonitor.RWConfigList(BigConfig.AIN8设置).ConfigList(Config_SensorAIN8.传感器5字符串1).ModValue = &H5335
         Dim f As Frm_Event = ReadEvents()

@@ -6,7 +6,7 @@ Public Class LinkTests
     Sub New()
         ControllerStandIn.Reset()
         ControllerStandIn.OverSerial = False
-        ComStyle = 0
+        ComStyle = ComType.USB
         Com_Err = False
         WorkNum = 0
         SysSetting.ModAddr = 1

@@ -5,7 +5,7 @@
 Public Class ModelTests
     Private Sub Connect()
         ControllerStandIn.Reset()
-        ComStyle = 0 : Com_Err = False : SysSetting.ModAddr = 1
+        ComStyle = ComType.USB : Com_Err = False : SysSetting.ModAddr = 1
         ComCmd = New Define.Cmd
         BitData = New UInt16(47) {}
         RealTimeData = New UInt16(245) {}

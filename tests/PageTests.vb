@@ -8,7 +8,7 @@ Public Class PageTests
     Sub New()
         fr.Close()      'the last test's page; a dialog would toggle it too
         ControllerStandIn.Reset()
-        ComStyle = 0 : Com_Err = False : SysSetting.ModAddr = 1 : SysSetting.Language = 0
+        ComStyle = ComType.USB : Com_Err = False : SysSetting.ModAddr = 1 : SysSetting.Language = LanguageType.简体中文
         NewCtrl = False
         ContrConfig = New Controller("FPC915", "FPC915_C")
     End Sub

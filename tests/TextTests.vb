@@ -9,7 +9,7 @@ Public Class TextTests
 
     Sub New()
         ControllerStandIn.Reset()
-        ComStyle = 0 : Com_Err = False : SysSetting.ModAddr = 1 : OperatePower = 1
+        ComStyle = ComType.USB : Com_Err = False : SysSetting.ModAddr = 1 : OperatePower = 1
         ComCmd = New Define.Cmd
         CancelFlag = False
         ControllerStandIn.Registers(20000) = 2
@@ -136,7 +136,7 @@ Public Class TextTests
 
     <Fact>
     Public Sub NewCharacterCannotBeAddedOverSerial()
-        ComStyle = 1
+        ComStyle = ComType.Com
         Config_string.AIN8传感器1字符串 = "油"
         Set_Config_string_Position()
         Application.DoEvents()
