@@ -31,7 +31,7 @@ Module Common
         ElseIf Not c.GetType Is GetType(Panel) And Not c.GetType Is GetType(TextBox) And Not c.GetType Is GetType(ComboBox) And Not c.GetType Is GetType(TrackBar) And Not c.GetType Is GetType(NumericUpDown) And Not c.GetType Is GetType(PictureBox) Then
             If c.GetType Is GetType(GroupBox) Then
                 ' A GroupBox with an empty caption stays without one.
-                If CType(c, GroupBox).Text <> "" Then
+                If c.Text <> "" Then
                     If DicF.ContainsKey(c.Name) Then
                         c.Text = DicF(Trim(c.Name))
                     End If
@@ -133,27 +133,19 @@ Module Common
     Public Function ReadWritePic(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As Integer, Optional ByVal ByteNum As String = "0", Optional ByVal startProgressBar As Integer = -1, Optional ByVal endProgressBar As Integer = -1) As Boolean
 
         Dim SendInfo() As Byte
-        Dim SndLeng As UShort
-        Dim RcvLeng As UShort
         Dim Judge As Boolean
         Dim ReTryNum As Byte
-        Dim ErrorCount As Byte
         Dim k As UShort
         Dim ptr As UShort
         Dim everyClock As UShort
         Dim oneClock As UShort
-        Dim AllLeng As Integer
-        Dim StartValue As Short
+        Dim ChunkCount As Short
 
         debugPrint("#######开机界面操作")
-        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWritePic停止位" & COM.StopBits & " 功能码" & FunNum & "起始地址" & vbTab & StartAddr & "长度" & DataLeng & "内容" & ByteNum)
+        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWritePic停止位" & COM.StopBits & " 功能码" & FunNum & "起始地址" & vbTab & StartAddr & "长度" & DataLeng & "内容" & ByteNum)
         ReDim SendInfo(0)
-        SndLeng = 0
         ReTryNum = 3
-        ErrorCount = 3
-        RcvLeng = 0
         ptr = 0
-        AllLeng = DataLeng
         On Error GoTo L10
         Com_Hold = True
         oneClock = 48
@@ -161,7 +153,7 @@ Module Common
         If startProgressBar <> -1 Then
             ' Number of chunks, used to spread the progress bar. Example: 100 bytes gives 3 chunks
             ' (48, 48, 4).
-            StartValue = IIf(DataLeng <= oneClock, 1, Math.Ceiling(DataLeng / oneClock))
+            ChunkCount = IIf(DataLeng <= oneClock, 1, Math.Ceiling(DataLeng / oneClock))
         End If
 
 
@@ -235,7 +227,7 @@ l2:
             SendInfo(7 + everyClock) = CRCL
             SendInfo(8 + everyClock) = CRCH
         End If
-        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWritePic发送数据" & vbTab & ByteArray2HexString(SendInfo))
+        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWritePic发送数据" & vbTab & ByteArray2HexString(SendInfo))
 
         If ComStyle = ComType.USB Then
             If USB_HID.WriteReport(SendInfo) = 0 Then
@@ -290,7 +282,7 @@ l2:
             End If
         End If
 
-        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData收到数据" & vbTab & ByteArray2HexString(SendInfo))
+        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWriteData收到数据" & vbTab & ByteArray2HexString(SendInfo))
         CRCH = &HFF
         CRCL = &HFF
         For k = 0 To SendInfo.Length - 3
@@ -310,7 +302,7 @@ l2:
 
         If startProgressBar <> -1 Then
             ' Example: range 10 to 50 over 3 chunks sets 23, 36 and then 50.
-            ProgressBar.Value = startProgressBar + Math.Floor((ptr \ oneClock + 1) * (endProgressBar - startProgressBar) / StartValue)
+            ProgressBar.Value = startProgressBar + Math.Floor((ptr \ oneClock + 1) * (endProgressBar - startProgressBar) / ChunkCount)
         End If
 
         If DataLeng > oneClock Then
@@ -322,9 +314,7 @@ l2:
 L10:
         If Not Judge Then
             ComData_Err = True
-            ComData_Err = True
         Else
-            ComData_Err = False
             ComData_Err = False
         End If
         Com_Hold = False
@@ -343,18 +333,18 @@ L10:
         Dim RcvLeng As UShort
         Dim Judge As Boolean
         Dim ReTryNum As Byte
-        Dim ErrorCount As Byte
+        Dim DataOffset As Byte
         Dim i As UShort, k As UShort
         Dim ptr As UShort
         Dim everyClock As UShort
 
         debugPrint("#############880 波特率" & COM.BaudRate)
-        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData停止位" & COM.StopBits & " 功能码" & FunNum & "起始地址" & vbTab & CStr(StartAddr) & "长度" & CStr(DataLeng))
+        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWriteData停止位" & COM.StopBits & " 功能码" & FunNum & "起始地址" & vbTab & CStr(StartAddr) & "长度" & CStr(DataLeng))
 
         ptr = 0
         SndLeng = 0
         ReTryNum = 3
-        ErrorCount = 3
+        DataOffset = 3
         RcvLeng = 0
         On Error GoTo L10
         Com_Hold = True
@@ -397,18 +387,18 @@ l2:
                 ' offset 3. Example: 10 registers give a 25-byte reply.
                 ByteNum = i * 2 + 5
                 SndLeng = ByteNum - 5
-                ErrorCount = 3
+                DataOffset = 3
             ElseIf FunNum = 5 Then
                 ' Function 5 and 6 replies are 8 bytes long, on retries too. One word is taken from
                 ' offset 4 for function 5 and from offset 3 for function 6.
                 ByteNum = 8
                 SndLeng = ByteNum - 6
-                ErrorCount = 4
+                DataOffset = 4
                 ReDim InData(SndLeng - 1)
             ElseIf FunNum = 6 Then
                 ByteNum = 8
                 SndLeng = ByteNum - 6
-                ErrorCount = 3
+                DataOffset = 3
                 ReDim InData(SndLeng - 1)
             End If
 
@@ -417,10 +407,10 @@ l2:
             ' function's data starts at offset 3.
             If FunNum = 12 Then
                 SndLeng = ByteNum - 4
-                ErrorCount = 2
+                DataOffset = 2
             Else
                 SndLeng = ByteNum - 5
-                ErrorCount = 3
+                DataOffset = 3
 
             End If
         End If
@@ -442,11 +432,11 @@ l2:
         Calc_CRC(SendInfo(5))
         SendInfo(6) = CRCL
         SendInfo(7) = CRCH
-        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData" & IIf(ComStyle = ComType.USB, "USB", "COM") & "发送数据" & vbTab & ByteArray2HexString(SendInfo))
+        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWriteData" & IIf(ComStyle = ComType.USB, "USB", "COM") & "发送数据" & vbTab & ByteArray2HexString(SendInfo))
 
         If ComStyle = ComType.USB Then
             If USB_HID.WriteReport(SendInfo) = 0 Then
-                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteDataUSB发送数据失败")
+                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWriteDataUSB发送数据失败")
                 GoTo L10
             End If
         Else
@@ -477,7 +467,7 @@ l2:
                 Application.DoEvents()
             Loop
             If Not Tmr_Rxd_Flag Then
-                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "数据失败Usb超时接收")
+                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "数据失败Usb超时接收")
             End If
             Tmr_Rxd.Enabled = False
         Else
@@ -493,7 +483,7 @@ l2:
                 Application.DoEvents()
             Loop
             If Not Tmr_Rxd_Flag Then
-                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "数据失败Com口没有回数据")
+                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "数据失败Com口没有回数据")
             End If
             Tmr_Rxd.Enabled = False
             COM.Read(SendInfo, 0, ByteNum)
@@ -501,10 +491,10 @@ l2:
             COM.DiscardInBuffer()
         End If
 
-        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData收到数据" & vbTab & ByteArray2HexString(SendInfo))
+        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWriteData收到数据" & vbTab & ByteArray2HexString(SendInfo))
         ' ReTryNum is set once per call, so the three attempts are shared by all chunks.
         If ReTryNum < 3 Then
-            debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData的ReTryNum值是" & CStr(ReTryNum))
+            debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWriteData的ReTryNum值是" & CStr(ReTryNum))
         End If
         '-------------计算校验
         CRCH = &HFF
@@ -515,17 +505,17 @@ l2:
         Next
         If SendInfo(ByteNum - 2) = CRCL And SendInfo(ByteNum - 1) = CRCH Then
             For k = 0 To SndLeng - 1 Step 2
-                InData(RcvLeng + (k \ 2) + ptr) = SendInfo(k + ErrorCount)
-                InData(RcvLeng + (k \ 2) + ptr) = (InData(RcvLeng + (k \ 2) + ptr) << 8) + SendInfo(k + ErrorCount + 1)
+                InData(RcvLeng + (k \ 2) + ptr) = SendInfo(k + DataOffset)
+                InData(RcvLeng + (k \ 2) + ptr) = (InData(RcvLeng + (k \ 2) + ptr) << 8) + SendInfo(k + DataOffset + 1)
             Next
 
             Judge = True
         End If
 
         If Judge = True Then
-            debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "校验成功")
+            debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "校验成功")
         Else
-            debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "校验失败#######################################################################################################################")
+            debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "校验失败#######################################################################################################################")
         End If
         If Not Judge Then
             ReTryNum = ReTryNum - 1
@@ -770,7 +760,7 @@ L10:
     ''' </summary>
     Public Function BitDataN(ByVal D As UShort, ByVal d1 As UShort) As Boolean
         'd从0~15，表示建值中的第几编号的位
-        Return IIf(((D >> (d1 And &HF)) And &H1) = 1, True, False)
+        Return ((D >> (d1 And &HF)) And &H1) = 1
     End Function
     Public Sub DigitalDisplayN(ByRef Pbox As PictureBox, ByVal Bit As UShort, ByVal bit1 As UShort)
         If BitDataN(Bit, bit1) Then
@@ -898,7 +888,7 @@ L1:
             ' whole when stored in a Short.
             hours = Int(value Mod 86400) \ 3600
             min = Int((value Mod 86400) Mod 3600) \ 60
-            sec1 = (((value Mod 86400 Mod 3600) Mod 60))
+            sec1 = (value Mod 86400 Mod 3600) Mod 60
             Dim hourStr As String = IIf(hours = 0, "", hours & "h ")
             Dim minStr As String = IIf(min = 0, "", min & "min ")
             Dim secStr As String = IIf(sec1 = 0, "", sec1 & "s ")
@@ -920,13 +910,13 @@ L1:
             Try
                 '文件超过512K日志换行
                 If FileLen(sFile1) > 512 * 1024 Then
-                    FileCopy(sFile1, sFile1 + Format(Now, "yyyyMMddHHmmss").ToString & ".txt")
+                    FileCopy(sFile1, sFile1 + Format(Now, "yyyyMMddHHmmss") & ".txt")
                     System.IO.File.Create(sFile1).Close()
                 End If
                 System.IO.File.AppendAllText(sFile1, msg + vbCrLf)
                 If System.IO.File.Exists(sFile) Then
                     If FileLen(sFile) > 512 * 1024 Then
-                        FileCopy(sFile, sFile + Format(Now, "yyyyMMddHHmmss").ToString & ".txt")
+                        FileCopy(sFile, sFile + Format(Now, "yyyyMMddHHmmss") & ".txt")
                         System.IO.File.Create(sFile).Close()
                     End If
                     System.IO.File.AppendAllText(sFile, msg + vbCrLf)
@@ -945,7 +935,7 @@ L1:
                     ' Above 512 KB the log is copied to Log.txt plus a yyyyMMddHHmmss stamp and
                     ' ".txt", then emptied.
                     If FileLen(sFile) > 512 * 1024 Then
-                        FileCopy(sFile, sFile + Format(Now, "yyyyMMddHHmmss").ToString & ".txt")
+                        FileCopy(sFile, sFile + Format(Now, "yyyyMMddHHmmss") & ".txt")
                         System.IO.File.Create(sFile).Close()
                     End If
                     System.IO.File.AppendAllText(sFile, msg + vbCrLf)

@@ -582,8 +582,8 @@ Public Class Controller
             Dim date_str As String
             For i = 0 To EventNumber * 4 - 1 Step 4
                 Define.PressEventRecord(n).EventData = Define.InData(i)
-                date_str = "20" & Right(Format((Define.InData(i + 1) >> 8), "00"), 2) & "-" + Right(Format((Define.InData(i + 1) Mod 256), "00"), 2) + "-" & Right(Format((Define.InData(i + 2) >> 8), "00"), 2)
-                Define.PressEventRecord(n).EventTime = date_str & " " & Format((Define.InData(i + 2) Mod 256), "00") + ":" + Format((Define.InData(i + 3) >> 8), "00") + ":" + Format((Define.InData(i + 3) Mod 256), "00")
+                date_str = "20" & Right(Format(Define.InData(i + 1) >> 8, "00"), 2) & "-" + Right(Format(Define.InData(i + 1) Mod 256, "00"), 2) + "-" & Right(Format(Define.InData(i + 2) >> 8, "00"), 2)
+                Define.PressEventRecord(n).EventTime = date_str & " " & Format(Define.InData(i + 2) Mod 256, "00") + ":" + Format(Define.InData(i + 3) >> 8, "00") + ":" + Format(Define.InData(i + 3) Mod 256, "00")
                 n = n + 1
             Next
 

@@ -26,7 +26,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 ElseIf RealTimeData(93) = &H7FFE Then
                     LblV_11.Text = "####" & " r/min "
                 Else
-                    LblV_11.Text = CType(RealTimeData(93), UInt32) & " r/min "
+                    LblV_11.Text = RealTimeData(93) & " r/min "
                 End If
                 If RealTimeData(95) = &H7FFF Then
                     LblV_12.Text = "++++" & " V" '充电机电压
@@ -55,7 +55,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 ElseIf RealTimeData(99) = &H7FFE Then
                     LblV_15.Text = "####" & " %"
                 Else
-                    LblV_15.Text = CType(RealTimeData(99), UInt32) & " %"
+                    LblV_15.Text = RealTimeData(99) & " %"
                 End If
                 If ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器1类型).ModValue = 0 Then
                     LblC_210.Enabled = False
@@ -69,7 +69,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                     Else
                         ' The Fahrenheit value is 32 + C * 1.8 with no decimals, so 90 gives
                         ' 194°F.
-                        LblV_210.Text = CType(Cint16(RealTimeData(101)), Int32) & "°C," & Format(32 + Cint16(RealTimeData(101)) * 1.8, "###") & "°F"
+                        LblV_210.Text = Cint16(RealTimeData(101)) & "°C," & Format(32 + Cint16(RealTimeData(101)) * 1.8, "###") & "°F"
                     End If
                     LblC_210.Enabled = True
                     LblV_210.Enabled = True
@@ -88,7 +88,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                     ElseIf RealTimeData(103) = &H7FFE Then
                         LblV_21.Text = "####°C,####°F"
                     Else
-                        LblV_21.Text = CType(Cint16(RealTimeData(103)), Int32) & "°C," & Format(32 + Cint16(RealTimeData(103)) * 1.8, "###") & "°F"
+                        LblV_21.Text = Cint16(RealTimeData(103)) & "°C," & Format(32 + Cint16(RealTimeData(103)) * 1.8, "###") & "°F"
                     End If
                     LblC_21.Enabled = True
                     LblV_21.Enabled = True
@@ -100,7 +100,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                     Else
                         ' kPa is printed as is, bar is kPa / 100 and psi is kPa * 0.145, so 250
                         ' gives "250kPa,2.50bar,36.25psi".
-                        LblV_21.Text = CType(RealTimeData(103), UInt32) & "kPa," & Format(RealTimeData(103) / 100, "0.00") & "bar," & Format(RealTimeData(103) * 0.145, "0.00") & "psi"
+                        LblV_21.Text = RealTimeData(103) & "kPa," & Format(RealTimeData(103) / 100, "0.00") & "bar," & Format(RealTimeData(103) * 0.145, "0.00") & "psi"
                     End If
                     LblC_21.Enabled = True
                     LblV_21.Enabled = True
@@ -110,7 +110,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                     ElseIf RealTimeData(103) = &H7FFE Then
                         LblV_21.Text = "####%"
                     Else
-                        LblV_21.Text = CType(Cint16(RealTimeData(103)), Int32) & "%"
+                        LblV_21.Text = Cint16(RealTimeData(103)) & "%"
                     End If
                     LblC_21.Enabled = True
                     LblV_21.Enabled = True
@@ -127,7 +127,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                     ElseIf RealTimeData(105) = &H7FFE Then
                         LblV_22.Text = "####kPa,####bar,####psi"
                     Else
-                        LblV_22.Text = CType(RealTimeData(105), UInt32) & "kPa," & Format(RealTimeData(105) / 100, "0.00") & "bar," & Format(RealTimeData(105) * 0.145, "0.00") & "psi"
+                        LblV_22.Text = RealTimeData(105) & "kPa," & Format(RealTimeData(105) / 100, "0.00") & "bar," & Format(RealTimeData(105) * 0.145, "0.00") & "psi"
                     End If
                     LblC_22.Enabled = True
                     LblV_22.Enabled = True
@@ -158,7 +158,7 @@ Partial Public Class FPC615_S05_Frm_GensState
 
                 '累计开机
                 LblV_51.Text = Format(RealTimeData(151), "######0:") & Format(RealTimeData(152), "00:") & Format(RealTimeData(153), "00") '累计时间
-                LblV_52.Text = CType(RealTimeData(154), UInt32) '累计次数
+                LblV_52.Text = RealTimeData(154) '累计次数
 
                 '----------------维护倒计时----------------
                 If ContrMonitor.RWConfigList(BigConfig.维护设置).ConfigList(0).ModValue = 0 Then
@@ -227,7 +227,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                         If RealTimeData(142) = 0 Then
                             Label4.Text = StrList.GensState(RealTimeData(141))
                         Else
-                            Label4.Text = StrList.GensState(RealTimeData(141)) & " " & CType(RealTimeData(142), UInt32) & "s"
+                            Label4.Text = StrList.GensState(RealTimeData(141)) & " " & RealTimeData(142) & "s"
                         End If
                 End Select
                 Select Case RealTimeData(143)
@@ -392,7 +392,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 ElseIf RealTimeData(SensorValue) = &H7FFE Then
                     LblV.Text = "####°C,####°F"
                 Else
-                    LblV.Text = CType(Cint16(RealTimeData(SensorValue)), Int32) & "°C," & Format(32 + Cint16(RealTimeData(SensorValue)) * 1.8, "###") & "°F"
+                    LblV.Text = Cint16(RealTimeData(SensorValue)) & "°C," & Format(32 + Cint16(RealTimeData(SensorValue)) * 1.8, "###") & "°F"
                 End If
             ElseIf ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(SensorType).ModValue = 2 Then '压力
                 If RealTimeData(SensorValue) = &H7FFF Then
@@ -400,7 +400,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 ElseIf RealTimeData(SensorValue) = &H7FFE Then
                     LblV.Text = "####kPa,####bar,####psi"
                 Else
-                    LblV.Text = CType(RealTimeData(SensorValue), UInt32) & "kPa," & Format(RealTimeData(SensorValue) / 100, "0.00") & "bar," & Format(RealTimeData(SensorValue) * 0.145, "0.00") & "psi"
+                    LblV.Text = RealTimeData(SensorValue) & "kPa," & Format(RealTimeData(SensorValue) / 100, "0.00") & "bar," & Format(RealTimeData(SensorValue) * 0.145, "0.00") & "psi"
                 End If
             ElseIf ContrMonitor.RWConfigList(BigConfig.传感器设置).ConfigList(SensorType).ModValue = 3 Then '百分比
                 If RealTimeData(SensorValue) = &H7FFF Then
@@ -408,7 +408,7 @@ Partial Public Class FPC615_S05_Frm_GensState
                 ElseIf RealTimeData(SensorValue) = &H7FFE Then
                     LblV.Text = "####%"
                 Else
-                    LblV.Text = CType(RealTimeData(SensorValue), UInt32) & "%"
+                    LblV.Text = RealTimeData(SensorValue) & "%"
                 End If
             End If
         End If

@@ -9,7 +9,6 @@ Public Class FrmMain
     Dim AdjustNode As TreeNode
     Public NetErr As Boolean = False
     Public newControl As Boolean = False
-    Dim i As Long
     Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
@@ -24,7 +23,6 @@ Public Class FrmMain
         '条件检查，无论在哪个页面都进行检查
         If (KeyName = "JZ") Then
             If Me.TreeView1.Nodes(2).LastNode Is AdjustNode Then
-                AdjustNode = Me.TreeView1.Nodes(2).LastNode
                 Me.TreeView1.Nodes(2).LastNode.Remove()
             ElseIf AdjustNode IsNot Nothing Then
                 Me.TreeView1.Nodes(2).Nodes.Add(AdjustNode)
@@ -44,7 +42,7 @@ Public Class FrmMain
     End Sub
 
     Sub InitValue()
-        Dim i As Integer = 0
+        Dim i As Integer
         ChangeLanguage(SysSetting.ModName, True)
 
         TreeView1.Nodes(1).Expand()
@@ -54,7 +52,6 @@ Public Class FrmMain
         RealTimeData = New UInt16(245) {}
         RealAIN8TimeData = New UInt16(15) {}
 
-        i = 0
         ToolStripTextBox3.BeginUpdate()                 'modbusaddress
         For i = 1 To 254
             ToolStripTextBox3.Items.Add(i)
@@ -331,7 +328,7 @@ Public Class FrmMain
         If ToolStripSplitButton1.Items.Count > 0 Then
             If Len(SysSetting.ComName) = 0 Then
                 ToolStripSplitButton1.SelectedIndex = 0
-                PortToolStripMenuItem.DropDownItems(0).[Select]()
+                PortToolStripMenuItem.DropDownItems(0).Select()
 
                 ComStyle = ComType.USB
             Else
@@ -552,11 +549,7 @@ Public Class FrmMain
         SomeConfigString(34) = "AIN8Sensor 7 String=" + Config_string.AIN8传感器7字符串
         SomeConfigString(35) = "AIN8Sensor 8 String=" + Config_string.AIN8传感器8字符串
 
-        If ContrConfig.SaveConfigs(FileName, SomeConfigString) = True Then
-            Return True
-        Else
-            Return False
-        End If
+        Return ContrConfig.SaveConfigs(FileName, SomeConfigString)
     End Function
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         SaveToolStripMenuItem_Click(sender, e)
@@ -564,17 +557,13 @@ Public Class FrmMain
 
     Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
         Dim dlg As New SaveFileDialog()
-        Dim ParaIndex As Integer = 0
-        Dim SectorIndex As Integer = 0
         With dlg
             .FileName = ""
             .Filter = "config.hgm|*.hgm;"
 
             If .ShowDialog = Windows.Forms.DialogResult.OK Then        '判断用户是选择了“取消”还是“确定”按钮
-                Dim TempType As String = fr.Text
                 ToolStripTextBox4.Visible = True
                 ToolStripTextBox4.Text = .FileName
-                ToolStripTextBox4.Visible = True
 
                 If (SaveFile(ToolStripTextBox4.Text)) Then
                     MsgBox(Info(ParaSet.info_Text.文件保存成功), vbExclamation, Info(ParaSet.info_Text.保存))
@@ -588,7 +577,6 @@ Public Class FrmMain
     Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
         Dim Dlg As New OpenFileDialog
         Dim loatFilePath As String
-        Dim TempU16 As UInt16
         Dlg.Filter = "config.hgm|*.hgm;"
 
         If Dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -608,8 +596,7 @@ Public Class FrmMain
                     End If
                 ElseIf (ContrConfig.Name = "FPC915") Then 'max=2
 
-                    TempU16 = ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue
-                    If TempU16 > 2 Then
+                    If ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue > 2 Then
                         ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).IndataValue = ContrConfig.RWConfigList(BigConfig.管网设置).ConfigList(21).InitValue
                     End If
 
@@ -675,8 +662,7 @@ Public Class FrmMain
     End Sub
 
     Public Function GetPage(ByVal WebUrl As String) As String
-        Dim webUrl1 As String = WebUrl
-        Dim ur As New Uri(webUrl1)
+        Dim ur As New Uri(WebUrl)
         Dim reg As String = "soft/shuomingshu/FPC915(.*?).rar""" ' 设置正则表达式和选项
         Dim match As String = "soft/shuomingshu/FPC915"
         Dim regx As New Regex(reg, RegexOptions.Multiline)
@@ -787,7 +773,7 @@ Public Class FrmMain
 
             NewCtrl = True
 
-            ChangeLanguage("FPC615_S05".Replace("-", "_"))
+            ChangeLanguage("FPC615_S05")
 
             SysSetting.ModName = "FPC615_S05"
             ToolStripTextBox4.Text = ""

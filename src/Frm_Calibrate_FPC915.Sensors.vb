@@ -127,7 +127,7 @@ Partial Public Class Frm_Calibrate_FPC915
             Lbl.Text = "x x x"
         Else
             ' "/" always gives a Double, so 123 displays as "12.3" and 5 as "0.5".
-            Lbl.Text = Format((SValue / 10), "#0.0")
+            Lbl.Text = Format(SValue / 10, "#0.0")
         End If
     End Sub
 
@@ -140,9 +140,9 @@ Partial Public Class Frm_Calibrate_FPC915
             Lbl.Text = "x x x"
         Else
             If SType = 2 Then
-                Lbl.Text = Format((SValue / 10), "#0.0")
+                Lbl.Text = Format(SValue / 10, "#0.0")
             Else
-                Lbl.Text = Format((SValue / 10), "#0.0")
+                Lbl.Text = Format(SValue / 10, "#0.0")
             End If
         End If
     End Sub

@@ -45,18 +45,13 @@ Public Class Frm_ECUDisPlay
 
     Private Sub WriteValue()
         Dim _value1 As UShort
-        Dim _checked As Boolean
         Dim ii As UShort
 
         Try
             With ContrConfig.RWConfigList(BigConfig.发动机设置)
-                _value1 = &HFFFF
-                _checked = False
-
                 ' Rebuilding from 0 means bits 10 to 15 of the stored value are always written
                 ' back as 0.
                 _value1 = 0
-                _checked = False
                 For ii = 0 To checkBoxs1.Length - 1
                     If True = checkBoxs1(ii).Checked Then
                         ' Math.Pow returns Double; ten boxes sum to at most 1023, which fits in

@@ -48,7 +48,7 @@ Partial Public Class Frm_GensState
                 Else
                     ' Raw value is in tenths of a volt, for example 2305 gives "230.5 V". The
                     ' "###0.0" pattern always keeps at least "0.0".
-                    LblV_12.Text = Format((RealTimeData(95) / 10), "###0.0") + " V "
+                    LblV_12.Text = Format(RealTimeData(95) / 10, "###0.0") + " V "
                 End If
 
                 If RealTimeData(94) = 32767 Then
@@ -56,7 +56,7 @@ Partial Public Class Frm_GensState
                 ElseIf RealTimeData(94) = 32766 Then
                     LblV_13.Text = "#### V"
                 Else
-                    LblV_13.Text = Format((RealTimeData(94) / 10), "###0.0") + " V"
+                    LblV_13.Text = Format(RealTimeData(94) / 10, "###0.0") + " V"
                 End If
 
                 If RealTimeData(97) = 32767 Then
@@ -64,7 +64,7 @@ Partial Public Class Frm_GensState
                 ElseIf RealTimeData(97) = 32766 Then
                     LblV_14.Text = "#### V"
                 Else
-                    LblV_14.Text = Format((RealTimeData(97) / 10), "###0.0") + " V"
+                    LblV_14.Text = Format(RealTimeData(97) / 10, "###0.0") + " V"
                 End If
 
                 If RealTimeData(99) = 32767 Then
@@ -189,9 +189,9 @@ Partial Public Class Frm_GensState
                             ' In this mode the raw value is in 0.1 MPa steps. Raw*1000/10/100
                             ' comes back to raw, and psi is raw*100*0.145. For example, 15 gives
                             ' "1.5MPa,15.0bar,217.5psi".
-                            LblV_23.Text = Format((RealTimeData(130) / 10), "0.0") + "MPa," + Format(((RealTimeData(130) * 1000) / 10 / 100), "0.0#") + "bar," + Format((((RealTimeData(130) * 1000) / 10) * 0.145), "0.0#") + "psi"
+                            LblV_23.Text = Format(RealTimeData(130) / 10, "0.0") + "MPa," + Format((RealTimeData(130) * 1000) / 10 / 100, "0.0#") + "bar," + Format(((RealTimeData(130) * 1000) / 10) * 0.145, "0.0#") + "psi"
                         Else
-                            LblV_23.Text = CStr(RealTimeData(130)) + "kPa," + Format((RealTimeData(130) / 100), "0.0#") + "bar," + Format((RealTimeData(130) * 0.145), "0.0#") + "psi"
+                            LblV_23.Text = CStr(RealTimeData(130)) + "kPa," + Format(RealTimeData(130) / 100, "0.0#") + "bar," + Format(RealTimeData(130) * 0.145, "0.0#") + "psi"
                         End If
                     End If
                     LblC_23.Enabled = True
@@ -223,9 +223,9 @@ Partial Public Class Frm_GensState
                         End If
                     Else
                         If 压力单位 = Pressure_Unit.MPa Then
-                            LblV_28.Text = Format((RealTimeData(128) / 10), "0.0") + "MPa," + Format(((RealTimeData(128) * 1000) / 10 / 100), "0.0#") + "bar," + Format((((RealTimeData(128) * 1000) / 10) * 0.145), "0.0#") + "psi"
+                            LblV_28.Text = Format(RealTimeData(128) / 10, "0.0") + "MPa," + Format((RealTimeData(128) * 1000) / 10 / 100, "0.0#") + "bar," + Format(((RealTimeData(128) * 1000) / 10) * 0.145, "0.0#") + "psi"
                         Else
-                            LblV_28.Text = CStr(RealTimeData(128)) + "kPa," + Format((RealTimeData(128) / 100), "0.0#") + "bar," + Format((RealTimeData(128) * 0.145), "0.0#") + "psi"
+                            LblV_28.Text = CStr(RealTimeData(128)) + "kPa," + Format(RealTimeData(128) / 100, "0.0#") + "bar," + Format(RealTimeData(128) * 0.145, "0.0#") + "psi"
                         End If
                     End If
                     LblC_28.Enabled = True
@@ -317,7 +317,7 @@ Partial Public Class Frm_GensState
                     Else
                         ' Raw value is in tenths of a litre per hour, for example 125 gives "12.5
                         ' L/h".
-                        LblV_39.Text = Format((RealTimeData(122) / 10), "#######0.0") + " L/h"
+                        LblV_39.Text = Format(RealTimeData(122) / 10, "#######0.0") + " L/h"
                     End If
 
                     ' This is the 32-bit version of the sentinel pair. Int32.MaxValue and one less

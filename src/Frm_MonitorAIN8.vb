@@ -7,7 +7,6 @@ Public Class Frm_MonitorAIN8
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
         ComCmd.RModeConfig = True
-        Timer1.Enabled = False
         ' On any communication error, or when RealTimeData(170) is below 39, every reading shows
         ' "---" and the names go back to their defaults. This differs from the "- - -" shown for
         ' an unconfigured channel.
@@ -113,7 +112,7 @@ Public Class Frm_MonitorAIN8
                         LblV.Text = "####°C,####°F"
                     Else
                         ' °F is 32 + °C × 1.8, formatted "###"; for example, 25 °C gives 77 °F.
-                        LblV.Text = CInt(Cint16(RealAIN8TimeData(SensorValue))) & "°C," & Format(32 + Cint16(RealAIN8TimeData(SensorValue)) * 1.8, "###") & "°F"
+                        LblV.Text = Cint16(RealAIN8TimeData(SensorValue)) & "°C," & Format(32 + Cint16(RealAIN8TimeData(SensorValue)) * 1.8, "###") & "°F"
                     End If
                 Case 2
                     If RealAIN8TimeData(SensorValue) = &H7FFF Then
@@ -123,7 +122,7 @@ Public Class Frm_MonitorAIN8
                     Else
                         ' The raw value is kPa, bar is kPa / 100 and psi is kPa × 0.145; for
                         ' example, 250 gives 2.50 bar and 36.25 psi.
-                        LblV.Text = CType(RealAIN8TimeData(SensorValue), UInt32) & "kPa," & Format((RealAIN8TimeData(SensorValue)) / 100, "0.00") & "bar," & Format((RealAIN8TimeData(SensorValue)) * 0.145, "0.00") & "psi"
+                        LblV.Text = RealAIN8TimeData(SensorValue) & "kPa," & Format(RealAIN8TimeData(SensorValue) / 100, "0.00") & "bar," & Format(RealAIN8TimeData(SensorValue) * 0.145, "0.00") & "psi"
                     End If
                 Case 3
                     If RealAIN8TimeData(SensorValue) = &H7FFF Then

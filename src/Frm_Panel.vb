@@ -41,8 +41,6 @@ Public Class Frm_Panel
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As System.EventArgs) Handles Timer1.Tick
-        Dim Int1, Int2 As UInt16
-
 
         If (Define.ComData_Err Or Define.Com_Err) Then
             ' Disabling Panel1 blocks clicks on the button areas, so no command is set while data
@@ -76,7 +74,7 @@ Public Class Frm_Panel
                         LblC_73.Visible = True
                         LblV_73.Visible = True
                     End If
-                    LblV_73.Text = CUInt(Define.RealTimeData(142)) & " s"
+                    LblV_73.Text = Define.RealTimeData(142) & " s"
             End Select
 
             LblV_72.Text = ParaSet.StrList.RemoteStartState(Define.RealTimeData(143))

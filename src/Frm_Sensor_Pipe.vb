@@ -346,7 +346,6 @@ Public Class Frm_Sensor_Pipe
 
     Private Sub ComboBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         Dim L1, L2 As Long
-        Dim f, f1 As Double
         ' Skips the rescale until Load has finished.
         If isLoad = False Then Exit Sub '不能在次事件中其它的事件
         ' Index 1 switches to MPa; every other index, Bar included, takes the kPa branch.
@@ -411,7 +410,6 @@ Public Class Frm_Sensor_Pipe
             EditConfig_9.CNumIncrement = 0.1
             EditConfig_9.CNumPoint = 1
             EditConfig_9.CValue = L1
-            f = EditConfig_1.CValue
 
             ' Display text is rebuilt here in the same MPa format as the CValueChange handler.
             EditConfig_00.CView = Format(EditConfig_00.CValue / 10, "0.0") & "MPa(" & Format(EditConfig_00.CValue * 14.5, "0") & "Psi)"
@@ -481,7 +479,6 @@ Public Class Frm_Sensor_Pipe
             EditConfig_9.CNumIncrement = 1
             EditConfig_9.CNumPoint = 0
             EditConfig_9.CValue = L1
-            f1 = EditConfig_1.CValue
 
             ' Display text is rebuilt here in the same kPa format as the CValueChange handler.
             EditConfig_00.CView = EditConfig_00.CValue & "kPa(" & Format(EditConfig_00.CValue * 0.145, "0.00") & "Psi)"

@@ -38,7 +38,7 @@ Public Class Frm_SpeedAdjust
             EditConfig_15.CValue = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(21).IndataValue
             EditConfig_16.CValue = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(19).IndataValue
             ' Only a stored 1 checks the box. Any other value leaves it unchecked.
-            CheckBox4.Checked = IIf(ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(2).IndataValue = 1, True, False)
+            CheckBox4.Checked = ContrConfig.RWConfigList(BigConfig.调速设置).ConfigList(2).IndataValue = 1
 
         Catch ex As Exception
             ReadFailed = True
@@ -87,16 +87,16 @@ Public Class Frm_SpeedAdjust
 
         ' The raw value is hundredths, matching EditConfig_3's scale of 100, so a raw 125 shows as
         ' "1.25".
-        Lbl_3.Text = Format((Cfg.ConfigList(25).ModValue / 100), "0.00")
+        Lbl_3.Text = Format(Cfg.ConfigList(25).ModValue / 100, "0.00")
         Lbl_4.Text = Cfg.ConfigList(23).ModValue & "%"
-        Lbl_5.Text = Format((Cfg.ConfigList(24).ModValue / 100), "0.00") & "s"
+        Lbl_5.Text = Format(Cfg.ConfigList(24).ModValue / 100, "0.00") & "s"
         ' The raw value is tenths, so a raw 35 shows as "3.5%". Lbl_16 uses the same scale.
-        Lbl_6.Text = Format((Cfg.ConfigList(22).ModValue / 10), "0.0") & "%"
+        Lbl_6.Text = Format(Cfg.ConfigList(22).ModValue / 10, "0.0") & "%"
 
         ' Gain and stability have a scale of 1, so the raw value is shown as it is.
         Lbl_14.Text = Cfg.ConfigList(20).ModValue
         Lbl_15.Text = Cfg.ConfigList(21).ModValue
-        Lbl_16.Text = Format((Cfg.ConfigList(19).ModValue / 10), "0.0") & "%"
+        Lbl_16.Text = Format(Cfg.ConfigList(19).ModValue / 10, "0.0") & "%"
 
         Cfg = Nothing
     End Sub

@@ -1,11 +1,7 @@
 Module MainFun
     Sub MainWork()
         Dim Str, ModeName As String
-        Dim i, j, ii, jj As Integer
-        Dim Data As String
-        Dim dd, bb As Integer
-        Dim ua, ub As Byte
-        Dim k, kk, m, mm, n, nn As Integer
+        Dim i As Integer
 
         ' IIf only ever yields 2 or 1, so any setting other than 2 means one stop bit.
         If SysSetting.StopBit <> COM.StopBits Then COM.StopBits = IIf(SysSetting.StopBit = 2, IO.Ports.StopBits.Two, IO.Ports.StopBits.One)
@@ -73,9 +69,7 @@ Module MainFun
                         If Not ContrMonitor.RWConfigList(BigConfig.调速设置).ReadModValue() Then
                             WorkNum = 0
                             Exit Sub
-                        Else
                         End If
-                    Else
                     End If
 
                 End If
@@ -91,12 +85,12 @@ Module MainFun
                     ' Function 5 writes a single coil at address RemoteControl - 1. While
                     ' RemoteContorlFlag is 0 the value sent is 0, and after that it is &HFF00,
                     ' which means coil on in Modbus.
-                    If Not ReadWriteData(SysSetting.ModAddr, &H5, CInt(ComCmd.RemoteControl - 1), 0, 0) Then
+                    If Not ReadWriteData(SysSetting.ModAddr, &H5, ComCmd.RemoteControl - 1, 0, 0) Then
                         WorkNum = 0
                         Exit Sub
                     End If
                 Else
-                    If Not ReadWriteData(SysSetting.ModAddr, &H5, CInt(ComCmd.RemoteControl - 1), &HFF00, 0) Then
+                    If Not ReadWriteData(SysSetting.ModAddr, &H5, ComCmd.RemoteControl - 1, &HFF00, 0) Then
                         WorkNum = 0
                         Exit Sub
                     End If
