@@ -294,7 +294,7 @@ Public Class Controller
             Dim i As Int16
             Dim n As Int16 = 0
 
-            Dim diqu As String
+            Dim ItemName As String
             ' Each entry is four words. In the first word, the high byte is the event type and the
             ' low byte is the item index. The next six bytes, high byte first, are printed as
             ' 20YY-MM-DD and HH:mm:ss.
@@ -314,8 +314,8 @@ Public Class Controller
                         Define.EventRecord(n).EventType = " "
                 End Select
 
-                diqu = EventLogName(CByte(Define.InData(i) >> 8), CByte(Define.InData(i) Mod 256))
-                Define.EventRecord(n).EventItem = diqu
+                ItemName = EventLogName(CByte(Define.InData(i) >> 8), CByte(Define.InData(i) Mod 256))
+                Define.EventRecord(n).EventItem = ItemName
 
                 ' Right(...,2) keeps the last two digits, so a byte of 123 prints as "23". Values
                 ' below 10 get a leading zero.
@@ -347,23 +347,23 @@ Public Class Controller
     ''' end of AlarmList throws ArgumentOutOfRangeException. Type 0 needs EventMark, which
     ''' InitParaArr loads.
     ''' </summary>
-    Private Function EventLogName(ByVal num As Byte, ByVal Num1 As Byte) As String
-        Select Case num
+    Private Function EventLogName(ByVal EventKind As Byte, ByVal ItemIndex As Byte) As String
+        Select Case EventKind
             Case 0
-                Return ParaSet.StrList.EventMark(Num1)
+                Return ParaSet.StrList.EventMark(ItemIndex)
             Case 1
                 ' Shutdown alarms start at index 16, so item 64 maps to alarm 80, the first AIN8
                 ' entry in getAIN8StringAlarm. For type 4, item 80 maps to 400.
-                Dim Index As Integer = 16 + Num1
-                Dim Str As String = _AlarmList.Item(16 + Num1).AlarmName
+                Dim Index As Integer = 16 + ItemIndex
+                Dim Str As String = _AlarmList.Item(16 + ItemIndex).AlarmName
                 Return getAIN8StringAlarm(Index, Str)
             Case 2
-                Return _AlarmList.Item(192 + Num1).AlarmName
+                Return _AlarmList.Item(192 + ItemIndex).AlarmName
             Case 3
-                Return _AlarmList.Item(256 + Num1).AlarmName
+                Return _AlarmList.Item(256 + ItemIndex).AlarmName
             Case 4
-                Dim Index As Integer = 320 + Num1
-                Dim Str As String = _AlarmList(320 + Num1).AlarmName
+                Dim Index As Integer = 320 + ItemIndex
+                Dim Str As String = _AlarmList(320 + ItemIndex).AlarmName
                 Return getAIN8StringAlarm(Index, Str)
             Case Else
                 Return ("***")
@@ -655,12 +655,12 @@ Public Class Controller
             w.WriteEndElement()
 
             w.WriteStartElement("ConfigNames")
-            Dim Str As String()
-            For Each ab In ConfigNames
+            Dim Parts As String()
+            For Each Entry In ConfigNames
                 ' Each entry must contain "=". The part before it, with spaces removed, becomes an
                 ' element name and must be a valid XML name, or the writer throws.
-                Str = Split(ab, "=")
-                w.WriteElementString(Str(0).Replace(" ", ""), Str(1))
+                Parts = Split(Entry, "=")
+                w.WriteElementString(Parts(0).Replace(" ", ""), Parts(1))
             Next
             w.WriteEndElement()
 
@@ -680,9 +680,9 @@ Public Class Controller
             Dim node As XmlNode
 
             node = doc.SelectSingleNode("//ConName")
-            Dim Name As String
-            Name = node.InnerText
-            If Name <> Me.Name Then Return (False)
+            Dim ConName As String
+            ConName = node.InnerText
+            If ConName <> Me.Name Then Return (False)
 
             ' This path fills Define.ContrConfig's groups, while the text fallback below fills
             ' this instance's.

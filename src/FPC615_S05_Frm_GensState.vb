@@ -253,33 +253,33 @@ Partial Public Class FPC615_S05_Frm_GensState
                 LblV_102.Text = Format(RealTimeData(181), "00") & ":" & Format(RealTimeData(182), "00") & ":" & Format(RealTimeData(183), "00")
 
                 '报警
-                Dim WarningList As New List(Of String)
-                Dim ShutList As New List(Of String)
-                Dim tpList As New List(Of String)
-                Dim BlockList As New List(Of String)
-                Dim IndictList As New List(Of String)
+                Dim alarmList1 As New List(Of String)
+                Dim alarmList2 As New List(Of String)
+                Dim alarmList3 As New List(Of String)
+                Dim alarmList4 As New List(Of String)
+                Dim alarmList5 As New List(Of String)
                 ' Alarms are sorted by AlarmType. Only types 1 and 3 reach the two list boxes
                 ' below, and inactive alarms are skipped.
                 For Each tmpAlarm As Alarm In ContrMonitor.AlarmList
                     If tmpAlarm.State Then
                         Select Case tmpAlarm.AlarmType
                             Case 1
-                                WarningList.Add(tmpAlarm.AlarmName)
+                                alarmList1.Add(tmpAlarm.AlarmName)
                             Case 2
-                                ShutList.Add(tmpAlarm.AlarmName)
+                                alarmList2.Add(tmpAlarm.AlarmName)
                             Case 3
-                                tpList.Add(tmpAlarm.AlarmName)
+                                alarmList3.Add(tmpAlarm.AlarmName)
                             Case 4
-                                BlockList.Add(tmpAlarm.AlarmName)
+                                alarmList4.Add(tmpAlarm.AlarmName)
                             Case 5
-                                IndictList.Add(tmpAlarm.AlarmName)
+                                alarmList5.Add(tmpAlarm.AlarmName)
                         End Select
                     End If
                 Next
-                If WarningList.Count > 0 Then
+                If alarmList1.Count > 0 Then
                     ListBox1.Visible = True
                     Lbl_Alarm1.Visible = True
-                    Lbl_Alarm1.Text = AlarmLbl(0) & "(" & CType(WarningList.Count, String) & ")"
+                    Lbl_Alarm1.Text = AlarmLbl(0) & "(" & CType(alarmList1.Count, String) & ")"
                     ' The colours swap on every tick, so the caption blinks with one full cycle
                     ' per second while at least one alarm of this type is active.
                     If Lbl_Alarm1.BackColor = Red Then
@@ -292,42 +292,42 @@ Partial Public Class FPC615_S05_Frm_GensState
                     ' The list is rebuilt only when its length or any entry differs, so an
                     ' unchanged alarm list keeps its scroll position and selection from tick to
                     ' tick.
-                    If WarningList.Count = ListBox1.Items.Count Then
+                    If alarmList1.Count = ListBox1.Items.Count Then
                         For i = 0 To ListBox1.Items.Count - 1
-                            If ListBox1.Items(i).ToString <> WarningList(i) Then
+                            If ListBox1.Items(i).ToString <> alarmList1(i) Then
                                 ListBox1.Items.Clear()
-                                ListBox1.Items.AddRange(WarningList.ToArray)
+                                ListBox1.Items.AddRange(alarmList1.ToArray)
                                 Exit For
                             End If
                         Next
                     Else
                         ListBox1.Items.Clear()
-                        ListBox1.Items.AddRange(WarningList.ToArray)
+                        ListBox1.Items.AddRange(alarmList1.ToArray)
                     End If
                 Else
                     ListBox1.Visible = False
                     Lbl_Alarm1.Visible = False
                 End If
-                If tpList.Count > 0 Then
+                If alarmList3.Count > 0 Then
                     ListBox4.Visible = True
                     Lbl_Alarm4.Visible = True
-                    Lbl_Alarm4.Text = AlarmLbl(3) & "(" & CType(tpList.Count, String) & ")"
+                    Lbl_Alarm4.Text = AlarmLbl(3) & "(" & CType(alarmList3.Count, String) & ")"
                     If Lbl_Alarm4.BackColor = Yellow Then
                         Lbl_Alarm4.BackColor = White
                     Else
                         Lbl_Alarm4.BackColor = Yellow
                     End If
-                    If tpList.Count = ListBox4.Items.Count Then
+                    If alarmList3.Count = ListBox4.Items.Count Then
                         For i = 0 To ListBox4.Items.Count - 1
-                            If ListBox4.Items(i).ToString <> tpList(i) Then
+                            If ListBox4.Items(i).ToString <> alarmList3(i) Then
                                 ListBox4.Items.Clear()
-                                ListBox4.Items.AddRange(tpList.ToArray)
+                                ListBox4.Items.AddRange(alarmList3.ToArray)
                                 Exit For
                             End If
                         Next
                     Else
                         ListBox4.Items.Clear()
-                        ListBox4.Items.AddRange(tpList.ToArray)
+                        ListBox4.Items.AddRange(alarmList3.ToArray)
                     End If
                 Else
                     ListBox4.Visible = False

@@ -9,7 +9,7 @@ Public Class FrmMain
     Dim AdjustNode As TreeNode
     Public NetErr As Boolean = False
     Public newControl As Boolean = False
-    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
     Private Sub FrmMain_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
@@ -69,16 +69,16 @@ Public Class FrmMain
         Dim Menu As System.Windows.Forms.ToolStripMenuItem
         Dim Tool As System.Windows.Forms.ToolStripMenuItem
         newControl = True
-        Dim ConName2 As String
+        Dim XmlName As String
         Select Case SysSetting.Language
             Case LanguageType.简体中文
-                ConName2 = ConName + "_C"
+                XmlName = ConName + "_C"
                 ChineseToolStripMenuItem.Checked = True
                 EnglishToolStripMenuItem.Checked = False
             Case LanguageType.繁体中文
-                ConName2 = ConName + "_F"
+                XmlName = ConName + "_F"
             Case Else
-                ConName2 = ConName + "_E"
+                XmlName = ConName + "_E"
                 ChineseToolStripMenuItem.Checked = False
                 EnglishToolStripMenuItem.Checked = True
         End Select
@@ -126,9 +126,9 @@ Public Class FrmMain
             ReadWriteFlag = False
         End If
         If (Not ShouldSave) Then
-            ContrConfig = New Controller(ConName, ConName2, False)
+            ContrConfig = New Controller(ConName, XmlName, False)
         End If
-        ContrConfig.InitParaArr(ConName2)
+        ContrConfig.InitParaArr(XmlName)
         ContrConfig.InitForm(Me.MenuStrip, Me.ToolStrip, Me.TreeView1)
         ToolStripComboBox3.SelectedIndex = SysSetting.StopBit - 1           '初始化停止位
         If CType(TreeView1.Nodes(2).LastNode.Tag, NodeTagInfo).frmInfo.ToLower = "hide" Then
@@ -140,13 +140,13 @@ Public Class FrmMain
             TreeView1.SelectedNode = TreeView1.Nodes(0).Nodes(0)
         End If
         If (Not ShouldSave) Then
-            ContrConfig = New Controller(ConName, ConName2, False)
+            ContrConfig = New Controller(ConName, XmlName, False)
         End If
-        ContrConfig.InitParaArr(ConName2)
+        ContrConfig.InitParaArr(XmlName)
         ContrConfig.InitForm(Me.MenuStrip, Me.ToolStrip, Me.TreeView1)
         ToolStripComboBox3.SelectedIndex = SysSetting.StopBit - 1           '初始化停止位
 
-        ContrMonitor = New Controller(ConName, ConName2, False)
+        ContrMonitor = New Controller(ConName, XmlName, False)
         ContrMonitor.InitAlarm()
         If CType(TreeView1.Nodes(2).LastNode.Tag, NodeTagInfo).frmInfo.ToLower = "hide" Then
             AdjustNode = TreeView1.Nodes(2).LastNode
@@ -166,7 +166,7 @@ Public Class FrmMain
     End Sub
 
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
-        Dim frmFileName As String
+        Dim frmTypeName As String
         Dim AssemblyRef As Reflection.Assembly
         Text = ContrConfig.Name.Replace("_", "-") + "  V" + Application.ProductVersion
         If (Not fr Is Nothing) Then
@@ -178,8 +178,8 @@ Public Class FrmMain
         Try
             AssemblyRef = System.Reflection.Assembly.GetExecutingAssembly()
             NodeTag = CType(TreeView1.SelectedNode.Tag, NodeTagInfo)
-            frmFileName = System.Reflection.MethodInfo.GetCurrentMethod.DeclaringType.Namespace() + "." + NodeTag.frmName
-            fr = AssemblyRef.CreateInstance(frmFileName)
+            frmTypeName = System.Reflection.MethodInfo.GetCurrentMethod.DeclaringType.Namespace() + "." + NodeTag.frmName
+            fr = AssemblyRef.CreateInstance(frmTypeName)
             fr.Tag = NodeTag
             fr.Text = TreeView1.SelectedNode.Text
             Me.Label1.Text = TreeView1.SelectedNode.Text
@@ -308,7 +308,7 @@ Public Class FrmMain
     End Sub
     Sub ComCheck()
         On Error Resume Next
-        Dim ComLst As Byte
+        Dim PortNum As Byte
 
         PortToolStripMenuItem.DropDownItems.Clear()
         ToolStripSplitButton1.Items.Clear()
@@ -321,8 +321,8 @@ Public Class FrmMain
 
         ToolStripSplitButton1.Items.AddRange(SerialPort.GetPortNames)
 
-        For ComLst = 0 To SerialPort.GetPortNames.GetLongLength(0) - 1
-            PortToolStripMenuItem.DropDownItems.Add(SerialPort.GetPortNames(ComLst))
+        For PortNum = 0 To SerialPort.GetPortNames.GetLongLength(0) - 1
+            PortToolStripMenuItem.DropDownItems.Add(SerialPort.GetPortNames(PortNum))
         Next
 
         If ToolStripSplitButton1.Items.Count > 0 Then
@@ -576,19 +576,19 @@ Public Class FrmMain
 
     Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
         Dim Dlg As New OpenFileDialog
-        Dim loatFilePath As String
+        Dim LoadFilePath As String
         Dlg.Filter = "config.hgm|*.hgm;"
 
         If Dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            loatFilePath = Dlg.FileName
-            ToolStripTextBox4.Text = loatFilePath
+            LoadFilePath = Dlg.FileName
+            ToolStripTextBox4.Text = LoadFilePath
             ToolStripTextBox4.Visible = True
             ConfigFileToolStrip.Visible = True
             Dim SomeConfigString(35) As String
             ReadWriteFlag = False
             fr.Enabled = False
 
-            If ContrConfig.LoadConfigs(loatFilePath, SomeConfigString) Then             '有些参数，来自motower／modem需要判断
+            If ContrConfig.LoadConfigs(LoadFilePath, SomeConfigString) Then             '有些参数，来自motower／modem需要判断
 
                 If (ContrConfig.Name = "FPC615") Then
                     If ContrConfig.RWConfigList(BigConfig.输出口设置).ConfigList(Config_Output.开关量输出口1与输出有效类型).IndataValue > 1 Then

@@ -457,10 +457,10 @@ Partial Public Class Frm_Calibrate_FPC915
 #Region "温度传感器InitValue"
     Private Sub 温度传感器InitValue()
         Dim SensorType As UInt16 = ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器1类型).ModValue
-        Dim Tag As UInt16 = NumericUpDown11.Tag
+        Dim OldType As UInt16 = NumericUpDown11.Tag
         ' Resetting only on a type change keeps the user's entry across repeated calls. Tag is
         ' what Btn_All_1 reads to choose ratio or offset mode.
-        If Tag <> SensorType Then
+        If OldType <> SensorType Then
             If SensorType = 2 Then
                 ' Value must lie within the control's Minimum and Maximum or the setter throws, so
                 ' those limits must admit both 12 and 300.
@@ -484,8 +484,8 @@ Partial Public Class Frm_Calibrate_FPC915
     Private Sub 压力传感器InitValue()
         ' Follows the same rule as 温度传感器InitValue, using 传感器2类型 and NumericUpDown12.
         Dim SensorType As UInt16 = ContrConfig.RWConfigList(BigConfig.传感器设置).ConfigList(Config_Sensor.传感器2类型).ModValue
-        Dim Tag As UInt16 = NumericUpDown12.Tag
-        If Tag <> SensorType Then
+        Dim OldType As UInt16 = NumericUpDown12.Tag
+        If OldType <> SensorType Then
             If SensorType = 2 Then
                 NumericUpDown12.Value = 12
                 RadioButton22.Checked = True

@@ -186,13 +186,13 @@ Partial Public Class Frm_GensState
     ''' Appends the fault word directly to the sensor name with no separator. Language 1 selects
     ''' English and any other value selects Chinese.
     ''' </summary>
-    Public Function getStr(ByVal type As Byte, ByVal Str As String, ByVal OldStr As String) As String
+    Public Function getStr(ByVal type As Byte, ByVal Str As String, ByVal BaseStr As String) As String
         ' In English, types 1 and 3 both append "High" and types 2 and 4 both append "Low", so
         ' only the Chinese words tell a shutdown from a warning. A type above 4 returns the name
         ' with nothing appended.
         Select Case type
             Case 0
-                ' A blank or whitespace-only name never gets a suffix. The caller's OldStr comes
+                ' A blank or whitespace-only name never gets a suffix. The caller's BaseStr comes
                 ' back instead, so the alarm keeps its default text.
                 If Str.Trim.Length > 0 Then
                     If SysSetting.Language = LanguageType.英文 Then
@@ -201,7 +201,7 @@ Partial Public Class Frm_GensState
                         Str += "开路"
                     End If
                 Else
-                    Str = OldStr
+                    Str = BaseStr
                 End If
             Case 1
                 If Str.Trim.Length > 0 Then
@@ -211,7 +211,7 @@ Partial Public Class Frm_GensState
                         Str += "高停机"
                     End If
                 Else
-                    Str = OldStr
+                    Str = BaseStr
                 End If
             Case 2
                 If Str.Trim.Length > 0 Then
@@ -221,7 +221,7 @@ Partial Public Class Frm_GensState
                         Str += "低停机"
                     End If
                 Else
-                    Str = OldStr
+                    Str = BaseStr
                 End If
             Case 3
                 If Str.Trim.Length > 0 Then
@@ -231,7 +231,7 @@ Partial Public Class Frm_GensState
                         Str += "高警告"
                     End If
                 Else
-                    Str = OldStr
+                    Str = BaseStr
                 End If
             Case 4
                 If Str.Trim.Length > 0 Then
@@ -241,7 +241,7 @@ Partial Public Class Frm_GensState
                         Str += "低警告"
                     End If
                 Else
-                    Str = OldStr
+                    Str = BaseStr
                 End If
         End Select
         Return Str

@@ -100,11 +100,11 @@ Public Class Frm_PipePressCurve
     Private Sub AxTChart1_OnMouseDown(ByVal sender As System.Object, ByVal e As AxTeeChart.ITChartEvents_OnMouseDownEvent) Handles AxTChart1.OnMouseDown
         ' X values are 0 to n-1, so the rounded axis value is also the index into tempRecord. The
         ' range check ignores clicks beyond the plotted data.
-        Dim Ft As Integer = CInt(Me.AxTChart1.Axis.Bottom.CalcPosPoint(e.x))
+        Dim PointIndex As Integer = CInt(Me.AxTChart1.Axis.Bottom.CalcPosPoint(e.x))
         If tempRecord Is Nothing Then Exit Sub
         If tempRecord.Length > 0 Then
-            If Ft >= 0 And Ft < tempRecord.GetLength(0) Then
-                Me.TSBTime.Text = tempRecord(Ft).EventTime
+            If PointIndex >= 0 And PointIndex < tempRecord.GetLength(0) Then
+                Me.TSBTime.Text = tempRecord(PointIndex).EventTime
             End If
         End If
     End Sub

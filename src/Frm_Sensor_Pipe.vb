@@ -66,7 +66,7 @@ Public Class Frm_Sensor_Pipe
         OverShutDownStr = CheckBox1.Text    '记忆可编程扩展传感器的关停和开停语言
         UnderShutDownStr = CheckBox2.Text   '记忆可编程扩展传感器的关停和开停语言
         ' isLoad is set only after ReadValue, so setting ComboBox4 during the first load does not
-        ' run the unit rescale in ComboBox4_TextChanged.
+        ' run the unit rescale in ComboBox4_SelectedIndexChanged.
         ComboBoxLoad = True
         ReadValue()
         isLoad = True
@@ -344,7 +344,7 @@ Public Class Frm_Sensor_Pipe
         Frm_curve.Close()
     End Sub
 
-    Private Sub ComboBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
+    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         Dim L1, L2 As Long
         ' Skips the rescale until Load has finished.
         If isLoad = False Then Exit Sub '不能在次事件中其它的事件
