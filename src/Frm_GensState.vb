@@ -232,7 +232,7 @@ Partial Public Class Frm_GensState
                     LblV_28.Enabled = True
                 End If
 
-                ' Per the existing comment, zero in this configuration entry means no engine.
+                ' Engine type 0 (entry 0 of 发动机设置) means no engine.
                 ' Every control in GroupBox3 is walked as a Label, so the group must hold Labels
                 ' only or the loop throws.
                 If ContrMonitor.RWConfigList(BigConfig.发动机设置).ConfigList(0).ModValue = 0 Then                                 'no engine
